@@ -1,0 +1,69 @@
+Namespace HyperSpin_RomManager
+Partial Class frm_Main
+    Inherits MKNetLib.frm_MKBaseform
+
+    Friend WithEvents MainPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents SecondaryPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents ListPanel2 As MKNetLib.ctl_MKPanel
+    Friend WithEvents SourceGroupBox As MKNetLib.ctl_MKGroupBox
+    Friend WithEvents MainSplitter As MKNetLib.ctl_MKSplitter
+    Friend WithEvents OptionsGroupBox As MKNetLib.ctl_MKGroupBox
+    Friend WithEvents ScanButton As MKNetLib.ctl_MKButton
+    Friend WithEvents PathTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents PathLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents RomDataSet As System.Data.DataSet
+    Friend WithEvents GameBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GameTable As System.Data.DataTable
+    Friend WithEvents NameColumn2 As System.Data.DataColumn
+    Friend WithEvents PathColumn As System.Data.DataColumn
+    Friend WithEvents SizeColumn As System.Data.DataColumn
+    Friend WithEvents StatusColumn As System.Data.DataColumn
+    Friend WithEvents CrcColumn As System.Data.DataColumn
+    Friend WithEvents DescriptionColumn As System.Data.DataColumn
+    Friend WithEvents YearColumn As System.Data.DataColumn
+    Friend WithEvents GamesGridView As MKNetLib.ctl_MKDataGridView
+    Friend WithEvents ExportButton As MKNetLib.ctl_MKButton
+    Friend WithEvents ImportButton As MKNetLib.ctl_MKButton
+    Friend WithEvents DestinationPathTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents DirectoryTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents DirectoryLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents StatusLabel2 As MKNetLib.ctl_MKLabel
+    Friend WithEvents FileListTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents OutputLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents MainMenuStrip As MKNetLib.ctl_MKMenuStrip
+    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CancelButton As MKNetLib.ctl_MKButton
+    Friend WithEvents BonusWordsTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents ThresholdLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents ThumbnailColumn As System.Data.DataColumn
+    Friend WithEvents GenreColumn2 As System.Data.DataColumn
+    Friend WithEvents RomTable2 As System.Data.DataTable
+    Friend WithEvents PublisherColumn As System.Data.DataColumn
+    Friend WithEvents DeveloperColumn As System.Data.DataColumn
+    Friend WithEvents RatingColumn As System.Data.DataColumn
+    Friend WithEvents ReleaseDateColumn As System.Data.DataColumn
+    Friend WithEvents MatchTable As System.Data.DataTable
+    Friend WithEvents PlatformIdColumn As System.Data.DataColumn
+    Friend WithEvents PlatformNameColumn As System.Data.DataColumn
+    Friend WithEvents RegionColumn As System.Data.DataColumn
+    Friend WithEvents LanguageColumn As System.Data.DataColumn
+    Friend WithEvents FileNameColumn As System.Data.DataColumn
+    Friend WithEvents FileTable As System.Data.DataTable
+    Friend WithEvents FileSizeColumn As System.Data.DataColumn
+    Friend WithEvents FileHashColumn As System.Data.DataColumn
+    Friend WithEvents FileDateColumn As System.Data.DataColumn
+    Friend WithEvents FileBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ImageTable As System.Data.DataTable
+    Friend WithEvents ImagePathColumn As System.Data.DataColumn
+    Friend WithEvents ImageTypeColumn As System.Data.DataColumn
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GridNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridPathColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GridSizeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
+End Namespace

@@ -1,0 +1,99 @@
+Option Explicit On
+Imports MKNetLib
+
+Namespace HyperSpin_RomManager
+Partial Public NotInheritable Class frm_Main
+    Inherits MKNetLib.frm_MKBaseform
+
+    ''' <summary>
+    ''' Every field here is declared WithEvents so Handles clauses can bind to it. Dropping the
+    ''' keyword breaks any handler that names that control.
+    ''' </summary>
+    Friend WithEvents GridTextColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SearchTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents PathTextBox2 As MKNetLib.ctl_MKTextBox
+    Friend WithEvents NameTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents FolderTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents FilterTextBox2 As MKNetLib.ctl_MKTextBox
+    Friend WithEvents CommentTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents TitleLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents StatusLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents CountLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents SizeLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents DateLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents PathLabel2 As MKNetLib.ctl_MKLabel
+    Friend WithEvents RomTable As System.Data.DataTable
+    Friend WithEvents NameColumn As System.Data.DataColumn
+    Friend WithEvents SizeColumn2 As System.Data.DataColumn
+    Friend WithEvents DateColumn As System.Data.DataColumn
+    Friend WithEvents RomGrid As MKNetLib.ctl_MKDataGridView
+    Friend WithEvents ProgressLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents FilterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents IdColumn As System.Data.DataColumn
+    Friend WithEvents ScanButton2 As MKNetLib.ctl_MKButton
+    Friend WithEvents BrowseButton As MKNetLib.ctl_MKButton
+    Friend WithEvents FilterTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents HeaderLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents FileColumn As System.Data.DataColumn
+    Friend WithEvents PathColumn2 As System.Data.DataColumn
+    Friend WithEvents OpenButton As MKNetLib.ctl_MKButton
+    Friend WithEvents VersionLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents BonusSpinBox As MKNetLib.ctl_MKSpinBox
+    Friend WithEvents AutoMoveCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents ExtraOptionsGroupCheckBox As MKNetLib.ctl_MKGroupCheckBox
+    Friend WithEvents MainSplitter2 As MKNetLib.ctl_MKSplitter
+    Friend WithEvents ToolPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents ListPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents DetailPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents PreviewPictureBox As MKNetLib.ctl_MKPictureBox
+    Friend WithEvents StatusPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents DelaySpinBox As MKNetLib.ctl_MKSpinBox
+    Friend WithEvents FileCountLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents SummaryLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents GridContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents OpenFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScanDirectoriesCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents NoteLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents SelectColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents GenreColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SortColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AutoScanCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents RecursiveCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents ErrorLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents ConfirmDeleteCheckBox As MKNetLib.ctl_MKCheckBox
+
+
+#Region "OpenAdd Datafile and Folder"
+    ''' <summary>
+    ''' Handles binds this at compile time, so OpenFileButton must stay a WithEvents field. Renaming
+    ''' or removing it fails the build rather than silently unhooking the click.
+    ''' </summary>
+    Private Sub OpenFileButtonClick(sender As Object, e As EventArgs) Handles OpenFileButton.Click
+        ' The OpenFile result is always assigned straight to PathTextBox. The filter takes
+        ' description and pattern pairs separated by "|", so more extensions need another
+        ' "|Name|*.ext" pair.
+        PathTextBox.Text = cls_MKFileSupport.OpenFile("Please select a datafile", "Dat Files (*.dat)|*.dat", 0, "Dat", "")
+    End Sub
+
+
+    ''' <summary>
+    ''' The result overwrites the box with no check. Code reading DirectoryTextBox cannot assume it
+    ''' holds an existing folder.
+    ''' </summary>
+    Private Sub BrowseFolderButtonClick(sender As Object, e As EventArgs) Handles BrowseFolderButton.Click
+        DirectoryTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
+    End Sub
+
+    ''' <summary>
+    ''' This uses the same call and arguments as the source picker. The two differ only in which box
+    ''' receives the result.
+    ''' </summary>
+    Private Sub BrowseOutputFolderButtonClick(sender As Object, e As EventArgs) Handles BrowseOutputFolderButton.Click
+        DestinationPathTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
+    End Sub
+
+#End Region
+
+
+End Class
+End Namespace

@@ -1,0 +1,257 @@
+Imports System.IO
+
+Imports MKNetLib
+
+
+Namespace HyperSpin_RomManager
+Partial Public NotInheritable Class frm_Main
+	Inherits MKNetLib.frm_MKBaseform
+
+
+    Private Sub MatchRomsClick(ByVal sender As Object, ByVal e As EventArgs) Handles MatchRomsButton.Click
+        Me._isInitialized = True
+        ' Rows from an earlier run are removed so they do not mix with the new results.
+        Me.RomDataSet.Clear()
+        If (Not System.IO.File.Exists(Me.PathTextBox.Text)) Then
+            Dim result As MsgBoxResult = MsgBox("Das angegebene MAME .dat File existiert nicht!", MsgBoxStyle.Exclamation, "Daten ungültig")
+            Return
+        End If
+        If (Not System.IO.Directory.Exists(Me.DirectoryTextBox.Text)) Then
+            Dim result As MsgBoxResult = MsgBox("Das angegebene Frontend Verzeichnis !", MsgBoxStyle.Exclamation, "Daten ungültig")
+            Return
+        End If
+        Try
+            Dim readerSettings As New System.Xml.XmlReaderSettings()
+            ' Inline DTD declarations in the .dat file are parsed. With no resolver, external DTDs
+            ' and entities are not loaded.
+            readerSettings.DtdProcessing = System.Xml.DtdProcessing.Parse
+            readerSettings.XmlResolver = Nothing
+            Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create(Me.PathTextBox.Text, readerSettings)
+                Dim readMode As System.Data.XmlReadMode = Me.RomDataSet.ReadXml(reader)
+            End Using
+        Catch ex As Exception
+            ' The data set is cleared again so that rows read before the failure are not left
+            ' half-loaded.
+            Me.RomDataSet.Clear()
+            Dim result As MsgBoxResult = MsgBox("Beim einlesen, vom .dat File, ist ein Fehler aufgetreten!" & ex.Message, MsgBoxStyle.Exclamation, "Daten ungültig")
+            Return
+        End Try
+        Dim foundItems As New ArrayList
+        If (Not Me.ScanDirectoriesCheckBox.Checked) Then
+            ' FileSystemObjects auflisten
+            If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.FileListTextBox)) Then
+                ' Alle Dateien durchsuchen
+                Dim fileSearch As New cls_MKFileSearch(New DirectoryInfo(Me.DirectoryTextBox.Text), "Nach Dateien suchen", "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.")
+                fileSearch.Search(New DirectoryInfo(Me.DirectoryTextBox.Text), "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.", Nothing)
+                foundItems.AddRange(fileSearch.Files)
+            Else
+                ' Dateien in Dateinames liste Suchen und einfügen
+                Dim fileListText As String = Me.FileListTextBox.Text
+                ' Names are not trimmed, so a space after a comma stays part of the searched name.
+                Dim fileNames() As String = fileListText.Split(","c)
+
+                For Each fileName As String In fileNames
+                    Dim fileSearch As New cls_MKFileSearch(New DirectoryInfo(Me.DirectoryTextBox.Text), "Nach Dateien suchen", "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.")
+                    fileSearch.Search(New DirectoryInfo(Me.DirectoryTextBox.Text), "Sucht alle namen:" & fileName, Nothing)
+                    foundItems.AddRange(fileSearch.Files)
+                Next
+            End If
+        Else
+            ' Verzeichnisse als mögliche Einträge abfragen
+            Dim baseDirectory As New System.IO.DirectoryInfo(Me.DirectoryTextBox.Text)
+            ' Only direct subdirectories become candidates. Nested folders are not scanned.
+            For Each subDirectory As DirectoryInfo In baseDirectory.GetDirectories
+                Dim index As Integer = foundItems.Add(subDirectory)
+            Next
+        End If
+        Dim progress As New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Lade Vorhandene Dateien...", 0, foundItems.Count, False)
+        progress.Start()
+        If (Not Me.ScanDirectoriesCheckBox.Checked) Then
+            ' Each entry is cast to FileInfo, so everything added in file mode must be a FileInfo.
+            For Each foundFile As FileInfo In foundItems
+                progress.IncreaseCurrentValue(1)
+                If (FileBindingSource.Find("Dateiname", foundFile.FullName) = -1) Then
+                    Dim newRow As DataRow = Me.RomTable2.NewRow()
+                    newRow("Dateiname") = foundFile.FullName
+                    newRow("Name") = System.IO.Path.GetFileName(foundFile.Name)
+                    newRow("Name ohne Extension") = System.IO.Path.GetFileNameWithoutExtension(foundFile.FullName)
+                    Me.RomTable2.Rows.Add(newRow)
+                End If
+            Next
+        Else
+            For Each foundDirectory As DirectoryInfo In foundItems
+                progress.IncreaseCurrentValue(1)
+                If (FileBindingSource.Find("Dateiname", foundDirectory.FullName) = -1) Then
+                    Dim newRow As DataRow = Me.RomTable2.NewRow()
+                    newRow("Dateiname") = foundDirectory.FullName
+                    newRow("Name") = foundDirectory.Name
+                    newRow("Name ohne Extension") = foundDirectory.Name
+                    Me.RomTable2.Rows.Add(newRow)
+                End If
+            Next
+        End If
+        progress.Close()
+
+        progress = New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Suche Texturen in Datei Liste", 0, Me.GameTable.Rows.Count, False)
+        progress.Start()
+
+        ' Empty text splits into a single empty string, and Contains("") is always true, so an
+        ' empty bonus list gives every candidate the bonus once.
+        Dim bonusWords() As String = Me.BonusWordsTextBox.Text.Split(","c)
+        Dim bonusValue As Integer = Convert.ToInt32(Me.BonusSpinBox.Value)
+        ' Liste von allen Dateinamen aufbauen
+        Dim romNames() As String = (From row As DataRow In Me.RomTable2.Rows Select CStr(row.Item("Name ohne Extension"))).ToArray
+        Dim romNameList As New List(Of String)
+        romNameList.AddRange(romNames)
+
+        For Each gameRow As DataRow In Me.GameTable.Rows
+            progress.LabelText = "Suche Texturen von: " & gameRow.Item("Textur Name")
+            progress.IncreaseCurrentValue(1)
+
+            Dim textureName As String = gameRow.Item("Textur Name").ToString.ToLower
+
+            Dim candidates As List(Of String) = cls_MKStringSupport.FuzzySearch.Search(textureName, romNameList, 0.3)
+
+            ' A Rom ID of 0 means nothing was found, so a ROM whose ID is 0 can never be assigned.
+            Dim bestRomId As Integer = 0
+            Dim bestRomName As String = ""
+            Dim bestSimilarity As Double = 0.0
+            Dim bestAccuracy As String = ""
+
+            For Each candidate As String In candidates
+
+                Dim distance As Integer = cls_MKStringSupport.FuzzySearch.LevenshteinDistance(textureName, candidate)
+                Dim maxLength As Integer = Math.Max(textureName.Length, candidate.Length)
+                ' Similarity is one minus the edit distance over the longer length. For example,
+                ' "pacman" against "pacmanf" has distance 1 and length 7, so 1 - 1/7 ≈ 0.857,
+                ' which CInt rounds to an accuracy of 86.
+                Dim similarity As Double = 1 - (distance / maxLength)
+                Dim accuracy As Integer = CInt((similarity * 100))
+                For Each bonusWord As String In bonusWords
+                    If candidate.Contains(bonusWord.ToLower) Then
+                        ' The bonus is added once for each bonus word found, capped at 100. For
+                        ' example, 86 with a bonus of 10 and two matching words gives 96, then 100
+                        ' instead of 106.
+                        accuracy = Math.Min(accuracy + bonusValue, 100)
+                    End If
+                Next
+
+                ' Quotes and brackets are stripped from the name before it goes into the filter
+                ' text. When several ROMs share the name, only the first row found is used.
+                Dim matchingRoms() As DataRow = Me.RomTable2.Select("Name ohne Extension = '" & candidate.Replace("'", "").Replace("[", "(").Replace("]", ")").Replace("(", "").Replace(")", "").Replace("[", "") & "'")
+                If matchingRoms.Length > 0 Then
+                    Dim matchRow As DataRow = Me.MatchTable.NewRow()
+                    matchRow("Rom ID") = matchingRoms(0).Item("Rom ID")
+                    matchRow("Textur ID") = gameRow.Item("Textur ID")
+                    ' The value is zero-padded to four digits, so 86 becomes "0086".
+                    ' Convert.ToInt32 reads it back as a number in the second pass.
+                    matchRow("Passgenauigkeit") = accuracy.ToString("0000")
+                    matchRow("Ignorieren") = False
+                    Me.MatchTable.Rows.Add(matchRow)
+                    ' The best candidate is picked by raw similarity, not by the bonus-adjusted
+                    ' accuracy, so bonus words change the stored accuracy but not this choice. On
+                    ' a tie, the first candidate is kept.
+                    If similarity > bestSimilarity Then
+                        bestRomId = matchingRoms(0).Item("Rom ID")
+                        bestRomName = matchingRoms(0).Item("Name")
+                        bestSimilarity = similarity
+                        bestAccuracy = accuracy.ToString("0000")
+                    End If
+                End If
+            Next
+
+            ' In recursive mode, assignment waits for the second pass below. Otherwise a game with
+            ' no candidate keeps its previous ROM columns.
+            If Me.RecursiveCheckBox.Checked OrElse bestRomId = 0 Then
+                Continue For
+            End If
+
+            Dim fileRow As DataRow = Me.FileTable.NewRow()
+            fileRow("Textur ID") = gameRow.Item("Textur ID")
+            fileRow("Rom ID") = bestRomId
+            Me.FileTable.Rows.Add(fileRow)
+            gameRow.Item("Rom Dateiname") = bestRomName
+            gameRow.Item("Rom Textur") = bestAccuracy
+        Next
+        progress.Close()
+
+        If (Me.RecursiveCheckBox.Checked) Then
+            progress = New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Entferne nicht gefundene Texturen!", 0, Me.RomTable2.Rows.Count, False)
+            progress.Start()
+            For Each romRow As DataRow In Me.RomTable2.Rows
+                progress.IncreaseCurrentValue(1)
+                ' A null Rom ID is treated as 0.
+                Dim textureRows() As DataRow = Me.RomDataSet.Tables("Texturen").Select("Rom ID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("Rom ID"), 0))
+                Dim bestTextureId As Integer = 0
+                Dim bestValue As Integer = 0
+                For Each textureRow As DataRow In textureRows
+                    If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(textureRow.Item("Passgenauigkeit"))) Then
+                        Continue For
+                    End If
+                    Dim currentValue As Integer = Convert.ToInt32(textureRow.Item("Passgenauigkeit"))
+                    ' Strict comparison keeps the first row on ties. Rows with empty or zero
+                    ' accuracy never become the best.
+                    If (currentValue <= bestValue) Then
+                        Continue For
+                    End If
+                    bestValue = currentValue
+                    bestTextureId = CInt(textureRow.Item("Textur ID"))
+                Next
+                ' If no row for this ROM has an accuracy above zero, nothing is deleted for it.
+                If bestValue <= 0 Then
+                    Continue For
+                End If
+                textureRows = Me.RomDataSet.Tables("Texturen").Select("Rom ID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("Rom ID"), 0) & " AND Textur ID <> " & bestTextureId)
+                For Each obsoleteRow As DataRow In textureRows
+                    ' Delete only marks the rows. Select skips deleted rows by default, so later
+                    ' lookups no longer see them.
+                    obsoleteRow.Delete()
+                Next
+            Next
+            progress.Close()
+
+            progress = New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Schreibe Bild Pfade der gefunden Texturen!", 0, Me.GameTable.Rows.Count, False)
+            progress.Start()
+            For Each gameRow As DataRow In Me.GameTable.Rows
+                Dim bestRomId As Integer = 0
+                Dim bestValue As Integer = 0
+                Dim bestAccuracy As String = ""
+                Dim bestRomName As String = ""
+                For Each matchRow As DataRow In Me.MatchTable.Select("Textur ID = " & gameRow.Item("Textur ID"))
+                    If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(matchRow.Item("Passgenauigkeit"))) Then
+                        Continue For
+                    End If
+                    ' Unlike the first pass, this picks by the stored accuracy including the
+                    ' bonus. Strict greater-than keeps the first row on ties and skips values of
+                    ' zero.
+                    Dim currentValue As Integer = Convert.ToInt32(matchRow.Item("Passgenauigkeit"))
+                    If (currentValue <= bestValue) Then
+                        Continue For
+                    End If
+                    bestValue = currentValue
+                    bestRomId = CInt(matchRow.Item("Rom ID"))
+                    bestAccuracy = matchRow.Item("Passgenauigkeit")
+                    Dim romRows() As DataRow = Me.RomTable2.Select("Rom ID = " & matchRow.Item("Rom ID"))
+                    If (romRows.Length = 0) Then
+                        Continue For
+                    End If
+                    bestRomName = romRows(0).Item("Name")
+                Next
+                If bestRomId <> 0 Then
+                    Dim newRow As DataRow = Me.FileTable.NewRow()
+                    newRow("Textur ID") = gameRow.Item("Textur ID")
+                    newRow("Rom ID") = bestRomId
+                    Me.FileTable.Rows.Add(newRow)
+                    gameRow.Item("Rom Dateiname") = bestRomName
+                    gameRow.Item("Rom Textur") = bestAccuracy
+                End If
+            Next
+            progress.Close()
+        End If
+
+        Me.ApplyFilter(Me.GameBindingSource, New System.EventArgs())
+        Me._isInitialized = False
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,1280 @@
+Namespace HyperSpin_RomManager
+Partial Class frm_Main
+    Inherits MKNetLib.frm_MKBaseform
+
+#Region " Windows Form Designer generated code "
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me.MainPanel = New MKNetLib.ctl_MKPanel()
+        Me.RecursiveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.ScanDirectoriesCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.BonusSpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
+        Me.CancelButton = New MKNetLib.ctl_MKButton()
+        Me.ExportButton = New MKNetLib.ctl_MKButton()
+        Me.ImportButton = New MKNetLib.ctl_MKButton()
+        Me.ScanButton = New MKNetLib.ctl_MKButton()
+        Me.BonusWordsTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.FileListTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.DestinationPathTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.DirectoryTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.PathTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.ErrorLabel = New MKNetLib.ctl_MKLabel()
+        Me.NoteLabel = New MKNetLib.ctl_MKLabel()
+        Me.VersionLabel = New MKNetLib.ctl_MKLabel()
+        Me.ThresholdLabel = New MKNetLib.ctl_MKLabel()
+        Me.OutputLabel = New MKNetLib.ctl_MKLabel()
+        Me.DirectoryLabel = New MKNetLib.ctl_MKLabel()
+        Me.StatusLabel2 = New MKNetLib.ctl_MKLabel()
+        Me.PathLabel = New MKNetLib.ctl_MKLabel()
+        Me.SecondaryPanel = New MKNetLib.ctl_MKPanel()
+        Me.ConfirmDeleteCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.BrowseButton = New MKNetLib.ctl_MKButton()
+        Me.ListPanel2 = New MKNetLib.ctl_MKPanel()
+        Me.SourceGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
+        Me.GamesGridView = New MKNetLib.ctl_MKDataGridView(Me._components)
+        Me.GridNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridPathColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridSizeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridTextColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.GridContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.OpenFolderMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GameBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.RomDataSet = New System.Data.DataSet()
+        Me.GameTable = New System.Data.DataTable()
+        Me.NameColumn2 = New System.Data.DataColumn()
+        Me.PathColumn = New System.Data.DataColumn()
+        Me.SizeColumn = New System.Data.DataColumn()
+        Me.StatusColumn = New System.Data.DataColumn()
+        Me.CrcColumn = New System.Data.DataColumn()
+        Me.DescriptionColumn = New System.Data.DataColumn()
+        Me.YearColumn = New System.Data.DataColumn()
+        Me.ThumbnailColumn = New System.Data.DataColumn()
+        Me.GenreColumn2 = New System.Data.DataColumn()
+        Me.RomTable2 = New System.Data.DataTable()
+        Me.PublisherColumn = New System.Data.DataColumn()
+        Me.DeveloperColumn = New System.Data.DataColumn()
+        Me.RatingColumn = New System.Data.DataColumn()
+        Me.ReleaseDateColumn = New System.Data.DataColumn()
+        Me.FileColumn = New System.Data.DataColumn()
+        Me.PathColumn2 = New System.Data.DataColumn()
+        Me.MatchTable = New System.Data.DataTable()
+        Me.PlatformIdColumn = New System.Data.DataColumn()
+        Me.PlatformNameColumn = New System.Data.DataColumn()
+        Me.RegionColumn = New System.Data.DataColumn()
+        Me.LanguageColumn = New System.Data.DataColumn()
+        Me.FileNameColumn = New System.Data.DataColumn()
+        Me.FileTable = New System.Data.DataTable()
+        Me.FileSizeColumn = New System.Data.DataColumn()
+        Me.FileHashColumn = New System.Data.DataColumn()
+        Me.FileDateColumn = New System.Data.DataColumn()
+        Me.ImageTable = New System.Data.DataTable()
+        Me.ImagePathColumn = New System.Data.DataColumn()
+        Me.ImageTypeColumn = New System.Data.DataColumn()
+        Me.RomTable = New System.Data.DataTable()
+        Me.NameColumn = New System.Data.DataColumn()
+        Me.SizeColumn2 = New System.Data.DataColumn()
+        Me.DateColumn = New System.Data.DataColumn()
+        Me.IdColumn = New System.Data.DataColumn()
+        Me.MainSplitter = New MKNetLib.ctl_MKSplitter(Me._components)
+        Me.ToolPanel = New MKNetLib.ctl_MKPanel()
+        Me.ListPanel = New MKNetLib.ctl_MKPanel()
+        Me.AutoScanCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.AutoMoveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.ProgressLabel = New MKNetLib.ctl_MKLabel()
+        Me.OpenButton = New MKNetLib.ctl_MKButton()
+        Me.HeaderLabel = New MKNetLib.ctl_MKLabel()
+        Me.ScanButton2 = New MKNetLib.ctl_MKButton()
+        Me.FilterTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.RomGrid = New MKNetLib.ctl_MKDataGridView(Me._components)
+        Me.SelectColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.GenreColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SortColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FilterBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.MainSplitter2 = New MKNetLib.ctl_MKSplitter(Me._components)
+        Me.ExtraOptionsGroupCheckBox = New MKNetLib.ctl_MKGroupCheckBox(Me._components)
+        Me.DetailPanel = New MKNetLib.ctl_MKPanel()
+        Me.PreviewPictureBox = New MKNetLib.ctl_MKPictureBox(Me._components)
+        Me.StatusPanel = New MKNetLib.ctl_MKPanel()
+        Me.DelaySpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
+        Me.FileCountLabel = New MKNetLib.ctl_MKLabel()
+        Me.SummaryLabel = New MKNetLib.ctl_MKLabel()
+        Me.OptionsGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
+        Me.SearchTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.PathTextBox2 = New MKNetLib.ctl_MKTextBox()
+        Me.PathLabel2 = New MKNetLib.ctl_MKLabel()
+        Me.NameTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.DateLabel = New MKNetLib.ctl_MKLabel()
+        Me.FolderTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.SizeLabel = New MKNetLib.ctl_MKLabel()
+        Me.FilterTextBox2 = New MKNetLib.ctl_MKTextBox()
+        Me.CountLabel = New MKNetLib.ctl_MKLabel()
+        Me.CommentTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.StatusLabel = New MKNetLib.ctl_MKLabel()
+        Me.TitleLabel = New MKNetLib.ctl_MKLabel()
+        Me.MainMenuStrip = New MKNetLib.ctl_MKMenuStrip(Me._components)
+        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.MainPanel.SuspendLayout()
+        CType(Me.BonusSpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SecondaryPanel.SuspendLayout()
+        Me.ListPanel2.SuspendLayout()
+        Me.SourceGroupBox.SuspendLayout()
+        CType(Me.GamesGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GridContextMenu.SuspendLayout()
+        CType(Me.GameBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RomDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GameTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RomTable2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MatchTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FileTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ImageTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RomTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ToolPanel.SuspendLayout()
+        Me.ListPanel.SuspendLayout()
+        CType(Me.RomGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FilterBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ExtraOptionsGroupCheckBox.SuspendLayout()
+        Me.DetailPanel.SuspendLayout()
+        CType(Me.PreviewPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StatusPanel.SuspendLayout()
+        CType(Me.DelaySpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.OptionsGroupBox.SuspendLayout()
+        Me.MainMenuStrip.SuspendLayout()
+        CType(Me.FileBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MainPanel
+        '
+        Me.MainPanel.Controls.Add(Me.RecursiveCheckBox)
+        Me.MainPanel.Controls.Add(Me.ScanDirectoriesCheckBox)
+        Me.MainPanel.Controls.Add(Me.BonusSpinBox)
+        Me.MainPanel.Controls.Add(Me.CancelButton)
+        Me.MainPanel.Controls.Add(Me.ExportButton)
+        Me.MainPanel.Controls.Add(Me.ImportButton)
+        Me.MainPanel.Controls.Add(Me.ScanButton)
+        Me.MainPanel.Controls.Add(Me.BonusWordsTextBox)
+        Me.MainPanel.Controls.Add(Me.FileListTextBox)
+        Me.MainPanel.Controls.Add(Me.DestinationPathTextBox)
+        Me.MainPanel.Controls.Add(Me.DirectoryTextBox)
+        Me.MainPanel.Controls.Add(Me.PathTextBox)
+        Me.MainPanel.Controls.Add(Me.ErrorLabel)
+        Me.MainPanel.Controls.Add(Me.NoteLabel)
+        Me.MainPanel.Controls.Add(Me.VersionLabel)
+        Me.MainPanel.Controls.Add(Me.ThresholdLabel)
+        Me.MainPanel.Controls.Add(Me.OutputLabel)
+        Me.MainPanel.Controls.Add(Me.DirectoryLabel)
+        Me.MainPanel.Controls.Add(Me.StatusLabel2)
+        Me.MainPanel.Controls.Add(Me.PathLabel)
+        Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.MainPanel.Location = New System.Drawing.Point(0, 24)
+        Me.MainPanel.Name = "panGlobalHeader"
+        Me.MainPanel.Size = New System.Drawing.Size(834, 95)
+        Me.MainPanel.TabIndex = 0
+        Me.MainPanel.TipText = Nothing
+        '
+        'RecursiveCheckBox
+        '
+        Me.RecursiveCheckBox.AutoSize = True
+        Me.RecursiveCheckBox.Checked = True
+        Me.RecursiveCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.RecursiveCheckBox.Location = New System.Drawing.Point(737, 75)
+        Me.RecursiveCheckBox.Name = "cbGlobalIsSet"
+        Me.RecursiveCheckBox.Size = New System.Drawing.Size(15, 14)
+        Me.RecursiveCheckBox.TabIndex = 5
+        Me.RecursiveCheckBox.UseVisualStyleBackColor = True
+        '
+        'ScanDirectoriesCheckBox
+        '
+        Me.ScanDirectoriesCheckBox.AutoSize = True
+        Me.ScanDirectoriesCheckBox.Location = New System.Drawing.Point(601, 75)
+        Me.ScanDirectoriesCheckBox.Name = "cbGlobalIsDef"
+        Me.ScanDirectoriesCheckBox.Size = New System.Drawing.Size(15, 14)
+        Me.ScanDirectoriesCheckBox.TabIndex = 5
+        Me.ScanDirectoriesCheckBox.UseVisualStyleBackColor = True
+        '
+        'BonusSpinBox
+        '
+        Me.BonusSpinBox.Location = New System.Drawing.Point(470, 72)
+        Me.BonusSpinBox.Name = "txtGlobalMaxThreads"
+        Me.BonusSpinBox.Size = New System.Drawing.Size(36, 20)
+        Me.BonusSpinBox.TabIndex = 4
+        Me.BonusSpinBox.Value = New Decimal(New Integer() {10, 0, 0, 0})
+        '
+        'CancelButton
+        '
+        Me.CancelButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CancelButton.Image = Global.Launcher.ImageResources.arrow_refresh_small
+        Me.CancelButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.CancelButton.Location = New System.Drawing.Point(769, 71)
+        Me.CancelButton.Name = "btnGlobalRefresh"
+        Me.CancelButton.Size = New System.Drawing.Size(62, 22)
+        Me.CancelButton.TabIndex = 3
+        Me.CancelButton.Text = "R&efresh"
+        Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.CancelButton.TipText = Nothing
+        Me.CancelButton.UseVisualStyleBackColor = True
+        '
+        'ExportButton
+        '
+        Me.ExportButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ExportButton.Image = Global.Launcher.ImageResources.folder
+        Me.ExportButton.Location = New System.Drawing.Point(800, 49)
+        Me.ExportButton.Name = "btnGlobalSetExe"
+        Me.ExportButton.Size = New System.Drawing.Size(31, 20)
+        Me.ExportButton.TabIndex = 2
+        Me.ExportButton.TipText = "Set default exe path"
+        Me.ExportButton.UseVisualStyleBackColor = True
+        '
+        'ImportButton
+        '
+        Me.ImportButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ImportButton.Image = Global.Launcher.ImageResources.folder
+        Me.ImportButton.Location = New System.Drawing.Point(800, 26)
+        Me.ImportButton.Name = "btnGlobalSetRomPath"
+        Me.ImportButton.Size = New System.Drawing.Size(31, 20)
+        Me.ImportButton.TabIndex = 2
+        Me.ImportButton.TipText = "Set default rom path"
+        Me.ImportButton.UseVisualStyleBackColor = True
+        '
+        'ScanButton
+        '
+        Me.ScanButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ScanButton.Image = Global.Launcher.ImageResources.folder
+        Me.ScanButton.Location = New System.Drawing.Point(800, 3)
+        Me.ScanButton.Name = "btnGlobalSetClrPath"
+        Me.ScanButton.Size = New System.Drawing.Size(31, 20)
+        Me.ScanButton.TabIndex = 2
+        Me.ScanButton.TipText = "Set default clr path"
+        Me.ScanButton.UseVisualStyleBackColor = True
+        '
+        'BonusWordsTextBox
+        '
+        Me.BonusWordsTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BonusWordsTextBox.Location = New System.Drawing.Point(292, 72)
+        Me.BonusWordsTextBox.Name = "txtGlobalClrFilter"
+        Me.BonusWordsTextBox.Size = New System.Drawing.Size(84, 20)
+        Me.BonusWordsTextBox.TabIndex = 1
+        Me.BonusWordsTextBox.Text = "*.* |"
+        Me.BonusWordsTextBox.TipText = "Clr file filter"
+        '
+        'FileListTextBox
+        '
+        Me.FileListTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FileListTextBox.Location = New System.Drawing.Point(119, 72)
+        Me.FileListTextBox.Name = "txtGlobalOptions"
+        Me.FileListTextBox.Size = New System.Drawing.Size(79, 20)
+        Me.FileListTextBox.TabIndex = 1
+        Me.FileListTextBox.Text = "NoOpts"
+        Me.FileListTextBox.TipText = "Da Cmd Options fo yo program"
+        '
+        'DestinationPathTextBox
+        '
+        Me.DestinationPathTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DestinationPathTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DestinationPathTextBox.Location = New System.Drawing.Point(119, 49)
+        Me.DestinationPathTextBox.Name = "txtGlobalRomPath"
+        Me.DestinationPathTextBox.Size = New System.Drawing.Size(678, 20)
+        Me.DestinationPathTextBox.TabIndex = 1
+        Me.DestinationPathTextBox.TipText = "Global Rom path"
+        '
+        'DirectoryTextBox
+        '
+        Me.DirectoryTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DirectoryTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DirectoryTextBox.Location = New System.Drawing.Point(119, 26)
+        Me.DirectoryTextBox.Name = "txtGlobalClrPath"
+        Me.DirectoryTextBox.Size = New System.Drawing.Size(678, 20)
+        Me.DirectoryTextBox.TabIndex = 1
+        Me.DirectoryTextBox.TipText = "Clr Path"
+        '
+        'PathTextBox
+        '
+        Me.PathTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PathTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PathTextBox.Location = New System.Drawing.Point(119, 3)
+        Me.PathTextBox.Name = "txtGlobalExePath"
+        Me.PathTextBox.Size = New System.Drawing.Size(678, 20)
+        Me.PathTextBox.TabIndex = 1
+        Me.PathTextBox.TipText = "Exe Path"
+        '
+        'ErrorLabel
+        '
+        Me.ErrorLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.ErrorLabel.Location = New System.Drawing.Point(618, 72)
+        Me.ErrorLabel.Name = "lblGlobalIsSet"
+        Me.ErrorLabel.Size = New System.Drawing.Size(115, 20)
+        Me.ErrorLabel.TabIndex = 0
+        Me.ErrorLabel.Text = "Is Set:"
+        Me.ErrorLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ErrorLabel.TipText = "if True the global data is used as default for all Threads"
+        '
+        'NoteLabel
+        '
+        Me.NoteLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.NoteLabel.Location = New System.Drawing.Point(509, 72)
+        Me.NoteLabel.Name = "lblGlobalIsDef"
+        Me.NoteLabel.Size = New System.Drawing.Size(88, 20)
+        Me.NoteLabel.TabIndex = 0
+        Me.NoteLabel.Text = "Is Default:"
+        Me.NoteLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.NoteLabel.TipText = "if True this global data is the default settings"
+        '
+        'VersionLabel
+        '
+        Me.VersionLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.VersionLabel.Location = New System.Drawing.Point(379, 72)
+        Me.VersionLabel.Name = "lblGlobalMaxThreads"
+        Me.VersionLabel.Size = New System.Drawing.Size(88, 20)
+        Me.VersionLabel.TabIndex = 0
+        Me.VersionLabel.Text = "Max Threads:"
+        Me.VersionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.VersionLabel.TipText = Nothing
+        '
+        'ThresholdLabel
+        '
+        Me.ThresholdLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.ThresholdLabel.Location = New System.Drawing.Point(201, 72)
+        Me.ThresholdLabel.Name = "lblGlobalClrFilter"
+        Me.ThresholdLabel.Size = New System.Drawing.Size(88, 20)
+        Me.ThresholdLabel.TabIndex = 0
+        Me.ThresholdLabel.Text = "Clr Filter:"
+        Me.ThresholdLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ThresholdLabel.TipText = Nothing
+        '
+        'OutputLabel
+        '
+        Me.OutputLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.OutputLabel.Location = New System.Drawing.Point(3, 72)
+        Me.OutputLabel.Name = "lblGlobalOptions"
+        Me.OutputLabel.Size = New System.Drawing.Size(113, 20)
+        Me.OutputLabel.TabIndex = 0
+        Me.OutputLabel.Text = "Global Options:"
+        Me.OutputLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.OutputLabel.TipText = Nothing
+        '
+        'DirectoryLabel
+        '
+        Me.DirectoryLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.DirectoryLabel.Location = New System.Drawing.Point(3, 49)
+        Me.DirectoryLabel.Name = "lblGlobalRomPath"
+        Me.DirectoryLabel.Size = New System.Drawing.Size(113, 20)
+        Me.DirectoryLabel.TabIndex = 0
+        Me.DirectoryLabel.Text = "Global Rom Path:"
+        Me.DirectoryLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.DirectoryLabel.TipText = Nothing
+        '
+        'StatusLabel2
+        '
+        Me.StatusLabel2.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.StatusLabel2.Location = New System.Drawing.Point(3, 26)
+        Me.StatusLabel2.Name = "lblGlobalClrPath"
+        Me.StatusLabel2.Size = New System.Drawing.Size(113, 20)
+        Me.StatusLabel2.TabIndex = 0
+        Me.StatusLabel2.Text = "Global Clr Path:"
+        Me.StatusLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.StatusLabel2.TipText = Nothing
+        '
+        'PathLabel
+        '
+        Me.PathLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.PathLabel.Location = New System.Drawing.Point(3, 3)
+        Me.PathLabel.Name = "lblGlobalExePath"
+        Me.PathLabel.Size = New System.Drawing.Size(113, 20)
+        Me.PathLabel.TabIndex = 0
+        Me.PathLabel.Text = "Global Exe Path:"
+        Me.PathLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PathLabel.TipText = Nothing
+        '
+        'SecondaryPanel
+        '
+        Me.SecondaryPanel.Controls.Add(Me.ConfirmDeleteCheckBox)
+        Me.SecondaryPanel.Controls.Add(Me.BrowseButton)
+        Me.SecondaryPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.SecondaryPanel.Location = New System.Drawing.Point(0, 526)
+        Me.SecondaryPanel.Name = "panThreadHeader"
+        Me.SecondaryPanel.Size = New System.Drawing.Size(834, 36)
+        Me.SecondaryPanel.TabIndex = 1
+        Me.SecondaryPanel.TipText = Nothing
+        '
+        'ConfirmDeleteCheckBox
+        '
+        Me.ConfirmDeleteCheckBox.AutoSize = True
+        Me.ConfirmDeleteCheckBox.Location = New System.Drawing.Point(71, 11)
+        Me.ConfirmDeleteCheckBox.Name = "cbThreadNoGUI"
+        Me.ConfirmDeleteCheckBox.Size = New System.Drawing.Size(129, 17)
+        Me.ConfirmDeleteCheckBox.TabIndex = 1
+        Me.ConfirmDeleteCheckBox.Text = "Launch without GUI"
+        Me.ConfirmDeleteCheckBox.UseVisualStyleBackColor = True
+        '
+        'BrowseButton
+        '
+        Me.BrowseButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.BrowseButton.Image = Global.Launcher.ImageResources.resultset_next
+        Me.BrowseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.BrowseButton.Location = New System.Drawing.Point(3, 4)
+        Me.BrowseButton.Name = "btnAddNewThread"
+        Me.BrowseButton.Size = New System.Drawing.Size(62, 29)
+        Me.BrowseButton.TabIndex = 0
+        Me.BrowseButton.Text = "&New"
+        Me.BrowseButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.BrowseButton.TipText = Nothing
+        Me.BrowseButton.UseVisualStyleBackColor = True
+        '
+        'ListPanel2
+        '
+        Me.ListPanel2.Controls.Add(Me.SourceGroupBox)
+        Me.ListPanel2.Controls.Add(Me.MainSplitter)
+        Me.ListPanel2.Controls.Add(Me.ToolPanel)
+        Me.ListPanel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListPanel2.Location = New System.Drawing.Point(0, 119)
+        Me.ListPanel2.Name = "panThreadControls"
+        Me.ListPanel2.Size = New System.Drawing.Size(834, 407)
+        Me.ListPanel2.TabIndex = 2
+        Me.ListPanel2.TipText = Nothing
+        '
+        'SourceGroupBox
+        '
+        Me.SourceGroupBox.Controls.Add(Me.GamesGridView)
+        Me.SourceGroupBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SourceGroupBox.Location = New System.Drawing.Point(0, 0)
+        Me.SourceGroupBox.Name = "GroupBox1"
+        Me.SourceGroupBox.Size = New System.Drawing.Size(417, 407)
+        Me.SourceGroupBox.TabIndex = 0
+        Me.SourceGroupBox.TabStop = False
+        Me.SourceGroupBox.Text = "Threads"
+        Me.SourceGroupBox.TipText = Nothing
+        '
+        'GamesGridView
+        '
+        Me.GamesGridView.AllowUserToAddRows = False
+        Me.GamesGridView.AllowUserToDeleteRows = False
+        Me.GamesGridView.AllowUserToResizeRows = False
+        Me.GamesGridView.AutoGenerateColumns = False
+        Me.GamesGridView.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
+        Me.GamesGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.GamesGridView.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
+        Me.GamesGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GamesGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridNameColumn, Me.GridPathColumn, Me.GridSizeColumn, Me.GridTextColumn})
+        Me.GamesGridView.ContextMenuStrip = Me.GridContextMenu
+        Me.GamesGridView.DataSource = Me.GameBindingSource
+        Me.GamesGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GamesGridView.GridColor = System.Drawing.SystemColors.ControlLight
+        Me.GamesGridView.Location = New System.Drawing.Point(3, 16)
+        Me.GamesGridView.Name = "ctlGrid_Threads"
+        Me.GamesGridView.ReadOnly = True
+        Me.GamesGridView.RowHeadersVisible = False
+        Me.GamesGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.GamesGridView.Size = New System.Drawing.Size(411, 388)
+        Me.GamesGridView.TabIndex = 0
+        '
+        'GridNameColumn
+        '
+        Me.GridNameColumn.DataPropertyName = "ThreadID"
+        Me.GridNameColumn.HeaderText = "#"
+        Me.GridNameColumn.Name = "ThreadID"
+        Me.GridNameColumn.ReadOnly = True
+        Me.GridNameColumn.Width = 40
+        '
+        'GridPathColumn
+        '
+        Me.GridPathColumn.DataPropertyName = "Description"
+        Me.GridPathColumn.HeaderText = "Description"
+        Me.GridPathColumn.Name = "NameColumn"
+        Me.GridPathColumn.ReadOnly = True
+        Me.GridPathColumn.Width = 280
+        '
+        'GridSizeColumn
+        '
+        Me.GridSizeColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.GridSizeColumn.DataPropertyName = "ExePath"
+        Me.GridSizeColumn.HeaderText = "ExePath"
+        Me.GridSizeColumn.Name = "ExePath"
+        Me.GridSizeColumn.ReadOnly = True
+        '
+        'GridTextColumn
+        '
+        Me.GridTextColumn.DataPropertyName = "IsDef"
+        Me.GridTextColumn.HeaderText = "IsDef"
+        Me.GridTextColumn.Name = "IsDef"
+        Me.GridTextColumn.ReadOnly = True
+        Me.GridTextColumn.Width = 75
+        '
+        'GridContextMenu
+        '
+        Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenFolderMenuItem})
+        Me.GridContextMenu.Name = "ContextMenuStrip1"
+        Me.GridContextMenu.Size = New System.Drawing.Size(174, 26)
+        '
+        'OpenFolderMenuItem
+        '
+        Me.OpenFolderMenuItem.Image = Global.Launcher.ImageResources.delete
+        Me.OpenFolderMenuItem.Name = "cmsItemRemoveThread"
+        Me.OpenFolderMenuItem.Size = New System.Drawing.Size(173, 22)
+        Me.OpenFolderMenuItem.Text = "&Remove Thread"
+        '
+        'GameBindingSource
+        '
+        Me.GameBindingSource.DataMember = "tbl_Threads"
+        Me.GameBindingSource.DataSource = Me.RomDataSet
+        '
+        'RomDataSet
+        '
+        Me.RomDataSet.DataSetName = "NewDataSet"
+        Me.RomDataSet.Tables.AddRange(New System.Data.DataTable() {Me.GameTable, Me.RomTable2, Me.MatchTable, Me.FileTable, Me.ImageTable, Me.RomTable})
+        '
+        'GameTable
+        '
+        Me.GameTable.Columns.AddRange(New System.Data.DataColumn() {Me.NameColumn2, Me.PathColumn, Me.SizeColumn, Me.StatusColumn, Me.CrcColumn, Me.DescriptionColumn, Me.YearColumn, Me.ThumbnailColumn, Me.GenreColumn2})
+        Me.GameTable.TableName = "tbl_Threads"
+        '
+        'NameColumn2
+        '
+        Me.NameColumn2.ColumnMapping = System.Data.MappingType.Attribute
+        Me.NameColumn2.ColumnName = "Description"
+        '
+        'PathColumn
+        '
+        Me.PathColumn.ColumnName = "CmdOption"
+        '
+        'SizeColumn
+        '
+        Me.SizeColumn.ColumnName = "IsSet"
+        '
+        'StatusColumn
+        '
+        Me.StatusColumn.ColumnName = "RomPath"
+        '
+        'CrcColumn
+        '
+        Me.CrcColumn.ColumnName = "ClrPath"
+        '
+        'DescriptionColumn
+        '
+        Me.DescriptionColumn.ColumnName = "ClrFilter"
+        '
+        'YearColumn
+        '
+        Me.YearColumn.AllowDBNull = False
+        Me.YearColumn.AutoIncrement = True
+        Me.YearColumn.AutoIncrementSeed = 1
+        Me.YearColumn.ColumnName = "ThreadID"
+        Me.YearColumn.DataType = GetType(Integer)
+        '
+        'ThumbnailColumn
+        '
+        Me.ThumbnailColumn.ColumnName = "ExePath"
+        '
+        'GenreColumn2
+        '
+        Me.GenreColumn2.Caption = "IsDef"
+        Me.GenreColumn2.ColumnName = "IsDef"
+        '
+        'RomTable2
+        '
+        Me.RomTable2.Columns.AddRange(New System.Data.DataColumn() {Me.PublisherColumn, Me.DeveloperColumn, Me.RatingColumn, Me.ReleaseDateColumn, Me.FileColumn, Me.PathColumn2})
+        Me.RomTable2.TableName = "tbl_Platforms"
+        '
+        'PublisherColumn
+        '
+        Me.PublisherColumn.AllowDBNull = False
+        Me.PublisherColumn.AutoIncrement = True
+        Me.PublisherColumn.AutoIncrementSeed = 1
+        Me.PublisherColumn.ColumnName = "PlatformID"
+        Me.PublisherColumn.DataType = GetType(Integer)
+        '
+        'DeveloperColumn
+        '
+        Me.DeveloperColumn.ColumnName = "Descr"
+        '
+        'RatingColumn
+        '
+        Me.RatingColumn.ColumnName = "HSAlterPath"
+        '
+        'ReleaseDateColumn
+        '
+        Me.ReleaseDateColumn.ColumnName = "GlobalHSPath"
+        '
+        'FileColumn
+        '
+        Me.FileColumn.ColumnName = "GlobalEmuPath"
+        '
+        'PathColumn2
+        '
+        Me.PathColumn2.ColumnName = "HasZipBias"
+        Me.PathColumn2.DataType = GetType(Boolean)
+        Me.PathColumn2.DefaultValue = False
+        '
+        'MatchTable
+        '
+        Me.MatchTable.Columns.AddRange(New System.Data.DataColumn() {Me.PlatformIdColumn, Me.PlatformNameColumn, Me.RegionColumn, Me.LanguageColumn, Me.FileNameColumn})
+        Me.MatchTable.TableName = "tbl_Roms"
+        '
+        'PlatformIdColumn
+        '
+        Me.PlatformIdColumn.AllowDBNull = False
+        Me.PlatformIdColumn.AutoIncrement = True
+        Me.PlatformIdColumn.AutoIncrementSeed = 1
+        Me.PlatformIdColumn.ColumnName = "ID"
+        Me.PlatformIdColumn.DataType = GetType(Integer)
+        '
+        'PlatformNameColumn
+        '
+        Me.PlatformNameColumn.AllowDBNull = False
+        Me.PlatformNameColumn.ColumnName = "PlatformID"
+        Me.PlatformNameColumn.DataType = GetType(Integer)
+        '
+        'RegionColumn
+        '
+        Me.RegionColumn.AllowDBNull = False
+        Me.RegionColumn.ColumnName = "ThreadID"
+        Me.RegionColumn.DataType = GetType(Integer)
+        '
+        'LanguageColumn
+        '
+        Me.LanguageColumn.ColumnName = "Path"
+        '
+        'FileNameColumn
+        '
+        Me.FileNameColumn.ColumnName = "isOkay"
+        Me.FileNameColumn.DataType = GetType(Boolean)
+        '
+        'FileTable
+        '
+        Me.FileTable.Columns.AddRange(New System.Data.DataColumn() {Me.FileSizeColumn, Me.FileHashColumn, Me.FileDateColumn})
+        Me.FileTable.TableName = "tbl_Preview"
+        '
+        'FileSizeColumn
+        '
+        Me.FileSizeColumn.AllowDBNull = False
+        Me.FileSizeColumn.AutoIncrement = True
+        Me.FileSizeColumn.AutoIncrementSeed = 1
+        Me.FileSizeColumn.ColumnName = "ID"
+        Me.FileSizeColumn.DataType = GetType(Integer)
+        '
+        'FileHashColumn
+        '
+        Me.FileHashColumn.AllowDBNull = False
+        Me.FileHashColumn.ColumnName = "ThreadID"
+        Me.FileHashColumn.DataType = GetType(Integer)
+        '
+        'FileDateColumn
+        '
+        Me.FileDateColumn.AllowDBNull = False
+        Me.FileDateColumn.ColumnName = "PlatformID"
+        Me.FileDateColumn.DataType = GetType(Integer)
+        '
+        'ImageTable
+        '
+        Me.ImageTable.Columns.AddRange(New System.Data.DataColumn() {Me.ImagePathColumn, Me.ImageTypeColumn})
+        Me.ImageTable.Constraints.AddRange(New System.Data.Constraint() {New System.Data.UniqueConstraint("Constraint1", New String() {"URL"}, True)})
+        Me.ImageTable.PrimaryKey = New System.Data.DataColumn() {Me.ImagePathColumn}
+        Me.ImageTable.TableName = "tbl_Pics"
+        '
+        'ImagePathColumn
+        '
+        Me.ImagePathColumn.AllowDBNull = False
+        Me.ImagePathColumn.ColumnName = "URL"
+        '
+        'ImageTypeColumn
+        '
+        Me.ImageTypeColumn.ColumnName = "FileType"
+        '
+        'RomTable
+        '
+        Me.RomTable.Columns.AddRange(New System.Data.DataColumn() {Me.NameColumn, Me.SizeColumn2, Me.DateColumn, Me.IdColumn})
+        Me.RomTable.TableName = "tbl_Selection"
+        '
+        'NameColumn
+        '
+        Me.NameColumn.AllowDBNull = False
+        Me.NameColumn.ColumnName = "Use"
+        Me.NameColumn.DataType = GetType(Boolean)
+        Me.NameColumn.DefaultValue = False
+        '
+        'SizeColumn2
+        '
+        Me.SizeColumn2.ColumnName = "Descr"
+        '
+        'DateColumn
+        '
+        Me.DateColumn.ColumnName = "IsDef"
+        '
+        'IdColumn
+        '
+        Me.IdColumn.AllowDBNull = False
+        Me.IdColumn.ColumnName = "PlatformID"
+        Me.IdColumn.DataType = GetType(Integer)
+        '
+        'MainSplitter
+        '
+        Me.MainSplitter.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.MainSplitter.Dock = System.Windows.Forms.DockStyle.Right
+        Me.MainSplitter.Location = New System.Drawing.Point(417, 0)
+        Me.MainSplitter.Name = "Splitter1"
+        Me.MainSplitter.Size = New System.Drawing.Size(5, 407)
+        Me.MainSplitter.TabIndex = 1
+        Me.MainSplitter.TabStop = False
+        Me.MainSplitter.TipText = Nothing
+        '
+        'ToolPanel
+        '
+        Me.ToolPanel.Controls.Add(Me.ListPanel)
+        Me.ToolPanel.Controls.Add(Me.MainSplitter2)
+        Me.ToolPanel.Controls.Add(Me.ExtraOptionsGroupCheckBox)
+        Me.ToolPanel.Controls.Add(Me.OptionsGroupBox)
+        Me.ToolPanel.Dock = System.Windows.Forms.DockStyle.Right
+        Me.ToolPanel.Location = New System.Drawing.Point(422, 0)
+        Me.ToolPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.ToolPanel.Name = "panThreadRHS"
+        Me.ToolPanel.Size = New System.Drawing.Size(412, 407)
+        Me.ToolPanel.TabIndex = 1
+        Me.ToolPanel.TipText = Nothing
+        '
+        'ListPanel
+        '
+        Me.ListPanel.Controls.Add(Me.AutoScanCheckBox)
+        Me.ListPanel.Controls.Add(Me.AutoMoveCheckBox)
+        Me.ListPanel.Controls.Add(Me.ProgressLabel)
+        Me.ListPanel.Controls.Add(Me.OpenButton)
+        Me.ListPanel.Controls.Add(Me.HeaderLabel)
+        Me.ListPanel.Controls.Add(Me.ScanButton2)
+        Me.ListPanel.Controls.Add(Me.FilterTextBox)
+        Me.ListPanel.Controls.Add(Me.RomGrid)
+        Me.ListPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ListPanel.Location = New System.Drawing.Point(0, 132)
+        Me.ListPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.ListPanel.Name = "panThreadRHS_Top"
+        Me.ListPanel.Size = New System.Drawing.Size(412, 119)
+        Me.ListPanel.TabIndex = 3
+        Me.ListPanel.TipText = Nothing
+        '
+        'AutoScanCheckBox
+        '
+        Me.AutoScanCheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AutoScanCheckBox.AutoSize = True
+        Me.AutoScanCheckBox.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.AutoScanCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.AutoScanCheckBox.ForeColor = System.Drawing.SystemColors.HighlightText
+        Me.AutoScanCheckBox.Location = New System.Drawing.Point(226, 6)
+        Me.AutoScanCheckBox.Name = "cbThreadPics"
+        Me.AutoScanCheckBox.Size = New System.Drawing.Size(182, 17)
+        Me.AutoScanCheckBox.TabIndex = 5
+        Me.AutoScanCheckBox.Text = "Print bunny matrix to log (true/false)"
+        Me.AutoScanCheckBox.UseVisualStyleBackColor = False
+        '
+        'AutoMoveCheckBox
+        '
+        Me.AutoMoveCheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AutoMoveCheckBox.AutoSize = True
+        Me.AutoMoveCheckBox.Checked = True
+        Me.AutoMoveCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.AutoMoveCheckBox.Location = New System.Drawing.Point(338, 98)
+        Me.AutoMoveCheckBox.Name = "cbThreadSkipDL"
+        Me.AutoMoveCheckBox.Size = New System.Drawing.Size(71, 17)
+        Me.AutoMoveCheckBox.TabIndex = 5
+        Me.AutoMoveCheckBox.Text = "Skipping"
+        Me.AutoMoveCheckBox.UseVisualStyleBackColor = True
+        '
+        'ProgressLabel
+        '
+        Me.ProgressLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ProgressLabel.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.ProgressLabel.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProgressLabel.ForeColor = System.Drawing.SystemColors.HighlightText
+        Me.ProgressLabel.Location = New System.Drawing.Point(4, 4)
+        Me.ProgressLabel.Name = "lblSelThrdHeader"
+        Me.ProgressLabel.Size = New System.Drawing.Size(405, 20)
+        Me.ProgressLabel.TabIndex = 2
+        Me.ProgressLabel.Text = "Selected Thread"
+        Me.ProgressLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ProgressLabel.TipText = Nothing
+        '
+        'OpenButton
+        '
+        Me.OpenButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.OpenButton.Image = Global.Launcher.ImageResources.delete
+        Me.OpenButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.OpenButton.Location = New System.Drawing.Point(2, 93)
+        Me.OpenButton.Name = "btnThreadViewList"
+        Me.OpenButton.Size = New System.Drawing.Size(87, 24)
+        Me.OpenButton.TabIndex = 4
+        Me.OpenButton.Text = "View List"
+        Me.OpenButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.OpenButton.TipText = Nothing
+        Me.OpenButton.UseVisualStyleBackColor = True
+        '
+        'HeaderLabel
+        '
+        Me.HeaderLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.HeaderLabel.Location = New System.Drawing.Point(4, 27)
+        Me.HeaderLabel.Name = "lblThreadIndex"
+        Me.HeaderLabel.Size = New System.Drawing.Size(73, 20)
+        Me.HeaderLabel.TabIndex = 0
+        Me.HeaderLabel.Text = "Desc:"
+        Me.HeaderLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.HeaderLabel.TipText = Nothing
+        '
+        'ScanButton2
+        '
+        Me.ScanButton2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ScanButton2.Image = Global.Launcher.ImageResources.disk
+        Me.ScanButton2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ScanButton2.Location = New System.Drawing.Point(273, 93)
+        Me.ScanButton2.Name = "btnThreadSaveDesc"
+        Me.ScanButton2.Size = New System.Drawing.Size(62, 24)
+        Me.ScanButton2.TabIndex = 4
+        Me.ScanButton2.Text = "&Save"
+        Me.ScanButton2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ScanButton2.TipText = Nothing
+        Me.ScanButton2.UseVisualStyleBackColor = True
+        '
+        'FilterTextBox
+        '
+        Me.FilterTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilterTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FilterTextBox.Location = New System.Drawing.Point(80, 27)
+        Me.FilterTextBox.Name = "txtSelThrdDesc"
+        Me.FilterTextBox.Size = New System.Drawing.Size(329, 20)
+        Me.FilterTextBox.TabIndex = 1
+        Me.FilterTextBox.TipText = "Selected Thread Description"
+        '
+        'RomGrid
+        '
+        Me.RomGrid.AllowUserToAddRows = False
+        Me.RomGrid.AllowUserToDeleteRows = False
+        Me.RomGrid.AllowUserToResizeRows = False
+        Me.RomGrid.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RomGrid.AutoGenerateColumns = False
+        Me.RomGrid.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
+        Me.RomGrid.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.RomGrid.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
+        Me.RomGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.RomGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SelectColumn, Me.GenreColumn, Me.SortColumn})
+        Me.RomGrid.DataSource = Me.FilterBindingSource
+        Me.RomGrid.GridColor = System.Drawing.SystemColors.ControlLight
+        Me.RomGrid.Location = New System.Drawing.Point(4, 50)
+        Me.RomGrid.Name = "ctlDG_ThreadUpdate"
+        Me.RomGrid.RowHeadersVisible = False
+        Me.RomGrid.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.RomGrid.Size = New System.Drawing.Size(405, 41)
+        Me.RomGrid.TabIndex = 3
+        '
+        'SelectColumn
+        '
+        Me.SelectColumn.DataPropertyName = "HasZipBias"
+        Me.SelectColumn.HeaderText = "Use"
+        Me.SelectColumn.Name = "cbGridChk"
+        Me.SelectColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.SelectColumn.Width = 40
+        '
+        'GenreColumn
+        '
+        Me.GenreColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.GenreColumn.DataPropertyName = "Descr"
+        Me.GenreColumn.HeaderText = "Platform"
+        Me.GenreColumn.Name = "PlatTitleColumn"
+        Me.GenreColumn.ReadOnly = True
+        '
+        'SortColumn
+        '
+        Me.SortColumn.DataPropertyName = "GlobalEmuPath"
+        Me.SortColumn.HeaderText = "IsDef"
+        Me.SortColumn.Name = "PlatIdxColumn"
+        Me.SortColumn.ReadOnly = True
+        Me.SortColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.SortColumn.Width = 50
+        '
+        'FilterBindingSource
+        '
+        Me.FilterBindingSource.DataMember = "tbl_Platforms"
+        Me.FilterBindingSource.DataSource = Me.RomDataSet
+        Me.FilterBindingSource.Sort = ""
+        '
+        'MainSplitter2
+        '
+        Me.MainSplitter2.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.MainSplitter2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.MainSplitter2.Location = New System.Drawing.Point(0, 251)
+        Me.MainSplitter2.Name = "Splitter2"
+        Me.MainSplitter2.Size = New System.Drawing.Size(412, 5)
+        Me.MainSplitter2.TabIndex = 1
+        Me.MainSplitter2.TabStop = False
+        Me.MainSplitter2.TipText = Nothing
+        '
+        'ExtraOptionsGroupCheckBox
+        '
+        Me.ExtraOptionsGroupCheckBox.Checked = True
+        Me.ExtraOptionsGroupCheckBox.Controls.Add(Me.DetailPanel)
+        Me.ExtraOptionsGroupCheckBox.Controls.Add(Me.StatusPanel)
+        Me.ExtraOptionsGroupCheckBox.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ExtraOptionsGroupCheckBox.Location = New System.Drawing.Point(0, 256)
+        Me.ExtraOptionsGroupCheckBox.MinimumSize = New System.Drawing.Size(0, 18)
+        Me.ExtraOptionsGroupCheckBox.Name = "ctlGrpBox_ThreadFileDL"
+        Me.ExtraOptionsGroupCheckBox.Size = New System.Drawing.Size(412, 151)
+        Me.ExtraOptionsGroupCheckBox.TabIndex = 2
+        Me.ExtraOptionsGroupCheckBox.TabStop = False
+        Me.ExtraOptionsGroupCheckBox.Text = "File Downloads (Rom Thumbnails)"
+        Me.ExtraOptionsGroupCheckBox.TipText = Nothing
+        '
+        'DetailPanel
+        '
+        Me.DetailPanel.Controls.Add(Me.PreviewPictureBox)
+        Me.DetailPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DetailPanel.Location = New System.Drawing.Point(3, 16)
+        Me.DetailPanel.Name = "panFileDLControls"
+        Me.DetailPanel.Size = New System.Drawing.Size(406, 110)
+        Me.DetailPanel.TabIndex = 2
+        Me.DetailPanel.TipText = Nothing
+        '
+        'PreviewPictureBox
+        '
+        Me.PreviewPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PreviewPictureBox.ImageLocation = ""
+        Me.PreviewPictureBox.InitialImage = Nothing
+        Me.PreviewPictureBox.Location = New System.Drawing.Point(0, 0)
+        Me.PreviewPictureBox.Name = "ctlPicBox"
+        Me.PreviewPictureBox.Size = New System.Drawing.Size(406, 110)
+        Me.PreviewPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PreviewPictureBox.TabIndex = 0
+        Me.PreviewPictureBox.TabStop = False
+        '
+        'StatusPanel
+        '
+        Me.StatusPanel.Controls.Add(Me.DelaySpinBox)
+        Me.StatusPanel.Controls.Add(Me.FileCountLabel)
+        Me.StatusPanel.Controls.Add(Me.SummaryLabel)
+        Me.StatusPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.StatusPanel.Location = New System.Drawing.Point(3, 126)
+        Me.StatusPanel.Name = "ctlImgPanelSlider"
+        Me.StatusPanel.Size = New System.Drawing.Size(406, 22)
+        Me.StatusPanel.TabIndex = 1
+        Me.StatusPanel.TipText = Nothing
+        '
+        'DelaySpinBox
+        '
+        Me.DelaySpinBox.Location = New System.Drawing.Point(76, 1)
+        Me.DelaySpinBox.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.DelaySpinBox.Name = "txtThreadBoxArt"
+        Me.DelaySpinBox.Size = New System.Drawing.Size(51, 20)
+        Me.DelaySpinBox.TabIndex = 1
+        Me.DelaySpinBox.Value = New Decimal(New Integer() {1024, 0, 0, 0})
+        '
+        'FileCountLabel
+        '
+        Me.FileCountLabel.Location = New System.Drawing.Point(130, 1)
+        Me.FileCountLabel.Name = "lblSpinOutOf"
+        Me.FileCountLabel.Size = New System.Drawing.Size(40, 20)
+        Me.FileCountLabel.TabIndex = 0
+        Me.FileCountLabel.Text = "Out Of"
+        Me.FileCountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.FileCountLabel.TipText = Nothing
+        '
+        'SummaryLabel
+        '
+        Me.SummaryLabel.Location = New System.Drawing.Point(0, 1)
+        Me.SummaryLabel.Name = "lblThreadBoxArt"
+        Me.SummaryLabel.Size = New System.Drawing.Size(73, 20)
+        Me.SummaryLabel.TabIndex = 0
+        Me.SummaryLabel.Text = "Displaying:"
+        Me.SummaryLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.SummaryLabel.TipText = Nothing
+        '
+        'OptionsGroupBox
+        '
+        Me.OptionsGroupBox.Controls.Add(Me.SearchTextBox)
+        Me.OptionsGroupBox.Controls.Add(Me.PathTextBox2)
+        Me.OptionsGroupBox.Controls.Add(Me.PathLabel2)
+        Me.OptionsGroupBox.Controls.Add(Me.NameTextBox)
+        Me.OptionsGroupBox.Controls.Add(Me.DateLabel)
+        Me.OptionsGroupBox.Controls.Add(Me.FolderTextBox)
+        Me.OptionsGroupBox.Controls.Add(Me.SizeLabel)
+        Me.OptionsGroupBox.Controls.Add(Me.FilterTextBox2)
+        Me.OptionsGroupBox.Controls.Add(Me.CountLabel)
+        Me.OptionsGroupBox.Controls.Add(Me.CommentTextBox)
+        Me.OptionsGroupBox.Controls.Add(Me.StatusLabel)
+        Me.OptionsGroupBox.Controls.Add(Me.TitleLabel)
+        Me.OptionsGroupBox.Dock = System.Windows.Forms.DockStyle.Top
+        Me.OptionsGroupBox.Location = New System.Drawing.Point(0, 0)
+        Me.OptionsGroupBox.Name = "panThreadUpdate_Status"
+        Me.OptionsGroupBox.Size = New System.Drawing.Size(412, 132)
+        Me.OptionsGroupBox.TabIndex = 2
+        Me.OptionsGroupBox.TabStop = False
+        Me.OptionsGroupBox.Text = "Status"
+        Me.OptionsGroupBox.TipText = Nothing
+        '
+        'SearchTextBox
+        '
+        Me.SearchTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.SearchTextBox.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.SearchTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SearchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GameBindingSource, "ClrFilter", True))
+        Me.SearchTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.SearchTextBox.Location = New System.Drawing.Point(216, 108)
+        Me.SearchTextBox.Name = "ctlTextStatus"
+        Me.SearchTextBox.ReadOnly = True
+        Me.SearchTextBox.Size = New System.Drawing.Size(192, 20)
+        Me.SearchTextBox.TabIndex = 1
+        Me.SearchTextBox.TipText = Nothing
+        '
+        'PathTextBox2
+        '
+        Me.PathTextBox2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.PathTextBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PathTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GameBindingSource, "ClrPath", True))
+        Me.PathTextBox2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.PathTextBox2.Location = New System.Drawing.Point(79, 108)
+        Me.PathTextBox2.Name = "ctlTextUrl"
+        Me.PathTextBox2.ReadOnly = True
+        Me.PathTextBox2.Size = New System.Drawing.Size(83, 20)
+        Me.PathTextBox2.TabIndex = 1
+        Me.PathTextBox2.TipText = Nothing
+        '
+        'PathLabel2
+        '
+        Me.PathLabel2.Location = New System.Drawing.Point(3, 16)
+        Me.PathLabel2.Name = "lblStatusHeader"
+        Me.PathLabel2.Size = New System.Drawing.Size(73, 20)
+        Me.PathLabel2.TabIndex = 0
+        Me.PathLabel2.Text = "Platform:"
+        Me.PathLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PathLabel2.TipText = Nothing
+        '
+        'NameTextBox
+        '
+        Me.NameTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.NameTextBox.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.NameTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GameBindingSource, "RomPath", True))
+        Me.NameTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.NameTextBox.Location = New System.Drawing.Point(79, 85)
+        Me.NameTextBox.Name = "ctlTextTotalComplete"
+        Me.NameTextBox.ReadOnly = True
+        Me.NameTextBox.Size = New System.Drawing.Size(329, 20)
+        Me.NameTextBox.TabIndex = 1
+        Me.NameTextBox.TipText = Nothing
+        '
+        'DateLabel
+        '
+        Me.DateLabel.Location = New System.Drawing.Point(3, 39)
+        Me.DateLabel.Name = "lblTotalComplete"
+        Me.DateLabel.Size = New System.Drawing.Size(73, 20)
+        Me.DateLabel.TabIndex = 0
+        Me.DateLabel.Text = "Desc:"
+        Me.DateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.DateLabel.TipText = Nothing
+        '
+        'FolderTextBox
+        '
+        Me.FolderTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FolderTextBox.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.FolderTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FolderTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GameBindingSource, "IsSet", True))
+        Me.FolderTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.FolderTextBox.Location = New System.Drawing.Point(79, 62)
+        Me.FolderTextBox.Name = "ctlTextAvgSpeed"
+        Me.FolderTextBox.ReadOnly = True
+        Me.FolderTextBox.Size = New System.Drawing.Size(329, 20)
+        Me.FolderTextBox.TabIndex = 1
+        Me.FolderTextBox.TipText = Nothing
+        '
+        'SizeLabel
+        '
+        Me.SizeLabel.Location = New System.Drawing.Point(3, 62)
+        Me.SizeLabel.Name = "lblAvgSpeed"
+        Me.SizeLabel.Size = New System.Drawing.Size(73, 20)
+        Me.SizeLabel.TabIndex = 0
+        Me.SizeLabel.Text = "ClrFilter:"
+        Me.SizeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.SizeLabel.TipText = Nothing
+        '
+        'FilterTextBox2
+        '
+        Me.FilterTextBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.FilterTextBox2.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.FilterTextBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FilterTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GameBindingSource, "CmdOption", True))
+        Me.FilterTextBox2.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.FilterTextBox2.Location = New System.Drawing.Point(79, 39)
+        Me.FilterTextBox2.Name = "ctlTextDownloadSize"
+        Me.FilterTextBox2.ReadOnly = True
+        Me.FilterTextBox2.Size = New System.Drawing.Size(329, 20)
+        Me.FilterTextBox2.TabIndex = 1
+        Me.FilterTextBox2.TipText = Nothing
+        '
+        'CountLabel
+        '
+        Me.CountLabel.Location = New System.Drawing.Point(3, 85)
+        Me.CountLabel.Name = "lblDownloadSize"
+        Me.CountLabel.Size = New System.Drawing.Size(73, 20)
+        Me.CountLabel.TabIndex = 0
+        Me.CountLabel.Text = "ID:"
+        Me.CountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.CountLabel.TipText = Nothing
+        '
+        'CommentTextBox
+        '
+        Me.CommentTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CommentTextBox.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.CommentTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CommentTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GameBindingSource, "Description", True))
+        Me.CommentTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.CommentTextBox.Location = New System.Drawing.Point(79, 16)
+        Me.CommentTextBox.Name = "ctlTextRemainingEst"
+        Me.CommentTextBox.ReadOnly = True
+        Me.CommentTextBox.Size = New System.Drawing.Size(329, 20)
+        Me.CommentTextBox.TabIndex = 1
+        Me.CommentTextBox.TipText = Nothing
+        '
+        'StatusLabel
+        '
+        Me.StatusLabel.Location = New System.Drawing.Point(3, 108)
+        Me.StatusLabel.Name = "lblRemainingEst"
+        Me.StatusLabel.Size = New System.Drawing.Size(73, 20)
+        Me.StatusLabel.TabIndex = 0
+        Me.StatusLabel.Text = "Rom Path:"
+        Me.StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.StatusLabel.TipText = Nothing
+        '
+        'TitleLabel
+        '
+        Me.TitleLabel.Location = New System.Drawing.Point(165, 108)
+        Me.TitleLabel.Name = "lblStatusURL"
+        Me.TitleLabel.Size = New System.Drawing.Size(48, 20)
+        Me.TitleLabel.TabIndex = 0
+        Me.TitleLabel.Text = "Status:"
+        Me.TitleLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.TitleLabel.TipText = Nothing
+        '
+        'MainMenuStrip
+        '
+        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.ToolsMenuItem})
+        Me.MainMenuStrip.Location = New System.Drawing.Point(0, 0)
+        Me.MainMenuStrip.Name = "menuCmdBar"
+        Me.MainMenuStrip.Size = New System.Drawing.Size(834, 24)
+        Me.MainMenuStrip.TabIndex = 1
+        Me.MainMenuStrip.Text = "MenuStrip1"
+        '
+        'FileMenuItem
+        '
+        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpMenuItem, Me.AboutMenuItem, Me.FileSeparator, Me.ExitMenuItem})
+        Me.FileMenuItem.Name = "mnuFileMenu"
+        Me.FileMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileMenuItem.Text = "&File"
+        '
+        'HelpMenuItem
+        '
+        Me.HelpMenuItem.Name = "mnuNewControl"
+        Me.HelpMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.HelpMenuItem.Text = "New &Control"
+        '
+        'AboutMenuItem
+        '
+        Me.AboutMenuItem.Name = "mnuNewWindow"
+        Me.AboutMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.AboutMenuItem.Text = "New &Window"
+        '
+        'FileSeparator
+        '
+        Me.FileSeparator.Name = "spacer2"
+        Me.FileSeparator.Size = New System.Drawing.Size(146, 6)
+        '
+        'ExitMenuItem
+        '
+        Me.ExitMenuItem.Name = "mnuControlMenu"
+        Me.ExitMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.F4 Or System.Windows.Forms.Keys.Alt), System.Windows.Forms.Keys)
+        Me.ExitMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.ExitMenuItem.Text = "Close Current Control"
+        '
+        'ToolsMenuItem
+        '
+        Me.ToolsMenuItem.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsMenuItem})
+        Me.ToolsMenuItem.Name = "mnuDelCurrentControl"
+        Me.ToolsMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.ToolsMenuItem.Text = "Exit"
+        '
+        'OptionsMenuItem
+        '
+        Me.OptionsMenuItem.Name = "mnuHelpMenu"
+        Me.OptionsMenuItem.Size = New System.Drawing.Size(107, 22)
+        Me.OptionsMenuItem.Text = "About MKNetLib"
+        '
+        'FileBindingSource
+        '
+        Me.FileBindingSource.DataMember = "tbl_Platforms"
+        Me.FileBindingSource.DataSource = Me.RomDataSet
+        '
+        'frm_Main
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.ClientSize = New System.Drawing.Size(834, 562)
+        Me.Controls.Add(Me.ListPanel2)
+        Me.Controls.Add(Me.SecondaryPanel)
+        Me.Controls.Add(Me.MainPanel)
+        Me.Controls.Add(Me.MainMenuStrip)
+        Me.Name = "frm_Main"
+        Me.Text = "Form1"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.MainPanel.ResumeLayout(False)
+        Me.MainPanel.PerformLayout()
+        CType(Me.BonusSpinBox, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SecondaryPanel.ResumeLayout(False)
+        Me.SecondaryPanel.PerformLayout()
+        Me.ListPanel2.ResumeLayout(False)
+        Me.SourceGroupBox.ResumeLayout(False)
+        CType(Me.GamesGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GridContextMenu.ResumeLayout(False)
+        CType(Me.GameBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RomDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GameTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RomTable2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MatchTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FileTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ImageTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RomTable, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ToolPanel.ResumeLayout(False)
+        Me.ListPanel.ResumeLayout(False)
+        Me.ListPanel.PerformLayout()
+        CType(Me.RomGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FilterBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ExtraOptionsGroupCheckBox.ResumeLayout(False)
+        Me.DetailPanel.ResumeLayout(False)
+        CType(Me.PreviewPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StatusPanel.ResumeLayout(False)
+        CType(Me.DelaySpinBox, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.OptionsGroupBox.ResumeLayout(False)
+        Me.OptionsGroupBox.PerformLayout()
+        Me.MainMenuStrip.ResumeLayout(False)
+        Me.MainMenuStrip.PerformLayout()
+        CType(Me.FileBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+#End Region
+
+End Class
+End Namespace
