@@ -65,10 +65,10 @@ Partial Public NotInheritable Class frm_Main
 
 #Region "OpenAdd Datafile and Folder"
     ''' <summary>
-    ''' Handles binds this at compile time, so OpenFileButton must stay a WithEvents field. Renaming
+    ''' Handles binds this at compile time, so ScanButton must stay a WithEvents field. Renaming
     ''' or removing it fails the build rather than silently unhooking the click.
     ''' </summary>
-    Private Sub OpenFileButtonClick(sender As Object, e As EventArgs) Handles OpenFileButton.Click
+    Private Sub OpenFileButtonClick(sender As Object, e As EventArgs) Handles ScanButton.Click
         ' The OpenFile result is always assigned straight to PathTextBox. The filter takes
         ' description and pattern pairs separated by "|", so more extensions need another
         ' "|Name|*.ext" pair.
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class frm_Main
     ''' The result overwrites the box with no check. Code reading DirectoryTextBox cannot assume it
     ''' holds an existing folder.
     ''' </summary>
-    Private Sub BrowseFolderButtonClick(sender As Object, e As EventArgs) Handles BrowseFolderButton.Click
+    Private Sub BrowseFolderButtonClick(sender As Object, e As EventArgs) Handles ImportButton.Click
         DirectoryTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
     End Sub
 
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class frm_Main
     ''' This uses the same call and arguments as the source picker. The two differ only in which box
     ''' receives the result.
     ''' </summary>
-    Private Sub BrowseOutputFolderButtonClick(sender As Object, e As EventArgs) Handles BrowseOutputFolderButton.Click
+    Private Sub BrowseOutputFolderButtonClick(sender As Object, e As EventArgs) Handles ExportButton.Click
         DestinationPathTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
     End Sub
 

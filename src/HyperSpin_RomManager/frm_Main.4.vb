@@ -12,7 +12,7 @@ Partial Public Class frm_Main
     ''' </summary>
     Private Sub SaveSettings(ByVal sender As System.Object, _
                              ByVal e As System.EventArgs) _
-                             Handles ca450a07980139fe27c3dce2908dc3d35.Click
+                             Handles AboutMenuItem.Click
         ' store the path settings
         _settings.SetValue(StringTable.ReadPackedString(6768), _
                            MKNetLib.cls_MKTypeConverter.NZ(Me.PathTextBox.Text, ""))
@@ -40,7 +40,7 @@ Partial Public Class frm_Main
 
     Private Sub LoadSettings(ByVal sender As System.Object, _
                              ByVal e As System.EventArgs) _
-                             Handles c42ae2cadb75f223aebbcbf94636c805a.Click
+                             Handles HelpMenuItem.Click
         ' load the settings file
         If Not _settings.Load(StringTable.ReadPackedString(7015), _
                               StringTable.ReadPackedString(6976), 0, "", "") Then
@@ -70,7 +70,7 @@ Partial Public Class frm_Main
 
     Private Sub OnExitClick(ByVal sender As System.Object, _
                             ByVal e As System.EventArgs) _
-                            Handles c06d304f65b6dba9518978599a45f2e1e.Click
+                            Handles ExitMenuItem.Click
         Me.Close()
     End Sub
 
@@ -188,7 +188,7 @@ Partial Public Class frm_Main
 
     Private Sub RefreshSelectedRoms(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) _
-                                    Handles cb74357874a83714386c9ece1a3a7e68c.Click
+                                    Handles ScanButton2.Click
 
         ' check if the types are all the same
         Dim allowed() As DataRow =

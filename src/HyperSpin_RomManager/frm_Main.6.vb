@@ -33,11 +33,11 @@ Partial Public NotInheritable Class frm_Main
         If Me.ExtraOptionsGroupCheckBox.Checked = True Then LoadPreviewImage()
     End Sub
 
-    Private Sub OnPreviewToggleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilesGridView.DoubleClick
+    Private Sub OnPreviewToggleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RomGrid.DoubleClick
         Me.ExtraOptionsGroupCheckBox.Checked = Not Me.ExtraOptionsGroupCheckBox.Checked
     End Sub
 
-    Private Sub OnRomGridValidating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GamesContextMenu.Opening
+    Private Sub OnRomGridValidating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GridContextMenu.Opening
         ' With no current game the menu is not shown at all.
         If MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.GameBindingSource.Current) Then e.Cancel = True : Exit Sub
         If Me.GamesGridView.SelectedRows.Count = 1 Then

@@ -525,8 +525,8 @@ Partial Class frm_Main
         '
         'GameBindingSource
         '
-        Me.GameBindingSource.DataMember = "tbl_Threads"
         Me.GameBindingSource.DataSource = Me.RomDataSet
+        Me.GameBindingSource.DataMember = "tbl_Threads"
         '
         'RomDataSet
         '
@@ -901,8 +901,8 @@ Partial Class frm_Main
         '
         'FilterBindingSource
         '
-        Me.FilterBindingSource.DataMember = "tbl_Platforms"
         Me.FilterBindingSource.DataSource = Me.RomDataSet
+        Me.FilterBindingSource.DataMember = "tbl_Platforms"
         Me.FilterBindingSource.Sort = ""
         '
         'MainSplitter2
@@ -1221,8 +1221,8 @@ Partial Class frm_Main
         '
         'FileBindingSource
         '
-        Me.FileBindingSource.DataMember = "tbl_Platforms"
         Me.FileBindingSource.DataSource = Me.RomDataSet
+        Me.FileBindingSource.DataMember = "tbl_Platforms"
         '
         'frm_Main
         '

@@ -16,15 +16,12 @@ Partial Public NotInheritable Class frm_Main
     ''' </summary>
     Friend WithEvents _topPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _bottomPanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents _mainPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _mainLeftGroupBox As MKNetLib.ctl_MKGroupBox
     Friend WithEvents _splitter As MKNetLib.ctl_MKSplitter
     Friend WithEvents _propertiesGroupBox As MKNetLib.ctl_MKGroupBox
     Friend WithEvents _openXmlFileButton As MKNetLib.ctl_MKButton
     Friend WithEvents _xmlFileTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _xmlFileLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _gameBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _gameTable As System.Data.DataTable
     Friend WithEvents _gameColumn1 As System.Data.DataColumn
     Friend WithEvents _gameColumn2 As System.Data.DataColumn
     Friend WithEvents _gameColumn3 As System.Data.DataColumn
@@ -41,13 +38,7 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _sourceDirectoryLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _romFileExtensionsTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _extensionsLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _mainMenuStrip As MKNetLib.ctl_MKMenuStrip
-    Friend WithEvents _fileMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _separator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _exitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _helpMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _aboutMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _scanButton As MKNetLib.ctl_MKButton
     Friend WithEvents _preferredTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _preferredLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _romFilesColumn1 As System.Data.DataColumn
@@ -82,7 +73,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _manufacturerTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _crcTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _descriptionTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents _nameTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _genreLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _yearLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _manufacturerLabel As MKNetLib.ctl_MKLabel
@@ -99,7 +89,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _choiceColumn4 As System.Data.DataColumn
     Friend WithEvents _saveButton As MKNetLib.ctl_MKButton
     Friend WithEvents _runButton As MKNetLib.ctl_MKButton
-    Friend WithEvents _searchTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _searchLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _extraColumn1 As System.Data.DataColumn
     Friend WithEvents _extraColumn2 As System.Data.DataColumn
@@ -112,7 +101,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _mainRightPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _filesPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _previewPicturePanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents _previewPictureBox As MKNetLib.ctl_MKPictureBox
     Friend WithEvents _previewSettingsPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _previewLimitSpinBox As MKNetLib.ctl_MKSpinBox
     Friend WithEvents _previewLimitKbLabel As MKNetLib.ctl_MKLabel
