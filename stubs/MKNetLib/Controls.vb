@@ -224,21 +224,27 @@ Public Class cls_MKBaseform_Progress_Helper
         End Get
         Set(value As String)
             _label.Text = value
-            _window.Refresh()
+            Repaint()
         End Set
     End Property
 
     Public Sub Start()
         _window.Show()
-        _window.Refresh()
+        Repaint()
     End Sub
 
     Public Sub IncreaseCurrentValue(steps As Integer)
         _bar.Value = Math.Min(_bar.Value + steps, _bar.Maximum)
-        _window.Refresh()
+        Repaint()
     End Sub
 
     Public Sub Close()
         _window.Close()
+    End Sub
+
+    ''' <summary>The callers keep the UI thread busy, so the window is painted here and now.</summary>
+    Private Sub Repaint()
+        _label.Refresh()
+        _bar.Refresh()
     End Sub
 End Class

@@ -9,12 +9,13 @@ Public Class cls_MKTypeConverter
 
     Public Shared Function NZ(Of T)(value As Object, defaultValue As T) As T
         If value Is Nothing OrElse TypeOf value Is DBNull Then Return defaultValue
+        If TypeOf value Is T Then Return DirectCast(value, T)
         Return CType(Convert.ChangeType(value, GetType(T)), T)
     End Function
 
     ''' <summary>True for Nothing, DBNull and a value whose text is empty.</summary>
     Public Shared Function IsNullNothingOrEmpty(value As Object) As Boolean
-        Return NZ(value, "").ToString() = ""
+        Return value Is Nothing OrElse TypeOf value Is DBNull OrElse value.ToString() = ""
     End Function
 End Class
 
