@@ -70,22 +70,22 @@ Partial Public NotInheritable Class frm_Main
             ' Each entry is cast to FileInfo, so everything added in file mode must be a FileInfo.
             For Each foundFile As FileInfo In foundItems
                 progress.IncreaseCurrentValue(1)
-                If (FileBindingSource.Find("Dateiname", foundFile.FullName) = -1) Then
+                If (FileBindingSource.Find("GlobalHSPath", foundFile.FullName) = -1) Then
                     Dim newRow As DataRow = Me.RomTable2.NewRow()
-                    newRow("Dateiname") = foundFile.FullName
-                    newRow("Name") = System.IO.Path.GetFileName(foundFile.Name)
-                    newRow("Name ohne Extension") = System.IO.Path.GetFileNameWithoutExtension(foundFile.FullName)
+                    newRow("GlobalHSPath") = foundFile.FullName
+                    newRow("Descr") = System.IO.Path.GetFileName(foundFile.Name)
+                    newRow("HSAlterPath") = System.IO.Path.GetFileNameWithoutExtension(foundFile.FullName)
                     Me.RomTable2.Rows.Add(newRow)
                 End If
             Next
         Else
             For Each foundDirectory As DirectoryInfo In foundItems
                 progress.IncreaseCurrentValue(1)
-                If (FileBindingSource.Find("Dateiname", foundDirectory.FullName) = -1) Then
+                If (FileBindingSource.Find("GlobalHSPath", foundDirectory.FullName) = -1) Then
                     Dim newRow As DataRow = Me.RomTable2.NewRow()
-                    newRow("Dateiname") = foundDirectory.FullName
-                    newRow("Name") = foundDirectory.Name
-                    newRow("Name ohne Extension") = foundDirectory.Name
+                    newRow("GlobalHSPath") = foundDirectory.FullName
+                    newRow("Descr") = foundDirectory.Name
+                    newRow("HSAlterPath") = foundDirectory.Name
                     Me.RomTable2.Rows.Add(newRow)
                 End If
             Next
@@ -100,15 +100,15 @@ Partial Public NotInheritable Class frm_Main
         Dim bonusWords() As String = Me.BonusWordsTextBox.Text.Split(","c)
         Dim bonusValue As Integer = Convert.ToInt32(Me.BonusSpinBox.Value)
         ' Liste von allen Dateinamen aufbauen
-        Dim romNames() As String = (From row As DataRow In Me.RomTable2.Rows Select CStr(row.Item("Name ohne Extension"))).ToArray
+        Dim romNames() As String = (From row As DataRow In Me.RomTable2.Rows Select CStr(row.Item("HSAlterPath"))).ToArray
         Dim romNameList As New List(Of String)
         romNameList.AddRange(romNames)
 
         For Each gameRow As DataRow In Me.GameTable.Rows
-            progress.LabelText = "Suche Texturen von: " & gameRow.Item("Textur Name")
+            progress.LabelText = "Suche Texturen von: " & gameRow.Item("Description")
             progress.IncreaseCurrentValue(1)
 
-            Dim textureName As String = gameRow.Item("Textur Name").ToString.ToLower
+            Dim textureName As String = gameRow.Item("Description").ToString.ToLower
 
             Dim candidates As List(Of String) = cls_MKStringSupport.FuzzySearch.Search(textureName, romNameList, 0.3)
 
@@ -138,22 +138,22 @@ Partial Public NotInheritable Class frm_Main
 
                 ' Quotes and brackets are stripped from the name before it goes into the filter
                 ' text. When several ROMs share the name, only the first row found is used.
-                Dim matchingRoms() As DataRow = Me.RomTable2.Select("Name ohne Extension = '" & candidate.Replace("'", "").Replace("[", "(").Replace("]", ")").Replace("(", "").Replace(")", "").Replace("[", "") & "'")
+                Dim matchingRoms() As DataRow = Me.RomTable2.Select("HSAlterPath = '" & candidate.Replace("'", "").Replace("[", "(").Replace("]", ")").Replace("(", "").Replace(")", "").Replace("[", "") & "'")
                 If matchingRoms.Length > 0 Then
                     Dim matchRow As DataRow = Me.MatchTable.NewRow()
-                    matchRow("Rom ID") = matchingRoms(0).Item("Rom ID")
-                    matchRow("Textur ID") = gameRow.Item("Textur ID")
+                    matchRow("PlatformID") = matchingRoms(0).Item("PlatformID")
+                    matchRow("ThreadID") = gameRow.Item("ThreadID")
                     ' The value is zero-padded to four digits, so 86 becomes "0086".
                     ' Convert.ToInt32 reads it back as a number in the second pass.
-                    matchRow("Passgenauigkeit") = accuracy.ToString("0000")
-                    matchRow("Ignorieren") = False
+                    matchRow("Path") = accuracy.ToString("0000")
+                    matchRow("isOkay") = False
                     Me.MatchTable.Rows.Add(matchRow)
                     ' The best candidate is picked by raw similarity, not by the bonus-adjusted
                     ' accuracy, so bonus words change the stored accuracy but not this choice. On
                     ' a tie, the first candidate is kept.
                     If similarity > bestSimilarity Then
-                        bestRomId = matchingRoms(0).Item("Rom ID")
-                        bestRomName = matchingRoms(0).Item("Name")
+                        bestRomId = matchingRoms(0).Item("PlatformID")
+                        bestRomName = matchingRoms(0).Item("Descr")
                         bestSimilarity = similarity
                         bestAccuracy = accuracy.ToString("0000")
                     End If
@@ -167,11 +167,11 @@ Partial Public NotInheritable Class frm_Main
             End If
 
             Dim fileRow As DataRow = Me.FileTable.NewRow()
-            fileRow("Textur ID") = gameRow.Item("Textur ID")
-            fileRow("Rom ID") = bestRomId
+            fileRow("ThreadID") = gameRow.Item("ThreadID")
+            fileRow("PlatformID") = bestRomId
             Me.FileTable.Rows.Add(fileRow)
-            gameRow.Item("Rom Dateiname") = bestRomName
-            gameRow.Item("Rom Textur") = bestAccuracy
+            gameRow.Item("ExePath") = bestRomName
+            gameRow.Item("IsDef") = bestAccuracy
         Next
         progress.Close()
 
@@ -181,27 +181,27 @@ Partial Public NotInheritable Class frm_Main
             For Each romRow As DataRow In Me.RomTable2.Rows
                 progress.IncreaseCurrentValue(1)
                 ' A null Rom ID is treated as 0.
-                Dim textureRows() As DataRow = Me.RomDataSet.Tables("Texturen").Select("Rom ID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("Rom ID"), 0))
+                Dim textureRows() As DataRow = Me.RomDataSet.Tables("tbl_Roms").Select("PlatformID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("PlatformID"), 0))
                 Dim bestTextureId As Integer = 0
                 Dim bestValue As Integer = 0
                 For Each textureRow As DataRow In textureRows
-                    If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(textureRow.Item("Passgenauigkeit"))) Then
+                    If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(textureRow.Item("Path"))) Then
                         Continue For
                     End If
-                    Dim currentValue As Integer = Convert.ToInt32(textureRow.Item("Passgenauigkeit"))
+                    Dim currentValue As Integer = Convert.ToInt32(textureRow.Item("Path"))
                     ' Strict comparison keeps the first row on ties. Rows with empty or zero
                     ' accuracy never become the best.
                     If (currentValue <= bestValue) Then
                         Continue For
                     End If
                     bestValue = currentValue
-                    bestTextureId = CInt(textureRow.Item("Textur ID"))
+                    bestTextureId = CInt(textureRow.Item("ThreadID"))
                 Next
                 ' If no row for this ROM has an accuracy above zero, nothing is deleted for it.
                 If bestValue <= 0 Then
                     Continue For
                 End If
-                textureRows = Me.RomDataSet.Tables("Texturen").Select("Rom ID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("Rom ID"), 0) & " AND Textur ID <> " & bestTextureId)
+                textureRows = Me.RomDataSet.Tables("tbl_Roms").Select("PlatformID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("PlatformID"), 0) & " AND ThreadID <> " & bestTextureId)
                 For Each obsoleteRow As DataRow In textureRows
                     ' Delete only marks the rows. Select skips deleted rows by default, so later
                     ' lookups no longer see them.
@@ -217,33 +217,33 @@ Partial Public NotInheritable Class frm_Main
                 Dim bestValue As Integer = 0
                 Dim bestAccuracy As String = ""
                 Dim bestRomName As String = ""
-                For Each matchRow As DataRow In Me.MatchTable.Select("Textur ID = " & gameRow.Item("Textur ID"))
-                    If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(matchRow.Item("Passgenauigkeit"))) Then
+                For Each matchRow As DataRow In Me.MatchTable.Select("ThreadID = " & gameRow.Item("ThreadID"))
+                    If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(matchRow.Item("Path"))) Then
                         Continue For
                     End If
                     ' Unlike the first pass, this picks by the stored accuracy including the
                     ' bonus. Strict greater-than keeps the first row on ties and skips values of
                     ' zero.
-                    Dim currentValue As Integer = Convert.ToInt32(matchRow.Item("Passgenauigkeit"))
+                    Dim currentValue As Integer = Convert.ToInt32(matchRow.Item("Path"))
                     If (currentValue <= bestValue) Then
                         Continue For
                     End If
                     bestValue = currentValue
-                    bestRomId = CInt(matchRow.Item("Rom ID"))
-                    bestAccuracy = matchRow.Item("Passgenauigkeit")
-                    Dim romRows() As DataRow = Me.RomTable2.Select("Rom ID = " & matchRow.Item("Rom ID"))
+                    bestRomId = CInt(matchRow.Item("PlatformID"))
+                    bestAccuracy = matchRow.Item("Path")
+                    Dim romRows() As DataRow = Me.RomTable2.Select("PlatformID = " & matchRow.Item("PlatformID"))
                     If (romRows.Length = 0) Then
                         Continue For
                     End If
-                    bestRomName = romRows(0).Item("Name")
+                    bestRomName = romRows(0).Item("Descr")
                 Next
                 If bestRomId <> 0 Then
                     Dim newRow As DataRow = Me.FileTable.NewRow()
-                    newRow("Textur ID") = gameRow.Item("Textur ID")
-                    newRow("Rom ID") = bestRomId
+                    newRow("ThreadID") = gameRow.Item("ThreadID")
+                    newRow("PlatformID") = bestRomId
                     Me.FileTable.Rows.Add(newRow)
-                    gameRow.Item("Rom Dateiname") = bestRomName
-                    gameRow.Item("Rom Textur") = bestAccuracy
+                    gameRow.Item("ExePath") = bestRomName
+                    gameRow.Item("IsDef") = bestAccuracy
                 End If
             Next
             progress.Close()
