@@ -6,8 +6,8 @@ Public Class frm_MKBaseform
 End Class
 
 Friend Module TipTexts
-    ''' <summary>The one tooltip that shows every control's TipText.</summary>
-    Friend ReadOnly Tips As New ToolTip()
+    ''' <summary>The one tooltip that shows every control's TipText, whether or not its form is active.</summary>
+    Friend ReadOnly Tips As New ToolTip() With {.ShowAlways = True}
 End Module
 
 Public Class ctl_MKButton
