@@ -52,14 +52,13 @@ Public Class cls_MKSettings
         Dim fileName As String = cls_MKFileSupport.OpenFile(title, filter, filterIndex, defaultExt, initialDirectory)
         If fileName = "" Then Return False
         Dim data As DataSet = _dataSet.Clone()
+        Dim values As DataTable = AddValuesTable(data)
         data.ReadXml(fileName, XmlReadMode.IgnoreSchema)
-        Dim stored As New DataSet(_dataSet.DataSetName)
-        Dim values As DataTable = AddValuesTable(stored)
-        stored.ReadXml(fileName, XmlReadMode.IgnoreSchema)
         _values.Clear()
         For Each row As DataRow In values.Rows
             _values(CStr(row("Key"))) = row("Value")
         Next
+        data.Tables.Remove(values)
         DS_Settings = data
         Return True
     End Function
