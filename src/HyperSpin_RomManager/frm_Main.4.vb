@@ -104,6 +104,7 @@ Partial Public Class frm_Main
 
         ' Rows are always reset first. Without a current game, nothing is marked again.
         If IsNothing(GameBindingSource.Current) Then
+            _isInitialized = False
             Exit Sub
         End If
 
@@ -181,7 +182,7 @@ Partial Public Class frm_Main
             End If
         End If
 
-        ' Set back to False only here, after the reset and re-marking above.
+        ' Set back to False here, after the reset and re-marking above.
         _isInitialized = False
 
     End Sub
@@ -227,6 +228,11 @@ Partial Public Class frm_Main
                     StringTable.ReadPackedString(7277))
 
             ' Whatever the user answers, nothing is linked once the flag is set.
+            Exit Sub
+        End If
+
+        ' Without a current game there is nothing to link the ROMs to.
+        If IsNothing(GameBindingSource.Current) Then
             Exit Sub
         End If
 
