@@ -87,9 +87,11 @@ Partial Public Class frm_Main
                         ' entry, so one bad file does not end the run.
                         Try
                             If Me.ConfirmDeleteCheckBox.Checked Then
-                                System.IO.File.Move(dbsource, romRootDir & dbVrt)
+                                ' Overwrite is True: an existing target was either confirmed
+                                ' above or skipped before this point.
+                                My.Computer.FileSystem.MoveFile(dbsource, romRootDir & dbVrt, True)
                             Else
-                                System.IO.File.Copy(dbsource, romRootDir & dbVrt)
+                                System.IO.File.Copy(dbsource, romRootDir & dbVrt, True)
                             End If
                             AppendLog(StringTable.ReadPackedString(8249), False, True, "")
                         Catch ex As Exception
