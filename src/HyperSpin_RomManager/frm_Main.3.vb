@@ -39,7 +39,7 @@ Partial Public NotInheritable Class frm_Main
         Dim foundItems As New ArrayList
         If (Not Me.ScanDirectoriesCheckBox.Checked) Then
             ' FileSystemObjects auflisten
-            If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.FileListTextBox)) Then
+            If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.FileListTextBox.Text)) Then
                 ' Alle Dateien durchsuchen
                 Dim fileSearch As New cls_MKFileSearch(New DirectoryInfo(Me.DirectoryTextBox.Text), "Nach Dateien suchen", "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.")
                 fileSearch.Search(New DirectoryInfo(Me.DirectoryTextBox.Text), "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.", Nothing)
@@ -95,8 +95,8 @@ Partial Public NotInheritable Class frm_Main
         progress = New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Suche Texturen in Datei Liste", 0, Me.GameTable.Rows.Count, False)
         progress.Start()
 
-        ' Empty text splits into a single empty string, and Contains("") is always true, so an
-        ' empty bonus list gives every candidate the bonus once.
+        ' Empty text splits into a single empty string; empty words are skipped below, so an
+        ' empty bonus list gives no bonus. Words are trimmed, so "a, b" also finds "b".
         Dim bonusWords() As String = Me.BonusWordsTextBox.Text.Split(","c)
         Dim bonusValue As Integer = Convert.ToInt32(Me.BonusSpinBox.Value)
         ' Liste von allen Dateinamen aufbauen
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class frm_Main
                 Dim similarity As Double = 1 - (distance / maxLength)
                 Dim accuracy As Integer = CInt((similarity * 100))
                 For Each bonusWord As String In bonusWords
-                    If candidate.Contains(bonusWord.ToLower) Then
+                    If bonusWord.Trim <> "" AndAlso candidate.Contains(bonusWord.Trim.ToLower) Then
                         ' The bonus is added once for each bonus word found, capped at 100. For
                         ' example, 86 with a bonus of 10 and two matching words gives 96, then 100
                         ' instead of 106.
