@@ -11,10 +11,10 @@ Partial Class frm_Main
         Me.RecursiveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.ScanDirectoriesCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.BonusSpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
-        Me.CancelButton = New MKNetLib.ctl_MKButton()
-        Me.ExportButton = New MKNetLib.ctl_MKButton()
-        Me.ImportButton = New MKNetLib.ctl_MKButton()
         Me.ScanButton = New MKNetLib.ctl_MKButton()
+        Me.OpenDestinationDirectoryButton = New MKNetLib.ctl_MKButton()
+        Me.OpenSourceDirectoryButton = New MKNetLib.ctl_MKButton()
+        Me.OpenXmlFileButton = New MKNetLib.ctl_MKButton()
         Me.BonusWordsTextBox = New MKNetLib.ctl_MKTextBox()
         Me.FileListTextBox = New MKNetLib.ctl_MKTextBox()
         Me.DestinationPathTextBox = New MKNetLib.ctl_MKTextBox()
@@ -30,7 +30,7 @@ Partial Class frm_Main
         Me.PathLabel = New MKNetLib.ctl_MKLabel()
         Me.SecondaryPanel = New MKNetLib.ctl_MKPanel()
         Me.ConfirmDeleteCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
-        Me.BrowseButton = New MKNetLib.ctl_MKButton()
+        Me.RunButton = New MKNetLib.ctl_MKButton()
         Me.ListPanel2 = New MKNetLib.ctl_MKPanel()
         Me.SourceGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
         Me.GamesGridView = New MKNetLib.ctl_MKDataGridView(Me._components)
@@ -39,7 +39,7 @@ Partial Class frm_Main
         Me.GridSizeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.GridTextColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.GridContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.OpenFolderMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RemoveMatchMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GameBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.RomDataSet = New System.Data.DataSet()
         Me.GameTable = New System.Data.DataTable()
@@ -83,9 +83,9 @@ Partial Class frm_Main
         Me.AutoScanCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.AutoMoveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.ProgressLabel = New MKNetLib.ctl_MKLabel()
-        Me.OpenButton = New MKNetLib.ctl_MKButton()
+        Me.ClearSelectionButton = New MKNetLib.ctl_MKButton()
         Me.HeaderLabel = New MKNetLib.ctl_MKLabel()
-        Me.ScanButton2 = New MKNetLib.ctl_MKButton()
+        Me.SaveButton = New MKNetLib.ctl_MKButton()
         Me.FilterTextBox = New MKNetLib.ctl_MKTextBox()
         Me.RomGrid = New MKNetLib.ctl_MKDataGridView(Me._components)
         Me.SelectColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
@@ -115,12 +115,12 @@ Partial Class frm_Main
         Me.TitleLabel = New MKNetLib.ctl_MKLabel()
         Me.MainMenuStrip = New MKNetLib.ctl_MKMenuStrip(Me._components)
         Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.MainPanel.SuspendLayout()
         CType(Me.BonusSpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -156,10 +156,10 @@ Partial Class frm_Main
         Me.MainPanel.Controls.Add(Me.RecursiveCheckBox)
         Me.MainPanel.Controls.Add(Me.ScanDirectoriesCheckBox)
         Me.MainPanel.Controls.Add(Me.BonusSpinBox)
-        Me.MainPanel.Controls.Add(Me.CancelButton)
-        Me.MainPanel.Controls.Add(Me.ExportButton)
-        Me.MainPanel.Controls.Add(Me.ImportButton)
         Me.MainPanel.Controls.Add(Me.ScanButton)
+        Me.MainPanel.Controls.Add(Me.OpenDestinationDirectoryButton)
+        Me.MainPanel.Controls.Add(Me.OpenSourceDirectoryButton)
+        Me.MainPanel.Controls.Add(Me.OpenXmlFileButton)
         Me.MainPanel.Controls.Add(Me.BonusWordsTextBox)
         Me.MainPanel.Controls.Add(Me.FileListTextBox)
         Me.MainPanel.Controls.Add(Me.DestinationPathTextBox)
@@ -208,52 +208,52 @@ Partial Class frm_Main
         Me.BonusSpinBox.TabIndex = 4
         Me.BonusSpinBox.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
-        'CancelButton
-        '
-        Me.CancelButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CancelButton.Image = Global.Launcher.ImageResources.arrow_refresh_small
-        Me.CancelButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.CancelButton.Location = New System.Drawing.Point(769, 71)
-        Me.CancelButton.Name = "btnGlobalRefresh"
-        Me.CancelButton.Size = New System.Drawing.Size(62, 22)
-        Me.CancelButton.TabIndex = 3
-        Me.CancelButton.Text = "R&efresh"
-        Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.CancelButton.TipText = Nothing
-        Me.CancelButton.UseVisualStyleBackColor = True
-        '
-        'ExportButton
-        '
-        Me.ExportButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ExportButton.Image = Global.Launcher.ImageResources.folder
-        Me.ExportButton.Location = New System.Drawing.Point(800, 49)
-        Me.ExportButton.Name = "btnGlobalSetExe"
-        Me.ExportButton.Size = New System.Drawing.Size(31, 20)
-        Me.ExportButton.TabIndex = 2
-        Me.ExportButton.TipText = "Set default exe path"
-        Me.ExportButton.UseVisualStyleBackColor = True
-        '
-        'ImportButton
-        '
-        Me.ImportButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ImportButton.Image = Global.Launcher.ImageResources.folder
-        Me.ImportButton.Location = New System.Drawing.Point(800, 26)
-        Me.ImportButton.Name = "btnGlobalSetRomPath"
-        Me.ImportButton.Size = New System.Drawing.Size(31, 20)
-        Me.ImportButton.TabIndex = 2
-        Me.ImportButton.TipText = "Set default rom path"
-        Me.ImportButton.UseVisualStyleBackColor = True
-        '
         'ScanButton
         '
-        Me.ScanButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ScanButton.Image = Global.Launcher.ImageResources.folder
-        Me.ScanButton.Location = New System.Drawing.Point(800, 3)
-        Me.ScanButton.Name = "btnGlobalSetClrPath"
-        Me.ScanButton.Size = New System.Drawing.Size(31, 20)
-        Me.ScanButton.TabIndex = 2
-        Me.ScanButton.TipText = "Set default clr path"
+        Me.ScanButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ScanButton.Image = Global.Launcher.ImageResources.arrow_refresh_small
+        Me.ScanButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ScanButton.Location = New System.Drawing.Point(769, 71)
+        Me.ScanButton.Name = "btnGlobalRefresh"
+        Me.ScanButton.Size = New System.Drawing.Size(62, 22)
+        Me.ScanButton.TabIndex = 3
+        Me.ScanButton.Text = "R&efresh"
+        Me.ScanButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ScanButton.TipText = Nothing
         Me.ScanButton.UseVisualStyleBackColor = True
+        '
+        'OpenDestinationDirectoryButton
+        '
+        Me.OpenDestinationDirectoryButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.OpenDestinationDirectoryButton.Image = Global.Launcher.ImageResources.folder
+        Me.OpenDestinationDirectoryButton.Location = New System.Drawing.Point(800, 49)
+        Me.OpenDestinationDirectoryButton.Name = "btnGlobalSetExe"
+        Me.OpenDestinationDirectoryButton.Size = New System.Drawing.Size(31, 20)
+        Me.OpenDestinationDirectoryButton.TabIndex = 2
+        Me.OpenDestinationDirectoryButton.TipText = "Set default exe path"
+        Me.OpenDestinationDirectoryButton.UseVisualStyleBackColor = True
+        '
+        'OpenSourceDirectoryButton
+        '
+        Me.OpenSourceDirectoryButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.OpenSourceDirectoryButton.Image = Global.Launcher.ImageResources.folder
+        Me.OpenSourceDirectoryButton.Location = New System.Drawing.Point(800, 26)
+        Me.OpenSourceDirectoryButton.Name = "btnGlobalSetRomPath"
+        Me.OpenSourceDirectoryButton.Size = New System.Drawing.Size(31, 20)
+        Me.OpenSourceDirectoryButton.TabIndex = 2
+        Me.OpenSourceDirectoryButton.TipText = "Set default rom path"
+        Me.OpenSourceDirectoryButton.UseVisualStyleBackColor = True
+        '
+        'OpenXmlFileButton
+        '
+        Me.OpenXmlFileButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.OpenXmlFileButton.Image = Global.Launcher.ImageResources.folder
+        Me.OpenXmlFileButton.Location = New System.Drawing.Point(800, 3)
+        Me.OpenXmlFileButton.Name = "btnGlobalSetClrPath"
+        Me.OpenXmlFileButton.Size = New System.Drawing.Size(31, 20)
+        Me.OpenXmlFileButton.TabIndex = 2
+        Me.OpenXmlFileButton.TipText = "Set default clr path"
+        Me.OpenXmlFileButton.UseVisualStyleBackColor = True
         '
         'BonusWordsTextBox
         '
@@ -399,7 +399,7 @@ Partial Class frm_Main
         'SecondaryPanel
         '
         Me.SecondaryPanel.Controls.Add(Me.ConfirmDeleteCheckBox)
-        Me.SecondaryPanel.Controls.Add(Me.BrowseButton)
+        Me.SecondaryPanel.Controls.Add(Me.RunButton)
         Me.SecondaryPanel.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.SecondaryPanel.Location = New System.Drawing.Point(0, 526)
         Me.SecondaryPanel.Name = "panThreadHeader"
@@ -417,19 +417,19 @@ Partial Class frm_Main
         Me.ConfirmDeleteCheckBox.Text = "Launch without GUI"
         Me.ConfirmDeleteCheckBox.UseVisualStyleBackColor = True
         '
-        'BrowseButton
+        'RunButton
         '
-        Me.BrowseButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.BrowseButton.Image = Global.Launcher.ImageResources.resultset_next
-        Me.BrowseButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.BrowseButton.Location = New System.Drawing.Point(3, 4)
-        Me.BrowseButton.Name = "btnAddNewThread"
-        Me.BrowseButton.Size = New System.Drawing.Size(62, 29)
-        Me.BrowseButton.TabIndex = 0
-        Me.BrowseButton.Text = "&New"
-        Me.BrowseButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.BrowseButton.TipText = Nothing
-        Me.BrowseButton.UseVisualStyleBackColor = True
+        Me.RunButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.RunButton.Image = Global.Launcher.ImageResources.resultset_next
+        Me.RunButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.RunButton.Location = New System.Drawing.Point(3, 4)
+        Me.RunButton.Name = "btnAddNewThread"
+        Me.RunButton.Size = New System.Drawing.Size(62, 29)
+        Me.RunButton.TabIndex = 0
+        Me.RunButton.Text = "&New"
+        Me.RunButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.RunButton.TipText = Nothing
+        Me.RunButton.UseVisualStyleBackColor = True
         '
         'ListPanel2
         '
@@ -512,16 +512,16 @@ Partial Class frm_Main
         '
         'GridContextMenu
         '
-        Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenFolderMenuItem})
+        Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RemoveMatchMenuItem})
         Me.GridContextMenu.Name = "ContextMenuStrip1"
         Me.GridContextMenu.Size = New System.Drawing.Size(174, 26)
         '
-        'OpenFolderMenuItem
+        'RemoveMatchMenuItem
         '
-        Me.OpenFolderMenuItem.Image = Global.Launcher.ImageResources.delete
-        Me.OpenFolderMenuItem.Name = "cmsItemRemoveThread"
-        Me.OpenFolderMenuItem.Size = New System.Drawing.Size(173, 22)
-        Me.OpenFolderMenuItem.Text = "&Remove Thread"
+        Me.RemoveMatchMenuItem.Image = Global.Launcher.ImageResources.delete
+        Me.RemoveMatchMenuItem.Name = "cmsItemRemoveThread"
+        Me.RemoveMatchMenuItem.Size = New System.Drawing.Size(173, 22)
+        Me.RemoveMatchMenuItem.Text = "&Remove Thread"
         '
         'GameBindingSource
         '
@@ -746,9 +746,9 @@ Partial Class frm_Main
         Me.ListPanel.Controls.Add(Me.AutoScanCheckBox)
         Me.ListPanel.Controls.Add(Me.AutoMoveCheckBox)
         Me.ListPanel.Controls.Add(Me.ProgressLabel)
-        Me.ListPanel.Controls.Add(Me.OpenButton)
+        Me.ListPanel.Controls.Add(Me.ClearSelectionButton)
         Me.ListPanel.Controls.Add(Me.HeaderLabel)
-        Me.ListPanel.Controls.Add(Me.ScanButton2)
+        Me.ListPanel.Controls.Add(Me.SaveButton)
         Me.ListPanel.Controls.Add(Me.FilterTextBox)
         Me.ListPanel.Controls.Add(Me.RomGrid)
         Me.ListPanel.Dock = System.Windows.Forms.DockStyle.Fill
@@ -801,19 +801,19 @@ Partial Class frm_Main
         Me.ProgressLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ProgressLabel.TipText = Nothing
         '
-        'OpenButton
+        'ClearSelectionButton
         '
-        Me.OpenButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.OpenButton.Image = Global.Launcher.ImageResources.delete
-        Me.OpenButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.OpenButton.Location = New System.Drawing.Point(2, 93)
-        Me.OpenButton.Name = "btnThreadViewList"
-        Me.OpenButton.Size = New System.Drawing.Size(87, 24)
-        Me.OpenButton.TabIndex = 4
-        Me.OpenButton.Text = "View List"
-        Me.OpenButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.OpenButton.TipText = Nothing
-        Me.OpenButton.UseVisualStyleBackColor = True
+        Me.ClearSelectionButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ClearSelectionButton.Image = Global.Launcher.ImageResources.delete
+        Me.ClearSelectionButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ClearSelectionButton.Location = New System.Drawing.Point(2, 93)
+        Me.ClearSelectionButton.Name = "btnThreadViewList"
+        Me.ClearSelectionButton.Size = New System.Drawing.Size(87, 24)
+        Me.ClearSelectionButton.TabIndex = 4
+        Me.ClearSelectionButton.Text = "View List"
+        Me.ClearSelectionButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ClearSelectionButton.TipText = Nothing
+        Me.ClearSelectionButton.UseVisualStyleBackColor = True
         '
         'HeaderLabel
         '
@@ -826,19 +826,19 @@ Partial Class frm_Main
         Me.HeaderLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.HeaderLabel.TipText = Nothing
         '
-        'ScanButton2
+        'SaveButton
         '
-        Me.ScanButton2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ScanButton2.Image = Global.Launcher.ImageResources.disk
-        Me.ScanButton2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ScanButton2.Location = New System.Drawing.Point(273, 93)
-        Me.ScanButton2.Name = "btnThreadSaveDesc"
-        Me.ScanButton2.Size = New System.Drawing.Size(62, 24)
-        Me.ScanButton2.TabIndex = 4
-        Me.ScanButton2.Text = "&Save"
-        Me.ScanButton2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.ScanButton2.TipText = Nothing
-        Me.ScanButton2.UseVisualStyleBackColor = True
+        Me.SaveButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.SaveButton.Image = Global.Launcher.ImageResources.disk
+        Me.SaveButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.SaveButton.Location = New System.Drawing.Point(273, 93)
+        Me.SaveButton.Name = "btnThreadSaveDesc"
+        Me.SaveButton.Size = New System.Drawing.Size(62, 24)
+        Me.SaveButton.TabIndex = 4
+        Me.SaveButton.Text = "&Save"
+        Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.SaveButton.TipText = Nothing
+        Me.SaveButton.UseVisualStyleBackColor = True
         '
         'FilterTextBox
         '
@@ -1167,7 +1167,7 @@ Partial Class frm_Main
         '
         'MainMenuStrip
         '
-        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.ToolsMenuItem})
+        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.HelpMenuItem})
         Me.MainMenuStrip.Location = New System.Drawing.Point(0, 0)
         Me.MainMenuStrip.Name = "menuCmdBar"
         Me.MainMenuStrip.Size = New System.Drawing.Size(834, 24)
@@ -1176,22 +1176,22 @@ Partial Class frm_Main
         '
         'FileMenuItem
         '
-        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpMenuItem, Me.AboutMenuItem, Me.FileSeparator, Me.ExitMenuItem})
+        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoadMenuItem, Me.SaveMenuItem, Me.FileSeparator, Me.ExitMenuItem})
         Me.FileMenuItem.Name = "mnuFileMenu"
         Me.FileMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileMenuItem.Text = "&File"
         '
-        'HelpMenuItem
+        'LoadMenuItem
         '
-        Me.HelpMenuItem.Name = "mnuNewControl"
-        Me.HelpMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.HelpMenuItem.Text = "New &Control"
+        Me.LoadMenuItem.Name = "mnuNewControl"
+        Me.LoadMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.LoadMenuItem.Text = "New &Control"
         '
-        'AboutMenuItem
+        'SaveMenuItem
         '
-        Me.AboutMenuItem.Name = "mnuNewWindow"
-        Me.AboutMenuItem.Size = New System.Drawing.Size(149, 22)
-        Me.AboutMenuItem.Text = "New &Window"
+        Me.SaveMenuItem.Name = "mnuNewWindow"
+        Me.SaveMenuItem.Size = New System.Drawing.Size(149, 22)
+        Me.SaveMenuItem.Text = "New &Window"
         '
         'FileSeparator
         '
@@ -1205,19 +1205,19 @@ Partial Class frm_Main
         Me.ExitMenuItem.Size = New System.Drawing.Size(149, 22)
         Me.ExitMenuItem.Text = "Close Current Control"
         '
-        'ToolsMenuItem
+        'HelpMenuItem
         '
-        Me.ToolsMenuItem.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsMenuItem})
-        Me.ToolsMenuItem.Name = "mnuDelCurrentControl"
-        Me.ToolsMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.ToolsMenuItem.Text = "Exit"
+        Me.HelpMenuItem.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.HelpMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutMenuItem})
+        Me.HelpMenuItem.Name = "mnuDelCurrentControl"
+        Me.HelpMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpMenuItem.Text = "Exit"
         '
-        'OptionsMenuItem
+        'AboutMenuItem
         '
-        Me.OptionsMenuItem.Name = "mnuHelpMenu"
-        Me.OptionsMenuItem.Size = New System.Drawing.Size(107, 22)
-        Me.OptionsMenuItem.Text = "About MKNetLib"
+        Me.AboutMenuItem.Name = "mnuHelpMenu"
+        Me.AboutMenuItem.Size = New System.Drawing.Size(107, 22)
+        Me.AboutMenuItem.Text = "About MKNetLib"
         '
         'FileBindingSource
         '

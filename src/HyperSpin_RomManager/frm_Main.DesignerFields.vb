@@ -8,7 +8,7 @@ Partial Class frm_Main
     Friend WithEvents SourceGroupBox As MKNetLib.ctl_MKGroupBox
     Friend WithEvents MainSplitter As MKNetLib.ctl_MKSplitter
     Friend WithEvents OptionsGroupBox As MKNetLib.ctl_MKGroupBox
-    Friend WithEvents ScanButton As MKNetLib.ctl_MKButton
+    Friend WithEvents OpenXmlFileButton As MKNetLib.ctl_MKButton
     Friend WithEvents PathTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents PathLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents RomDataSet As System.Data.DataSet
@@ -22,8 +22,8 @@ Partial Class frm_Main
     Friend WithEvents DescriptionColumn As System.Data.DataColumn
     Friend WithEvents YearColumn As System.Data.DataColumn
     Friend WithEvents GamesGridView As MKNetLib.ctl_MKDataGridView
-    Friend WithEvents ExportButton As MKNetLib.ctl_MKButton
-    Friend WithEvents ImportButton As MKNetLib.ctl_MKButton
+    Friend WithEvents OpenDestinationDirectoryButton As MKNetLib.ctl_MKButton
+    Friend WithEvents OpenSourceDirectoryButton As MKNetLib.ctl_MKButton
     Friend WithEvents DestinationPathTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents DirectoryTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents DirectoryLabel As MKNetLib.ctl_MKLabel
@@ -34,9 +34,9 @@ Partial Class frm_Main
     Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CancelButton As MKNetLib.ctl_MKButton
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScanButton As MKNetLib.ctl_MKButton
     Friend WithEvents BonusWordsTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents ThresholdLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents ThumbnailColumn As System.Data.DataColumn
@@ -60,8 +60,8 @@ Partial Class frm_Main
     Friend WithEvents ImageTable As System.Data.DataTable
     Friend WithEvents ImagePathColumn As System.Data.DataColumn
     Friend WithEvents ImageTypeColumn As System.Data.DataColumn
-    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GridNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GridPathColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GridSizeColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -30,13 +30,13 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents ProgressLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents FilterBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents IdColumn As System.Data.DataColumn
-    Friend WithEvents ScanButton2 As MKNetLib.ctl_MKButton
-    Friend WithEvents BrowseButton As MKNetLib.ctl_MKButton
+    Friend WithEvents SaveButton As MKNetLib.ctl_MKButton
+    Friend WithEvents RunButton As MKNetLib.ctl_MKButton
     Friend WithEvents FilterTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents HeaderLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents FileColumn As System.Data.DataColumn
     Friend WithEvents PathColumn2 As System.Data.DataColumn
-    Friend WithEvents OpenButton As MKNetLib.ctl_MKButton
+    Friend WithEvents ClearSelectionButton As MKNetLib.ctl_MKButton
     Friend WithEvents VersionLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents BonusSpinBox As MKNetLib.ctl_MKSpinBox
     Friend WithEvents AutoMoveCheckBox As MKNetLib.ctl_MKCheckBox
@@ -51,7 +51,7 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents FileCountLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents SummaryLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents GridContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents OpenFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveMatchMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ScanDirectoriesCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents NoteLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents SelectColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
@@ -65,10 +65,10 @@ Partial Public NotInheritable Class frm_Main
 
 #Region "OpenAdd Datafile and Folder"
     ''' <summary>
-    ''' Handles binds this at compile time, so ScanButton must stay a WithEvents field. Renaming
+    ''' Handles binds this at compile time, so OpenXmlFileButton must stay a WithEvents field. Renaming
     ''' or removing it fails the build rather than silently unhooking the click.
     ''' </summary>
-    Private Sub OpenFileButtonClick(sender As Object, e As EventArgs) Handles ScanButton.Click
+    Private Sub OpenFileButtonClick(sender As Object, e As EventArgs) Handles OpenXmlFileButton.Click
         ' The OpenFile result is always assigned straight to PathTextBox. The filter takes
         ' description and pattern pairs separated by "|", so more extensions need another
         ' "|Name|*.ext" pair.
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class frm_Main
     ''' The result overwrites the box with no check. Code reading DirectoryTextBox cannot assume it
     ''' holds an existing folder.
     ''' </summary>
-    Private Sub BrowseFolderButtonClick(sender As Object, e As EventArgs) Handles ImportButton.Click
+    Private Sub BrowseFolderButtonClick(sender As Object, e As EventArgs) Handles OpenSourceDirectoryButton.Click
         DirectoryTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
     End Sub
 
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class frm_Main
     ''' This uses the same call and arguments as the source picker. The two differ only in which box
     ''' receives the result.
     ''' </summary>
-    Private Sub BrowseOutputFolderButtonClick(sender As Object, e As EventArgs) Handles ExportButton.Click
+    Private Sub BrowseOutputFolderButtonClick(sender As Object, e As EventArgs) Handles OpenDestinationDirectoryButton.Click
         DestinationPathTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class frm_Main
 	Inherits MKNetLib.frm_MKBaseform
 
 
-    Private Sub MatchRomsClick(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
+    Private Sub MatchRomsClick(ByVal sender As Object, ByVal e As EventArgs) Handles ScanButton.Click
         Me._isInitialized = True
         ' Rows from an earlier run are removed so they do not mix with the new results.
         Me.RomDataSet.Clear()

@@ -41,13 +41,13 @@ Partial Public NotInheritable Class frm_Main
         ' With no current game the menu is not shown at all.
         If MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.GameBindingSource.Current) Then e.Cancel = True : Exit Sub
         If Me.GamesGridView.SelectedRows.Count = 1 Then
-            Me.OpenFolderMenuItem.Text = StringTable.ReadPackedString(8795)
+            Me.RemoveMatchMenuItem.Text = StringTable.ReadPackedString(8795)
         Else
-            Me.OpenFolderMenuItem.Text = StringTable.ReadPackedString(8838) + Me.GamesGridView.SelectedRows.Count.ToString + StringTable.ReadPackedString(8853)
+            Me.RemoveMatchMenuItem.Text = StringTable.ReadPackedString(8838) + Me.GamesGridView.SelectedRows.Count.ToString + StringTable.ReadPackedString(8853)
         End If
     End Sub
 
-    Private Sub OnDeleteSelectedClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenFolderMenuItem.Click
+    Private Sub OnDeleteSelectedClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveMatchMenuItem.Click
         For Each selRow As DataGridViewRow In Me.GamesGridView.SelectedRows
             Dim rowID As Integer
             ' A missing key falls back to 0, and rows matching 0 are then deleted.

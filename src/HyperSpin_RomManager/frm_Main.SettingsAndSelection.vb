@@ -12,7 +12,7 @@ Partial Public Class frm_Main
     ''' </summary>
     Private Sub SaveSettings(ByVal sender As System.Object, _
                              ByVal e As System.EventArgs) _
-                             Handles AboutMenuItem.Click
+                             Handles SaveMenuItem.Click
         ' store the path settings
         _settings.SetValue(StringTable.ReadPackedString(6768), _
                            MKNetLib.cls_MKTypeConverter.NZ(Me.PathTextBox.Text, ""))
@@ -40,7 +40,7 @@ Partial Public Class frm_Main
 
     Private Sub LoadSettings(ByVal sender As System.Object, _
                              ByVal e As System.EventArgs) _
-                             Handles HelpMenuItem.Click
+                             Handles LoadMenuItem.Click
         ' load the settings file
         If Not _settings.Load(StringTable.ReadPackedString(7015), _
                               StringTable.ReadPackedString(6976), 0, "", "") Then
@@ -189,7 +189,7 @@ Partial Public Class frm_Main
 
     Private Sub RefreshSelectedRoms(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) _
-                                    Handles ScanButton2.Click
+                                    Handles SaveButton.Click
 
         ' check if the types are all the same
         Dim allowed() As DataRow =

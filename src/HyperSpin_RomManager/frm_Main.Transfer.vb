@@ -6,7 +6,7 @@ Namespace HyperSpin_RomManager
 Partial Public Class frm_Main
     Inherits MKNetLib.frm_MKBaseform
 
-    Private Sub StartTransfer(sender As System.Object, e As System.EventArgs) Handles BrowseButton.Click
+    Private Sub StartTransfer(sender As System.Object, e As System.EventArgs) Handles RunButton.Click
         ' Set first so RomTable2 row changes made during the transfer do not start
         ' HandleRowChanged's refresh; every exit below must clear it again.
         _isInitialized = True
@@ -150,7 +150,7 @@ Partial Public Class frm_Main
         _isInitialized = False
     End Sub
 
-    Private Sub ShowAboutDialog(sender As System.Object, e As System.EventArgs) Handles OptionsMenuItem.Click
+    Private Sub ShowAboutDialog(sender As System.Object, e As System.EventArgs) Handles AboutMenuItem.Click
         Dim Frm As New frm_About
         Frm.ShowDialog()
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class frm_Main
 
     End Sub
 
-    Private Sub ResetSelections(sender As System.Object, e As System.EventArgs) Handles OpenButton.Click
+    Private Sub ResetSelections(sender As System.Object, e As System.EventArgs) Handles ClearSelectionButton.Click
         For Each row As DataRow In RomTable2.Rows
             ' A null value counts as False. Only rows that are set get written, because each write
             ' raises RowChanged and can start a refresh when auto move is on.

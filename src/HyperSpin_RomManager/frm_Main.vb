@@ -19,7 +19,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _mainLeftGroupBox As MKNetLib.ctl_MKGroupBox
     Friend WithEvents _splitter As MKNetLib.ctl_MKSplitter
     Friend WithEvents _propertiesGroupBox As MKNetLib.ctl_MKGroupBox
-    Friend WithEvents _openXmlFileButton As MKNetLib.ctl_MKButton
     Friend WithEvents _xmlFileTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _xmlFileLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _gameColumn1 As System.Data.DataColumn
@@ -30,8 +29,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _gameColumn6 As System.Data.DataColumn
     Friend WithEvents _gameColumn7 As System.Data.DataColumn
     Friend WithEvents _mainDataGridView As MKNetLib.ctl_MKDataGridView
-    Friend WithEvents _openDestinationDirectoryButton As MKNetLib.ctl_MKButton
-    Friend WithEvents _openSourceDirectoryButton As MKNetLib.ctl_MKButton
     Friend WithEvents _destinationDirectoryTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _sourceDirectoryTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _destinationDirectoryLabel As MKNetLib.ctl_MKLabel
@@ -62,8 +59,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _settingsTable As System.Data.DataTable
     Friend WithEvents _settingsColumn1 As System.Data.DataColumn
     Friend WithEvents _settingsColumn2 As System.Data.DataColumn
-    Friend WithEvents _loadMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _saveMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _gameIdGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents _nameGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents _romFilesTextGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -87,12 +82,9 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _choiceLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _choiceBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _choiceColumn4 As System.Data.DataColumn
-    Friend WithEvents _saveButton As MKNetLib.ctl_MKButton
-    Friend WithEvents _runButton As MKNetLib.ctl_MKButton
     Friend WithEvents _searchLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _extraColumn1 As System.Data.DataColumn
     Friend WithEvents _extraColumn2 As System.Data.DataColumn
-    Friend WithEvents _clearSelectionButton As MKNetLib.ctl_MKButton
     Friend WithEvents _preferBonusLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _preferBonusSpinBox As MKNetLib.ctl_MKSpinBox
     Friend WithEvents _autoSaveCheckBox As MKNetLib.ctl_MKCheckBox
@@ -106,7 +98,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _previewLimitKbLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _previewLimitLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _mainContextMenuStrip As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _removeMatchMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _directoryModeCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents _directoryModeLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _choiceUseGridColumn As System.Windows.Forms.DataGridViewCheckBoxColumn

@@ -24,7 +24,7 @@ Public Class RefreshTests
 
     Private Sub ClickRefresh()
         ' The click ends where ApplyFilter reads the first hidden string, after the matches are written.
-        Assert.Throws(Of NotSupportedException)(Sub() _form.CancelButton.PerformClick())
+        Assert.Throws(Of NotSupportedException)(Sub() _form.ScanButton.PerformClick())
     End Sub
 
     <Fact>
