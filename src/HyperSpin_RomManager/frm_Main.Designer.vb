@@ -8,9 +8,9 @@ Partial Class frm_Main
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.MainPanel = New MKNetLib.ctl_MKPanel()
-        Me.RecursiveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
-        Me.ScanDirectoriesCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
-        Me.BonusSpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
+        Me.OnlyKeepBestMatchCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.DirectoryModeCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.PreferBonusSpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
         Me.ScanButton = New MKNetLib.ctl_MKButton()
         Me.OpenDestinationDirectoryButton = New MKNetLib.ctl_MKButton()
         Me.OpenSourceDirectoryButton = New MKNetLib.ctl_MKButton()
@@ -29,16 +29,16 @@ Partial Class frm_Main
         Me.StatusLabel2 = New MKNetLib.ctl_MKLabel()
         Me.PathLabel = New MKNetLib.ctl_MKLabel()
         Me.SecondaryPanel = New MKNetLib.ctl_MKPanel()
-        Me.ConfirmDeleteCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.MoveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.RunButton = New MKNetLib.ctl_MKButton()
         Me.ListPanel2 = New MKNetLib.ctl_MKPanel()
         Me.SourceGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
-        Me.GamesGridView = New MKNetLib.ctl_MKDataGridView(Me._components)
-        Me.GridNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.GridPathColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.GridSizeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.GridTextColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.GridContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.MainDataGridView = New MKNetLib.ctl_MKDataGridView(Me._components)
+        Me.GameIdGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NameGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RomFilesTextGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MatchGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MainContextMenuStrip = New System.Windows.Forms.ContextMenuStrip(Me._components)
         Me.RemoveMatchMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GameBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.RomDataSet = New System.Data.DataSet()
@@ -52,27 +52,27 @@ Partial Class frm_Main
         Me.YearColumn = New System.Data.DataColumn()
         Me.ThumbnailColumn = New System.Data.DataColumn()
         Me.GenreColumn2 = New System.Data.DataColumn()
-        Me.RomTable2 = New System.Data.DataTable()
+        Me.RomFilesTable = New System.Data.DataTable()
         Me.PublisherColumn = New System.Data.DataColumn()
         Me.DeveloperColumn = New System.Data.DataColumn()
         Me.RatingColumn = New System.Data.DataColumn()
         Me.ReleaseDateColumn = New System.Data.DataColumn()
         Me.FileColumn = New System.Data.DataColumn()
         Me.PathColumn2 = New System.Data.DataColumn()
-        Me.MatchTable = New System.Data.DataTable()
+        Me.MatchScoresTable = New System.Data.DataTable()
         Me.PlatformIdColumn = New System.Data.DataColumn()
         Me.PlatformNameColumn = New System.Data.DataColumn()
         Me.RegionColumn = New System.Data.DataColumn()
         Me.LanguageColumn = New System.Data.DataColumn()
         Me.FileNameColumn = New System.Data.DataColumn()
-        Me.FileTable = New System.Data.DataTable()
+        Me.SelectedTable = New System.Data.DataTable()
         Me.FileSizeColumn = New System.Data.DataColumn()
         Me.FileHashColumn = New System.Data.DataColumn()
         Me.FileDateColumn = New System.Data.DataColumn()
         Me.ImageTable = New System.Data.DataTable()
         Me.ImagePathColumn = New System.Data.DataColumn()
         Me.ImageTypeColumn = New System.Data.DataColumn()
-        Me.RomTable = New System.Data.DataTable()
+        Me.ChoiceTable = New System.Data.DataTable()
         Me.NameColumn = New System.Data.DataColumn()
         Me.SizeColumn2 = New System.Data.DataColumn()
         Me.DateColumn = New System.Data.DataColumn()
@@ -80,24 +80,24 @@ Partial Class frm_Main
         Me.MainSplitter = New MKNetLib.ctl_MKSplitter(Me._components)
         Me.ToolPanel = New MKNetLib.ctl_MKPanel()
         Me.ListPanel = New MKNetLib.ctl_MKPanel()
-        Me.AutoScanCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
-        Me.AutoMoveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.AutoScrollBestMatchCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
+        Me.AutoSaveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.ProgressLabel = New MKNetLib.ctl_MKLabel()
         Me.ClearSelectionButton = New MKNetLib.ctl_MKButton()
         Me.HeaderLabel = New MKNetLib.ctl_MKLabel()
         Me.SaveButton = New MKNetLib.ctl_MKButton()
         Me.FilterTextBox = New MKNetLib.ctl_MKTextBox()
-        Me.RomGrid = New MKNetLib.ctl_MKDataGridView(Me._components)
-        Me.SelectColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
-        Me.GenreColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.SortColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.FilterBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.ChoiceDataGridView = New MKNetLib.ctl_MKDataGridView(Me._components)
+        Me.ChoiceUseGridColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.ChoiceNameGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ChoiceMatchGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ChoiceBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.MainSplitter2 = New MKNetLib.ctl_MKSplitter(Me._components)
-        Me.ExtraOptionsGroupCheckBox = New MKNetLib.ctl_MKGroupCheckBox(Me._components)
+        Me.MainRightPreviewGroupBox = New MKNetLib.ctl_MKGroupCheckBox(Me._components)
         Me.DetailPanel = New MKNetLib.ctl_MKPanel()
         Me.PreviewPictureBox = New MKNetLib.ctl_MKPictureBox(Me._components)
         Me.StatusPanel = New MKNetLib.ctl_MKPanel()
-        Me.DelaySpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
+        Me.PreviewLimitSpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
         Me.FileCountLabel = New MKNetLib.ctl_MKLabel()
         Me.SummaryLabel = New MKNetLib.ctl_MKLabel()
         Me.OptionsGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
@@ -121,41 +121,41 @@ Partial Class frm_Main
         Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FileBindingSource = New System.Windows.Forms.BindingSource(Me._components)
+        Me.RomFilesBindingSource = New System.Windows.Forms.BindingSource(Me._components)
         Me.MainPanel.SuspendLayout()
-        CType(Me.BonusSpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PreferBonusSpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SecondaryPanel.SuspendLayout()
         Me.ListPanel2.SuspendLayout()
         Me.SourceGroupBox.SuspendLayout()
-        CType(Me.GamesGridView, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GridContextMenu.SuspendLayout()
+        CType(Me.MainDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.MainContextMenuStrip.SuspendLayout()
         CType(Me.GameBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.RomDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GameTable, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.RomTable2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.MatchTable, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FileTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RomFilesTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MatchScoresTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SelectedTable, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ImageTable, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.RomTable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ChoiceTable, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ToolPanel.SuspendLayout()
         Me.ListPanel.SuspendLayout()
-        CType(Me.RomGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FilterBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ExtraOptionsGroupCheckBox.SuspendLayout()
+        CType(Me.ChoiceDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ChoiceBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.MainRightPreviewGroupBox.SuspendLayout()
         Me.DetailPanel.SuspendLayout()
         CType(Me.PreviewPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.StatusPanel.SuspendLayout()
-        CType(Me.DelaySpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PreviewLimitSpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.OptionsGroupBox.SuspendLayout()
         Me.MainMenuStrip.SuspendLayout()
-        CType(Me.FileBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RomFilesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'MainPanel
         '
-        Me.MainPanel.Controls.Add(Me.RecursiveCheckBox)
-        Me.MainPanel.Controls.Add(Me.ScanDirectoriesCheckBox)
-        Me.MainPanel.Controls.Add(Me.BonusSpinBox)
+        Me.MainPanel.Controls.Add(Me.OnlyKeepBestMatchCheckBox)
+        Me.MainPanel.Controls.Add(Me.DirectoryModeCheckBox)
+        Me.MainPanel.Controls.Add(Me.PreferBonusSpinBox)
         Me.MainPanel.Controls.Add(Me.ScanButton)
         Me.MainPanel.Controls.Add(Me.OpenDestinationDirectoryButton)
         Me.MainPanel.Controls.Add(Me.OpenSourceDirectoryButton)
@@ -180,33 +180,33 @@ Partial Class frm_Main
         Me.MainPanel.TabIndex = 0
         Me.MainPanel.TipText = Nothing
         '
-        'RecursiveCheckBox
+        'OnlyKeepBestMatchCheckBox
         '
-        Me.RecursiveCheckBox.AutoSize = True
-        Me.RecursiveCheckBox.Checked = True
-        Me.RecursiveCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.RecursiveCheckBox.Location = New System.Drawing.Point(737, 75)
-        Me.RecursiveCheckBox.Name = "cbGlobalIsSet"
-        Me.RecursiveCheckBox.Size = New System.Drawing.Size(15, 14)
-        Me.RecursiveCheckBox.TabIndex = 5
-        Me.RecursiveCheckBox.UseVisualStyleBackColor = True
+        Me.OnlyKeepBestMatchCheckBox.AutoSize = True
+        Me.OnlyKeepBestMatchCheckBox.Checked = True
+        Me.OnlyKeepBestMatchCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.OnlyKeepBestMatchCheckBox.Location = New System.Drawing.Point(737, 75)
+        Me.OnlyKeepBestMatchCheckBox.Name = "cbGlobalIsSet"
+        Me.OnlyKeepBestMatchCheckBox.Size = New System.Drawing.Size(15, 14)
+        Me.OnlyKeepBestMatchCheckBox.TabIndex = 5
+        Me.OnlyKeepBestMatchCheckBox.UseVisualStyleBackColor = True
         '
-        'ScanDirectoriesCheckBox
+        'DirectoryModeCheckBox
         '
-        Me.ScanDirectoriesCheckBox.AutoSize = True
-        Me.ScanDirectoriesCheckBox.Location = New System.Drawing.Point(601, 75)
-        Me.ScanDirectoriesCheckBox.Name = "cbGlobalIsDef"
-        Me.ScanDirectoriesCheckBox.Size = New System.Drawing.Size(15, 14)
-        Me.ScanDirectoriesCheckBox.TabIndex = 5
-        Me.ScanDirectoriesCheckBox.UseVisualStyleBackColor = True
+        Me.DirectoryModeCheckBox.AutoSize = True
+        Me.DirectoryModeCheckBox.Location = New System.Drawing.Point(601, 75)
+        Me.DirectoryModeCheckBox.Name = "cbGlobalIsDef"
+        Me.DirectoryModeCheckBox.Size = New System.Drawing.Size(15, 14)
+        Me.DirectoryModeCheckBox.TabIndex = 5
+        Me.DirectoryModeCheckBox.UseVisualStyleBackColor = True
         '
-        'BonusSpinBox
+        'PreferBonusSpinBox
         '
-        Me.BonusSpinBox.Location = New System.Drawing.Point(470, 72)
-        Me.BonusSpinBox.Name = "txtGlobalMaxThreads"
-        Me.BonusSpinBox.Size = New System.Drawing.Size(36, 20)
-        Me.BonusSpinBox.TabIndex = 4
-        Me.BonusSpinBox.Value = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.PreferBonusSpinBox.Location = New System.Drawing.Point(470, 72)
+        Me.PreferBonusSpinBox.Name = "txtGlobalMaxThreads"
+        Me.PreferBonusSpinBox.Size = New System.Drawing.Size(36, 20)
+        Me.PreferBonusSpinBox.TabIndex = 4
+        Me.PreferBonusSpinBox.Value = New Decimal(New Integer() {10, 0, 0, 0})
         '
         'ScanButton
         '
@@ -398,7 +398,7 @@ Partial Class frm_Main
         '
         'SecondaryPanel
         '
-        Me.SecondaryPanel.Controls.Add(Me.ConfirmDeleteCheckBox)
+        Me.SecondaryPanel.Controls.Add(Me.MoveCheckBox)
         Me.SecondaryPanel.Controls.Add(Me.RunButton)
         Me.SecondaryPanel.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.SecondaryPanel.Location = New System.Drawing.Point(0, 526)
@@ -407,15 +407,15 @@ Partial Class frm_Main
         Me.SecondaryPanel.TabIndex = 1
         Me.SecondaryPanel.TipText = Nothing
         '
-        'ConfirmDeleteCheckBox
+        'MoveCheckBox
         '
-        Me.ConfirmDeleteCheckBox.AutoSize = True
-        Me.ConfirmDeleteCheckBox.Location = New System.Drawing.Point(71, 11)
-        Me.ConfirmDeleteCheckBox.Name = "cbThreadNoGUI"
-        Me.ConfirmDeleteCheckBox.Size = New System.Drawing.Size(129, 17)
-        Me.ConfirmDeleteCheckBox.TabIndex = 1
-        Me.ConfirmDeleteCheckBox.Text = "Launch without GUI"
-        Me.ConfirmDeleteCheckBox.UseVisualStyleBackColor = True
+        Me.MoveCheckBox.AutoSize = True
+        Me.MoveCheckBox.Location = New System.Drawing.Point(71, 11)
+        Me.MoveCheckBox.Name = "cbThreadNoGUI"
+        Me.MoveCheckBox.Size = New System.Drawing.Size(129, 17)
+        Me.MoveCheckBox.TabIndex = 1
+        Me.MoveCheckBox.Text = "Launch without GUI"
+        Me.MoveCheckBox.UseVisualStyleBackColor = True
         '
         'RunButton
         '
@@ -445,7 +445,7 @@ Partial Class frm_Main
         '
         'SourceGroupBox
         '
-        Me.SourceGroupBox.Controls.Add(Me.GamesGridView)
+        Me.SourceGroupBox.Controls.Add(Me.MainDataGridView)
         Me.SourceGroupBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SourceGroupBox.Location = New System.Drawing.Point(0, 0)
         Me.SourceGroupBox.Name = "GroupBox1"
@@ -455,66 +455,66 @@ Partial Class frm_Main
         Me.SourceGroupBox.Text = "Threads"
         Me.SourceGroupBox.TipText = Nothing
         '
-        'GamesGridView
+        'MainDataGridView
         '
-        Me.GamesGridView.AllowUserToAddRows = False
-        Me.GamesGridView.AllowUserToDeleteRows = False
-        Me.GamesGridView.AllowUserToResizeRows = False
-        Me.GamesGridView.AutoGenerateColumns = False
-        Me.GamesGridView.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
-        Me.GamesGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.GamesGridView.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
-        Me.GamesGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GamesGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridNameColumn, Me.GridPathColumn, Me.GridSizeColumn, Me.GridTextColumn})
-        Me.GamesGridView.ContextMenuStrip = Me.GridContextMenu
-        Me.GamesGridView.DataSource = Me.GameBindingSource
-        Me.GamesGridView.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GamesGridView.GridColor = System.Drawing.SystemColors.ControlLight
-        Me.GamesGridView.Location = New System.Drawing.Point(3, 16)
-        Me.GamesGridView.Name = "ctlGrid_Threads"
-        Me.GamesGridView.ReadOnly = True
-        Me.GamesGridView.RowHeadersVisible = False
-        Me.GamesGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.GamesGridView.Size = New System.Drawing.Size(411, 388)
-        Me.GamesGridView.TabIndex = 0
+        Me.MainDataGridView.AllowUserToAddRows = False
+        Me.MainDataGridView.AllowUserToDeleteRows = False
+        Me.MainDataGridView.AllowUserToResizeRows = False
+        Me.MainDataGridView.AutoGenerateColumns = False
+        Me.MainDataGridView.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
+        Me.MainDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.MainDataGridView.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
+        Me.MainDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.MainDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GameIdGridColumn, Me.NameGridColumn, Me.RomFilesTextGridColumn, Me.MatchGridColumn})
+        Me.MainDataGridView.ContextMenuStrip = Me.MainContextMenuStrip
+        Me.MainDataGridView.DataSource = Me.GameBindingSource
+        Me.MainDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainDataGridView.GridColor = System.Drawing.SystemColors.ControlLight
+        Me.MainDataGridView.Location = New System.Drawing.Point(3, 16)
+        Me.MainDataGridView.Name = "ctlGrid_Threads"
+        Me.MainDataGridView.ReadOnly = True
+        Me.MainDataGridView.RowHeadersVisible = False
+        Me.MainDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.MainDataGridView.Size = New System.Drawing.Size(411, 388)
+        Me.MainDataGridView.TabIndex = 0
         '
-        'GridNameColumn
+        'GameIdGridColumn
         '
-        Me.GridNameColumn.DataPropertyName = "ThreadID"
-        Me.GridNameColumn.HeaderText = "#"
-        Me.GridNameColumn.Name = "ThreadID"
-        Me.GridNameColumn.ReadOnly = True
-        Me.GridNameColumn.Width = 40
+        Me.GameIdGridColumn.DataPropertyName = "ThreadID"
+        Me.GameIdGridColumn.HeaderText = "#"
+        Me.GameIdGridColumn.Name = "ThreadID"
+        Me.GameIdGridColumn.ReadOnly = True
+        Me.GameIdGridColumn.Width = 40
         '
-        'GridPathColumn
+        'NameGridColumn
         '
-        Me.GridPathColumn.DataPropertyName = "Description"
-        Me.GridPathColumn.HeaderText = "Description"
-        Me.GridPathColumn.Name = "NameColumn"
-        Me.GridPathColumn.ReadOnly = True
-        Me.GridPathColumn.Width = 280
+        Me.NameGridColumn.DataPropertyName = "Description"
+        Me.NameGridColumn.HeaderText = "Description"
+        Me.NameGridColumn.Name = "NameColumn"
+        Me.NameGridColumn.ReadOnly = True
+        Me.NameGridColumn.Width = 280
         '
-        'GridSizeColumn
+        'RomFilesTextGridColumn
         '
-        Me.GridSizeColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.GridSizeColumn.DataPropertyName = "ExePath"
-        Me.GridSizeColumn.HeaderText = "ExePath"
-        Me.GridSizeColumn.Name = "ExePath"
-        Me.GridSizeColumn.ReadOnly = True
+        Me.RomFilesTextGridColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.RomFilesTextGridColumn.DataPropertyName = "ExePath"
+        Me.RomFilesTextGridColumn.HeaderText = "ExePath"
+        Me.RomFilesTextGridColumn.Name = "ExePath"
+        Me.RomFilesTextGridColumn.ReadOnly = True
         '
-        'GridTextColumn
+        'MatchGridColumn
         '
-        Me.GridTextColumn.DataPropertyName = "IsDef"
-        Me.GridTextColumn.HeaderText = "IsDef"
-        Me.GridTextColumn.Name = "IsDef"
-        Me.GridTextColumn.ReadOnly = True
-        Me.GridTextColumn.Width = 75
+        Me.MatchGridColumn.DataPropertyName = "IsDef"
+        Me.MatchGridColumn.HeaderText = "IsDef"
+        Me.MatchGridColumn.Name = "IsDef"
+        Me.MatchGridColumn.ReadOnly = True
+        Me.MatchGridColumn.Width = 75
         '
-        'GridContextMenu
+        'MainContextMenuStrip
         '
-        Me.GridContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RemoveMatchMenuItem})
-        Me.GridContextMenu.Name = "ContextMenuStrip1"
-        Me.GridContextMenu.Size = New System.Drawing.Size(174, 26)
+        Me.MainContextMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RemoveMatchMenuItem})
+        Me.MainContextMenuStrip.Name = "ContextMenuStrip1"
+        Me.MainContextMenuStrip.Size = New System.Drawing.Size(174, 26)
         '
         'RemoveMatchMenuItem
         '
@@ -531,7 +531,7 @@ Partial Class frm_Main
         'RomDataSet
         '
         Me.RomDataSet.DataSetName = "NewDataSet"
-        Me.RomDataSet.Tables.AddRange(New System.Data.DataTable() {Me.GameTable, Me.RomTable2, Me.MatchTable, Me.FileTable, Me.ImageTable, Me.RomTable})
+        Me.RomDataSet.Tables.AddRange(New System.Data.DataTable() {Me.GameTable, Me.RomFilesTable, Me.MatchScoresTable, Me.SelectedTable, Me.ImageTable, Me.ChoiceTable})
         '
         'GameTable
         '
@@ -580,10 +580,10 @@ Partial Class frm_Main
         Me.GenreColumn2.Caption = "IsDef"
         Me.GenreColumn2.ColumnName = "IsDef"
         '
-        'RomTable2
+        'RomFilesTable
         '
-        Me.RomTable2.Columns.AddRange(New System.Data.DataColumn() {Me.PublisherColumn, Me.DeveloperColumn, Me.RatingColumn, Me.ReleaseDateColumn, Me.FileColumn, Me.PathColumn2})
-        Me.RomTable2.TableName = "tbl_Platforms"
+        Me.RomFilesTable.Columns.AddRange(New System.Data.DataColumn() {Me.PublisherColumn, Me.DeveloperColumn, Me.RatingColumn, Me.ReleaseDateColumn, Me.FileColumn, Me.PathColumn2})
+        Me.RomFilesTable.TableName = "tbl_Platforms"
         '
         'PublisherColumn
         '
@@ -615,10 +615,10 @@ Partial Class frm_Main
         Me.PathColumn2.DataType = GetType(Boolean)
         Me.PathColumn2.DefaultValue = False
         '
-        'MatchTable
+        'MatchScoresTable
         '
-        Me.MatchTable.Columns.AddRange(New System.Data.DataColumn() {Me.PlatformIdColumn, Me.PlatformNameColumn, Me.RegionColumn, Me.LanguageColumn, Me.FileNameColumn})
-        Me.MatchTable.TableName = "tbl_Roms"
+        Me.MatchScoresTable.Columns.AddRange(New System.Data.DataColumn() {Me.PlatformIdColumn, Me.PlatformNameColumn, Me.RegionColumn, Me.LanguageColumn, Me.FileNameColumn})
+        Me.MatchScoresTable.TableName = "tbl_Roms"
         '
         'PlatformIdColumn
         '
@@ -649,10 +649,10 @@ Partial Class frm_Main
         Me.FileNameColumn.ColumnName = "isOkay"
         Me.FileNameColumn.DataType = GetType(Boolean)
         '
-        'FileTable
+        'SelectedTable
         '
-        Me.FileTable.Columns.AddRange(New System.Data.DataColumn() {Me.FileSizeColumn, Me.FileHashColumn, Me.FileDateColumn})
-        Me.FileTable.TableName = "tbl_Preview"
+        Me.SelectedTable.Columns.AddRange(New System.Data.DataColumn() {Me.FileSizeColumn, Me.FileHashColumn, Me.FileDateColumn})
+        Me.SelectedTable.TableName = "tbl_Preview"
         '
         'FileSizeColumn
         '
@@ -690,10 +690,10 @@ Partial Class frm_Main
         '
         Me.ImageTypeColumn.ColumnName = "FileType"
         '
-        'RomTable
+        'ChoiceTable
         '
-        Me.RomTable.Columns.AddRange(New System.Data.DataColumn() {Me.NameColumn, Me.SizeColumn2, Me.DateColumn, Me.IdColumn})
-        Me.RomTable.TableName = "tbl_Selection"
+        Me.ChoiceTable.Columns.AddRange(New System.Data.DataColumn() {Me.NameColumn, Me.SizeColumn2, Me.DateColumn, Me.IdColumn})
+        Me.ChoiceTable.TableName = "tbl_Selection"
         '
         'NameColumn
         '
@@ -731,7 +731,7 @@ Partial Class frm_Main
         '
         Me.ToolPanel.Controls.Add(Me.ListPanel)
         Me.ToolPanel.Controls.Add(Me.MainSplitter2)
-        Me.ToolPanel.Controls.Add(Me.ExtraOptionsGroupCheckBox)
+        Me.ToolPanel.Controls.Add(Me.MainRightPreviewGroupBox)
         Me.ToolPanel.Controls.Add(Me.OptionsGroupBox)
         Me.ToolPanel.Dock = System.Windows.Forms.DockStyle.Right
         Me.ToolPanel.Location = New System.Drawing.Point(422, 0)
@@ -743,14 +743,14 @@ Partial Class frm_Main
         '
         'ListPanel
         '
-        Me.ListPanel.Controls.Add(Me.AutoScanCheckBox)
-        Me.ListPanel.Controls.Add(Me.AutoMoveCheckBox)
+        Me.ListPanel.Controls.Add(Me.AutoScrollBestMatchCheckBox)
+        Me.ListPanel.Controls.Add(Me.AutoSaveCheckBox)
         Me.ListPanel.Controls.Add(Me.ProgressLabel)
         Me.ListPanel.Controls.Add(Me.ClearSelectionButton)
         Me.ListPanel.Controls.Add(Me.HeaderLabel)
         Me.ListPanel.Controls.Add(Me.SaveButton)
         Me.ListPanel.Controls.Add(Me.FilterTextBox)
-        Me.ListPanel.Controls.Add(Me.RomGrid)
+        Me.ListPanel.Controls.Add(Me.ChoiceDataGridView)
         Me.ListPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListPanel.Location = New System.Drawing.Point(0, 132)
         Me.ListPanel.Margin = New System.Windows.Forms.Padding(0)
@@ -759,32 +759,32 @@ Partial Class frm_Main
         Me.ListPanel.TabIndex = 3
         Me.ListPanel.TipText = Nothing
         '
-        'AutoScanCheckBox
+        'AutoScrollBestMatchCheckBox
         '
-        Me.AutoScanCheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.AutoScanCheckBox.AutoSize = True
-        Me.AutoScanCheckBox.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.AutoScanCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.AutoScanCheckBox.ForeColor = System.Drawing.SystemColors.HighlightText
-        Me.AutoScanCheckBox.Location = New System.Drawing.Point(226, 6)
-        Me.AutoScanCheckBox.Name = "cbThreadPics"
-        Me.AutoScanCheckBox.Size = New System.Drawing.Size(182, 17)
-        Me.AutoScanCheckBox.TabIndex = 5
-        Me.AutoScanCheckBox.Text = "Print bunny matrix to log (true/false)"
-        Me.AutoScanCheckBox.UseVisualStyleBackColor = False
+        Me.AutoScrollBestMatchCheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AutoScrollBestMatchCheckBox.AutoSize = True
+        Me.AutoScrollBestMatchCheckBox.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.AutoScrollBestMatchCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.AutoScrollBestMatchCheckBox.ForeColor = System.Drawing.SystemColors.HighlightText
+        Me.AutoScrollBestMatchCheckBox.Location = New System.Drawing.Point(226, 6)
+        Me.AutoScrollBestMatchCheckBox.Name = "cbThreadPics"
+        Me.AutoScrollBestMatchCheckBox.Size = New System.Drawing.Size(182, 17)
+        Me.AutoScrollBestMatchCheckBox.TabIndex = 5
+        Me.AutoScrollBestMatchCheckBox.Text = "Print bunny matrix to log (true/false)"
+        Me.AutoScrollBestMatchCheckBox.UseVisualStyleBackColor = False
         '
-        'AutoMoveCheckBox
+        'AutoSaveCheckBox
         '
-        Me.AutoMoveCheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.AutoMoveCheckBox.AutoSize = True
-        Me.AutoMoveCheckBox.Checked = True
-        Me.AutoMoveCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.AutoMoveCheckBox.Location = New System.Drawing.Point(338, 98)
-        Me.AutoMoveCheckBox.Name = "cbThreadSkipDL"
-        Me.AutoMoveCheckBox.Size = New System.Drawing.Size(71, 17)
-        Me.AutoMoveCheckBox.TabIndex = 5
-        Me.AutoMoveCheckBox.Text = "Skipping"
-        Me.AutoMoveCheckBox.UseVisualStyleBackColor = True
+        Me.AutoSaveCheckBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AutoSaveCheckBox.AutoSize = True
+        Me.AutoSaveCheckBox.Checked = True
+        Me.AutoSaveCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.AutoSaveCheckBox.Location = New System.Drawing.Point(338, 98)
+        Me.AutoSaveCheckBox.Name = "cbThreadSkipDL"
+        Me.AutoSaveCheckBox.Size = New System.Drawing.Size(71, 17)
+        Me.AutoSaveCheckBox.TabIndex = 5
+        Me.AutoSaveCheckBox.Text = "Skipping"
+        Me.AutoSaveCheckBox.UseVisualStyleBackColor = True
         '
         'ProgressLabel
         '
@@ -851,59 +851,59 @@ Partial Class frm_Main
         Me.FilterTextBox.TabIndex = 1
         Me.FilterTextBox.TipText = "Selected Thread Description"
         '
-        'RomGrid
+        'ChoiceDataGridView
         '
-        Me.RomGrid.AllowUserToAddRows = False
-        Me.RomGrid.AllowUserToDeleteRows = False
-        Me.RomGrid.AllowUserToResizeRows = False
-        Me.RomGrid.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.ChoiceDataGridView.AllowUserToAddRows = False
+        Me.ChoiceDataGridView.AllowUserToDeleteRows = False
+        Me.ChoiceDataGridView.AllowUserToResizeRows = False
+        Me.ChoiceDataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.RomGrid.AutoGenerateColumns = False
-        Me.RomGrid.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
-        Me.RomGrid.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.RomGrid.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
-        Me.RomGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.RomGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SelectColumn, Me.GenreColumn, Me.SortColumn})
-        Me.RomGrid.DataSource = Me.FilterBindingSource
-        Me.RomGrid.GridColor = System.Drawing.SystemColors.ControlLight
-        Me.RomGrid.Location = New System.Drawing.Point(4, 50)
-        Me.RomGrid.Name = "ctlDG_ThreadUpdate"
-        Me.RomGrid.RowHeadersVisible = False
-        Me.RomGrid.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.RomGrid.Size = New System.Drawing.Size(405, 41)
-        Me.RomGrid.TabIndex = 3
+        Me.ChoiceDataGridView.AutoGenerateColumns = False
+        Me.ChoiceDataGridView.BackgroundColor = System.Drawing.SystemColors.ControlLightLight
+        Me.ChoiceDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ChoiceDataGridView.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
+        Me.ChoiceDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ChoiceDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ChoiceUseGridColumn, Me.ChoiceNameGridColumn, Me.ChoiceMatchGridColumn})
+        Me.ChoiceDataGridView.DataSource = Me.ChoiceBindingSource
+        Me.ChoiceDataGridView.GridColor = System.Drawing.SystemColors.ControlLight
+        Me.ChoiceDataGridView.Location = New System.Drawing.Point(4, 50)
+        Me.ChoiceDataGridView.Name = "ctlDG_ThreadUpdate"
+        Me.ChoiceDataGridView.RowHeadersVisible = False
+        Me.ChoiceDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.ChoiceDataGridView.Size = New System.Drawing.Size(405, 41)
+        Me.ChoiceDataGridView.TabIndex = 3
         '
-        'SelectColumn
+        'ChoiceUseGridColumn
         '
-        Me.SelectColumn.DataPropertyName = "HasZipBias"
-        Me.SelectColumn.HeaderText = "Use"
-        Me.SelectColumn.Name = "cbGridChk"
-        Me.SelectColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.SelectColumn.Width = 40
+        Me.ChoiceUseGridColumn.DataPropertyName = "HasZipBias"
+        Me.ChoiceUseGridColumn.HeaderText = "Use"
+        Me.ChoiceUseGridColumn.Name = "cbGridChk"
+        Me.ChoiceUseGridColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.ChoiceUseGridColumn.Width = 40
         '
-        'GenreColumn
+        'ChoiceNameGridColumn
         '
-        Me.GenreColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.GenreColumn.DataPropertyName = "Descr"
-        Me.GenreColumn.HeaderText = "Platform"
-        Me.GenreColumn.Name = "PlatTitleColumn"
-        Me.GenreColumn.ReadOnly = True
+        Me.ChoiceNameGridColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.ChoiceNameGridColumn.DataPropertyName = "Descr"
+        Me.ChoiceNameGridColumn.HeaderText = "Platform"
+        Me.ChoiceNameGridColumn.Name = "PlatTitleColumn"
+        Me.ChoiceNameGridColumn.ReadOnly = True
         '
-        'SortColumn
+        'ChoiceMatchGridColumn
         '
-        Me.SortColumn.DataPropertyName = "GlobalEmuPath"
-        Me.SortColumn.HeaderText = "IsDef"
-        Me.SortColumn.Name = "PlatIdxColumn"
-        Me.SortColumn.ReadOnly = True
-        Me.SortColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.SortColumn.Width = 50
+        Me.ChoiceMatchGridColumn.DataPropertyName = "GlobalEmuPath"
+        Me.ChoiceMatchGridColumn.HeaderText = "IsDef"
+        Me.ChoiceMatchGridColumn.Name = "PlatIdxColumn"
+        Me.ChoiceMatchGridColumn.ReadOnly = True
+        Me.ChoiceMatchGridColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.ChoiceMatchGridColumn.Width = 50
         '
-        'FilterBindingSource
+        'ChoiceBindingSource
         '
-        Me.FilterBindingSource.DataSource = Me.RomDataSet
-        Me.FilterBindingSource.DataMember = "tbl_Platforms"
-        Me.FilterBindingSource.Sort = ""
+        Me.ChoiceBindingSource.DataSource = Me.RomDataSet
+        Me.ChoiceBindingSource.DataMember = "tbl_Platforms"
+        Me.ChoiceBindingSource.Sort = ""
         '
         'MainSplitter2
         '
@@ -916,20 +916,20 @@ Partial Class frm_Main
         Me.MainSplitter2.TabStop = False
         Me.MainSplitter2.TipText = Nothing
         '
-        'ExtraOptionsGroupCheckBox
+        'MainRightPreviewGroupBox
         '
-        Me.ExtraOptionsGroupCheckBox.Checked = True
-        Me.ExtraOptionsGroupCheckBox.Controls.Add(Me.DetailPanel)
-        Me.ExtraOptionsGroupCheckBox.Controls.Add(Me.StatusPanel)
-        Me.ExtraOptionsGroupCheckBox.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.ExtraOptionsGroupCheckBox.Location = New System.Drawing.Point(0, 256)
-        Me.ExtraOptionsGroupCheckBox.MinimumSize = New System.Drawing.Size(0, 18)
-        Me.ExtraOptionsGroupCheckBox.Name = "ctlGrpBox_ThreadFileDL"
-        Me.ExtraOptionsGroupCheckBox.Size = New System.Drawing.Size(412, 151)
-        Me.ExtraOptionsGroupCheckBox.TabIndex = 2
-        Me.ExtraOptionsGroupCheckBox.TabStop = False
-        Me.ExtraOptionsGroupCheckBox.Text = "File Downloads (Rom Thumbnails)"
-        Me.ExtraOptionsGroupCheckBox.TipText = Nothing
+        Me.MainRightPreviewGroupBox.Checked = True
+        Me.MainRightPreviewGroupBox.Controls.Add(Me.DetailPanel)
+        Me.MainRightPreviewGroupBox.Controls.Add(Me.StatusPanel)
+        Me.MainRightPreviewGroupBox.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.MainRightPreviewGroupBox.Location = New System.Drawing.Point(0, 256)
+        Me.MainRightPreviewGroupBox.MinimumSize = New System.Drawing.Size(0, 18)
+        Me.MainRightPreviewGroupBox.Name = "ctlGrpBox_ThreadFileDL"
+        Me.MainRightPreviewGroupBox.Size = New System.Drawing.Size(412, 151)
+        Me.MainRightPreviewGroupBox.TabIndex = 2
+        Me.MainRightPreviewGroupBox.TabStop = False
+        Me.MainRightPreviewGroupBox.Text = "File Downloads (Rom Thumbnails)"
+        Me.MainRightPreviewGroupBox.TipText = Nothing
         '
         'DetailPanel
         '
@@ -955,7 +955,7 @@ Partial Class frm_Main
         '
         'StatusPanel
         '
-        Me.StatusPanel.Controls.Add(Me.DelaySpinBox)
+        Me.StatusPanel.Controls.Add(Me.PreviewLimitSpinBox)
         Me.StatusPanel.Controls.Add(Me.FileCountLabel)
         Me.StatusPanel.Controls.Add(Me.SummaryLabel)
         Me.StatusPanel.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -965,14 +965,14 @@ Partial Class frm_Main
         Me.StatusPanel.TabIndex = 1
         Me.StatusPanel.TipText = Nothing
         '
-        'DelaySpinBox
+        'PreviewLimitSpinBox
         '
-        Me.DelaySpinBox.Location = New System.Drawing.Point(76, 1)
-        Me.DelaySpinBox.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
-        Me.DelaySpinBox.Name = "txtThreadBoxArt"
-        Me.DelaySpinBox.Size = New System.Drawing.Size(51, 20)
-        Me.DelaySpinBox.TabIndex = 1
-        Me.DelaySpinBox.Value = New Decimal(New Integer() {1024, 0, 0, 0})
+        Me.PreviewLimitSpinBox.Location = New System.Drawing.Point(76, 1)
+        Me.PreviewLimitSpinBox.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.PreviewLimitSpinBox.Name = "txtThreadBoxArt"
+        Me.PreviewLimitSpinBox.Size = New System.Drawing.Size(51, 20)
+        Me.PreviewLimitSpinBox.TabIndex = 1
+        Me.PreviewLimitSpinBox.Value = New Decimal(New Integer() {1024, 0, 0, 0})
         '
         'FileCountLabel
         '
@@ -1219,10 +1219,10 @@ Partial Class frm_Main
         Me.AboutMenuItem.Size = New System.Drawing.Size(107, 22)
         Me.AboutMenuItem.Text = "About MKNetLib"
         '
-        'FileBindingSource
+        'RomFilesBindingSource
         '
-        Me.FileBindingSource.DataSource = Me.RomDataSet
-        Me.FileBindingSource.DataMember = "tbl_Platforms"
+        Me.RomFilesBindingSource.DataSource = Me.RomDataSet
+        Me.RomFilesBindingSource.DataMember = "tbl_Platforms"
         '
         'frm_Main
         '
@@ -1239,36 +1239,36 @@ Partial Class frm_Main
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.MainPanel.ResumeLayout(False)
         Me.MainPanel.PerformLayout()
-        CType(Me.BonusSpinBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PreferBonusSpinBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SecondaryPanel.ResumeLayout(False)
         Me.SecondaryPanel.PerformLayout()
         Me.ListPanel2.ResumeLayout(False)
         Me.SourceGroupBox.ResumeLayout(False)
-        CType(Me.GamesGridView, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GridContextMenu.ResumeLayout(False)
+        CType(Me.MainDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.MainContextMenuStrip.ResumeLayout(False)
         CType(Me.GameBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.RomDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GameTable, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.RomTable2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MatchTable, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FileTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RomFilesTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MatchScoresTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SelectedTable, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ImageTable, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.RomTable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ChoiceTable, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ToolPanel.ResumeLayout(False)
         Me.ListPanel.ResumeLayout(False)
         Me.ListPanel.PerformLayout()
-        CType(Me.RomGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FilterBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ExtraOptionsGroupCheckBox.ResumeLayout(False)
+        CType(Me.ChoiceDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ChoiceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.MainRightPreviewGroupBox.ResumeLayout(False)
         Me.DetailPanel.ResumeLayout(False)
         CType(Me.PreviewPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.StatusPanel.ResumeLayout(False)
-        CType(Me.DelaySpinBox, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PreviewLimitSpinBox, System.ComponentModel.ISupportInitialize).EndInit()
         Me.OptionsGroupBox.ResumeLayout(False)
         Me.OptionsGroupBox.PerformLayout()
         Me.MainMenuStrip.ResumeLayout(False)
         Me.MainMenuStrip.PerformLayout()
-        CType(Me.FileBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RomFilesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -21,7 +21,7 @@ Partial Class frm_Main
     Friend WithEvents CrcColumn As System.Data.DataColumn
     Friend WithEvents DescriptionColumn As System.Data.DataColumn
     Friend WithEvents YearColumn As System.Data.DataColumn
-    Friend WithEvents GamesGridView As MKNetLib.ctl_MKDataGridView
+    Friend WithEvents MainDataGridView As MKNetLib.ctl_MKDataGridView
     Friend WithEvents OpenDestinationDirectoryButton As MKNetLib.ctl_MKButton
     Friend WithEvents OpenSourceDirectoryButton As MKNetLib.ctl_MKButton
     Friend WithEvents DestinationPathTextBox As MKNetLib.ctl_MKTextBox
@@ -41,29 +41,29 @@ Partial Class frm_Main
     Friend WithEvents ThresholdLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents ThumbnailColumn As System.Data.DataColumn
     Friend WithEvents GenreColumn2 As System.Data.DataColumn
-    Friend WithEvents RomTable2 As System.Data.DataTable
+    Friend WithEvents RomFilesTable As System.Data.DataTable
     Friend WithEvents PublisherColumn As System.Data.DataColumn
     Friend WithEvents DeveloperColumn As System.Data.DataColumn
     Friend WithEvents RatingColumn As System.Data.DataColumn
     Friend WithEvents ReleaseDateColumn As System.Data.DataColumn
-    Friend WithEvents MatchTable As System.Data.DataTable
+    Friend WithEvents MatchScoresTable As System.Data.DataTable
     Friend WithEvents PlatformIdColumn As System.Data.DataColumn
     Friend WithEvents PlatformNameColumn As System.Data.DataColumn
     Friend WithEvents RegionColumn As System.Data.DataColumn
     Friend WithEvents LanguageColumn As System.Data.DataColumn
     Friend WithEvents FileNameColumn As System.Data.DataColumn
-    Friend WithEvents FileTable As System.Data.DataTable
+    Friend WithEvents SelectedTable As System.Data.DataTable
     Friend WithEvents FileSizeColumn As System.Data.DataColumn
     Friend WithEvents FileHashColumn As System.Data.DataColumn
     Friend WithEvents FileDateColumn As System.Data.DataColumn
-    Friend WithEvents FileBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents RomFilesBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ImageTable As System.Data.DataTable
     Friend WithEvents ImagePathColumn As System.Data.DataColumn
     Friend WithEvents ImageTypeColumn As System.Data.DataColumn
     Friend WithEvents LoadMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GridNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents GridPathColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents GridSizeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GameIdGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NameGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RomFilesTextGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class
 End Namespace

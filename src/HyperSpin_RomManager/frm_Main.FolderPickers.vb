@@ -9,7 +9,7 @@ Partial Public NotInheritable Class frm_Main
     ''' Every field here is declared WithEvents so Handles clauses can bind to it. Dropping the
     ''' keyword breaks any handler that names that control.
     ''' </summary>
-    Friend WithEvents GridTextColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MatchGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SearchTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents PathTextBox2 As MKNetLib.ctl_MKTextBox
     Friend WithEvents NameTextBox As MKNetLib.ctl_MKTextBox
@@ -22,13 +22,13 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents SizeLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents DateLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents PathLabel2 As MKNetLib.ctl_MKLabel
-    Friend WithEvents RomTable As System.Data.DataTable
+    Friend WithEvents ChoiceTable As System.Data.DataTable
     Friend WithEvents NameColumn As System.Data.DataColumn
     Friend WithEvents SizeColumn2 As System.Data.DataColumn
     Friend WithEvents DateColumn As System.Data.DataColumn
-    Friend WithEvents RomGrid As MKNetLib.ctl_MKDataGridView
+    Friend WithEvents ChoiceDataGridView As MKNetLib.ctl_MKDataGridView
     Friend WithEvents ProgressLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents FilterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ChoiceBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents IdColumn As System.Data.DataColumn
     Friend WithEvents SaveButton As MKNetLib.ctl_MKButton
     Friend WithEvents RunButton As MKNetLib.ctl_MKButton
@@ -38,29 +38,29 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents PathColumn2 As System.Data.DataColumn
     Friend WithEvents ClearSelectionButton As MKNetLib.ctl_MKButton
     Friend WithEvents VersionLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents BonusSpinBox As MKNetLib.ctl_MKSpinBox
-    Friend WithEvents AutoMoveCheckBox As MKNetLib.ctl_MKCheckBox
-    Friend WithEvents ExtraOptionsGroupCheckBox As MKNetLib.ctl_MKGroupCheckBox
+    Friend WithEvents PreferBonusSpinBox As MKNetLib.ctl_MKSpinBox
+    Friend WithEvents AutoSaveCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents MainRightPreviewGroupBox As MKNetLib.ctl_MKGroupCheckBox
     Friend WithEvents MainSplitter2 As MKNetLib.ctl_MKSplitter
     Friend WithEvents ToolPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents ListPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents DetailPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents PreviewPictureBox As MKNetLib.ctl_MKPictureBox
     Friend WithEvents StatusPanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents DelaySpinBox As MKNetLib.ctl_MKSpinBox
+    Friend WithEvents PreviewLimitSpinBox As MKNetLib.ctl_MKSpinBox
     Friend WithEvents FileCountLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents SummaryLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents GridContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MainContextMenuStrip As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents RemoveMatchMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ScanDirectoriesCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents DirectoryModeCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents NoteLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents SelectColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents GenreColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents SortColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents AutoScanCheckBox As MKNetLib.ctl_MKCheckBox
-    Friend WithEvents RecursiveCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents ChoiceUseGridColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents ChoiceNameGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ChoiceMatchGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AutoScrollBestMatchCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents OnlyKeepBestMatchCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents ErrorLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents ConfirmDeleteCheckBox As MKNetLib.ctl_MKCheckBox
+    Friend WithEvents MoveCheckBox As MKNetLib.ctl_MKCheckBox
 
 
 #Region "OpenAdd Datafile and Folder"

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class frm_Main
             Return
         End Try
         Dim foundItems As New ArrayList
-        If (Not Me.ScanDirectoriesCheckBox.Checked) Then
+        If (Not Me.DirectoryModeCheckBox.Checked) Then
             ' FileSystemObjects auflisten
             If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.FileListTextBox.Text)) Then
                 ' Alle Dateien durchsuchen
@@ -66,27 +66,27 @@ Partial Public NotInheritable Class frm_Main
         End If
         Dim progress As New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Lade Vorhandene Dateien...", 0, foundItems.Count, False)
         progress.Start()
-        If (Not Me.ScanDirectoriesCheckBox.Checked) Then
+        If (Not Me.DirectoryModeCheckBox.Checked) Then
             ' Each entry is cast to FileInfo, so everything added in file mode must be a FileInfo.
             For Each foundFile As FileInfo In foundItems
                 progress.IncreaseCurrentValue(1)
-                If (FileBindingSource.Find("GlobalHSPath", foundFile.FullName) = -1) Then
-                    Dim newRow As DataRow = Me.RomTable2.NewRow()
+                If (RomFilesBindingSource.Find("GlobalHSPath", foundFile.FullName) = -1) Then
+                    Dim newRow As DataRow = Me.RomFilesTable.NewRow()
                     newRow("GlobalHSPath") = foundFile.FullName
                     newRow("Descr") = System.IO.Path.GetFileName(foundFile.Name)
                     newRow("HSAlterPath") = System.IO.Path.GetFileNameWithoutExtension(foundFile.FullName)
-                    Me.RomTable2.Rows.Add(newRow)
+                    Me.RomFilesTable.Rows.Add(newRow)
                 End If
             Next
         Else
             For Each foundDirectory As DirectoryInfo In foundItems
                 progress.IncreaseCurrentValue(1)
-                If (FileBindingSource.Find("GlobalHSPath", foundDirectory.FullName) = -1) Then
-                    Dim newRow As DataRow = Me.RomTable2.NewRow()
+                If (RomFilesBindingSource.Find("GlobalHSPath", foundDirectory.FullName) = -1) Then
+                    Dim newRow As DataRow = Me.RomFilesTable.NewRow()
                     newRow("GlobalHSPath") = foundDirectory.FullName
                     newRow("Descr") = foundDirectory.Name
                     newRow("HSAlterPath") = foundDirectory.Name
-                    Me.RomTable2.Rows.Add(newRow)
+                    Me.RomFilesTable.Rows.Add(newRow)
                 End If
             Next
         End If
@@ -98,9 +98,9 @@ Partial Public NotInheritable Class frm_Main
         ' Empty text splits into a single empty string; empty words are skipped below, so an
         ' empty bonus list gives no bonus. Words are trimmed, so "a, b" also finds "b".
         Dim bonusWords() As String = Me.BonusWordsTextBox.Text.Split(","c)
-        Dim bonusValue As Integer = Convert.ToInt32(Me.BonusSpinBox.Value)
+        Dim bonusValue As Integer = Convert.ToInt32(Me.PreferBonusSpinBox.Value)
         ' Liste von allen Dateinamen aufbauen
-        Dim romNames() As String = (From row As DataRow In Me.RomTable2.Rows Select CStr(row.Item("HSAlterPath"))).ToArray
+        Dim romNames() As String = (From row As DataRow In Me.RomFilesTable.Rows Select CStr(row.Item("HSAlterPath"))).ToArray
         Dim romNameList As New List(Of String)
         romNameList.AddRange(romNames)
 
@@ -138,16 +138,16 @@ Partial Public NotInheritable Class frm_Main
 
                 ' Quotes and brackets are stripped from the name before it goes into the filter
                 ' text. When several ROMs share the name, only the first row found is used.
-                Dim matchingRoms() As DataRow = Me.RomTable2.Select("HSAlterPath = '" & candidate.Replace("'", "").Replace("[", "(").Replace("]", ")").Replace("(", "").Replace(")", "").Replace("[", "") & "'")
+                Dim matchingRoms() As DataRow = Me.RomFilesTable.Select("HSAlterPath = '" & candidate.Replace("'", "").Replace("[", "(").Replace("]", ")").Replace("(", "").Replace(")", "").Replace("[", "") & "'")
                 If matchingRoms.Length > 0 Then
-                    Dim matchRow As DataRow = Me.MatchTable.NewRow()
+                    Dim matchRow As DataRow = Me.MatchScoresTable.NewRow()
                     matchRow("PlatformID") = matchingRoms(0).Item("PlatformID")
                     matchRow("ThreadID") = gameRow.Item("ThreadID")
                     ' The value is zero-padded to four digits, so 86 becomes "0086".
                     ' Convert.ToInt32 reads it back as a number in the second pass.
                     matchRow("Path") = accuracy.ToString("0000")
                     matchRow("isOkay") = False
-                    Me.MatchTable.Rows.Add(matchRow)
+                    Me.MatchScoresTable.Rows.Add(matchRow)
                     ' The best candidate is picked by raw similarity, not by the bonus-adjusted
                     ' accuracy, so bonus words change the stored accuracy but not this choice. On
                     ' a tie, the first candidate is kept.
@@ -160,25 +160,25 @@ Partial Public NotInheritable Class frm_Main
                 End If
             Next
 
-            ' In recursive mode, assignment waits for the second pass below. Otherwise a game with
-            ' no candidate keeps its previous ROM columns.
-            If Me.RecursiveCheckBox.Checked OrElse bestRomId = 0 Then
+            ' With only the best match kept, assignment waits for the second pass below. Otherwise a
+            ' game with no candidate keeps its previous ROM columns.
+            If Me.OnlyKeepBestMatchCheckBox.Checked OrElse bestRomId = 0 Then
                 Continue For
             End If
 
-            Dim fileRow As DataRow = Me.FileTable.NewRow()
+            Dim fileRow As DataRow = Me.SelectedTable.NewRow()
             fileRow("ThreadID") = gameRow.Item("ThreadID")
             fileRow("PlatformID") = bestRomId
-            Me.FileTable.Rows.Add(fileRow)
+            Me.SelectedTable.Rows.Add(fileRow)
             gameRow.Item("ExePath") = bestRomName
             gameRow.Item("IsDef") = bestAccuracy
         Next
         progress.Close()
 
-        If (Me.RecursiveCheckBox.Checked) Then
-            progress = New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Entferne nicht gefundene Texturen!", 0, Me.RomTable2.Rows.Count, False)
+        If (Me.OnlyKeepBestMatchCheckBox.Checked) Then
+            progress = New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Entferne nicht gefundene Texturen!", 0, Me.RomFilesTable.Rows.Count, False)
             progress.Start()
-            For Each romRow As DataRow In Me.RomTable2.Rows
+            For Each romRow As DataRow In Me.RomFilesTable.Rows
                 progress.IncreaseCurrentValue(1)
                 ' A null Rom ID is treated as 0.
                 Dim textureRows() As DataRow = Me.RomDataSet.Tables("tbl_Roms").Select("PlatformID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("PlatformID"), 0))
@@ -217,7 +217,7 @@ Partial Public NotInheritable Class frm_Main
                 Dim bestValue As Integer = 0
                 Dim bestAccuracy As String = ""
                 Dim bestRomName As String = ""
-                For Each matchRow As DataRow In Me.MatchTable.Select("ThreadID = " & gameRow.Item("ThreadID"))
+                For Each matchRow As DataRow In Me.MatchScoresTable.Select("ThreadID = " & gameRow.Item("ThreadID"))
                     If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(matchRow.Item("Path"))) Then
                         Continue For
                     End If
@@ -231,17 +231,17 @@ Partial Public NotInheritable Class frm_Main
                     bestValue = currentValue
                     bestRomId = CInt(matchRow.Item("PlatformID"))
                     bestAccuracy = matchRow.Item("Path")
-                    Dim romRows() As DataRow = Me.RomTable2.Select("PlatformID = " & matchRow.Item("PlatformID"))
+                    Dim romRows() As DataRow = Me.RomFilesTable.Select("PlatformID = " & matchRow.Item("PlatformID"))
                     If (romRows.Length = 0) Then
                         Continue For
                     End If
                     bestRomName = romRows(0).Item("Descr")
                 Next
                 If bestRomId <> 0 Then
-                    Dim newRow As DataRow = Me.FileTable.NewRow()
+                    Dim newRow As DataRow = Me.SelectedTable.NewRow()
                     newRow("ThreadID") = gameRow.Item("ThreadID")
                     newRow("PlatformID") = bestRomId
-                    Me.FileTable.Rows.Add(newRow)
+                    Me.SelectedTable.Rows.Add(newRow)
                     gameRow.Item("ExePath") = bestRomName
                     gameRow.Item("IsDef") = bestAccuracy
                 End If

@@ -9,50 +9,50 @@ Partial Public NotInheritable Class frm_Main
         ' Cleared first so the previous entry's image never stays up when this one has no path, an
         ' unlisted extension or is too large.
         Me.PreviewPictureBox.ImageLocation = ""
-        If Me.FilterBindingSource.Current Is Nothing OrElse _
-           MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.FilterBindingSource.Current(StringTable.ReadPackedString(3397))) Then Exit Sub
+        If Me.ChoiceBindingSource.Current Is Nothing OrElse _
+           MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.ChoiceBindingSource.Current(StringTable.ReadPackedString(3397))) Then Exit Sub
         Try
-            Dim ext As String = IO.Path.GetExtension(CStr(Me.FilterBindingSource.Current(StringTable.ReadPackedString(3397)))).ToLower
+            Dim ext As String = IO.Path.GetExtension(CStr(Me.ChoiceBindingSource.Current(StringTable.ReadPackedString(3397)))).ToLower
             Select Case ext
                 Case StringTable.ReadPackedString(8759), StringTable.ReadPackedString(8768), StringTable.ReadPackedString(8777), StringTable.ReadPackedString(8786)
-                    Dim fi As New FileInfo(CStr(Me.FilterBindingSource.Current(StringTable.ReadPackedString(3397))))
+                    Dim fi As New FileInfo(CStr(Me.ChoiceBindingSource.Current(StringTable.ReadPackedString(3397))))
                     ' Integer division truncates before the compare, so the spin box value acts as
                     ' a ceiling in whole KB: with 50, a 51199-byte file (51199 \ 1024 = 50) still
                     ' previews but 51200 bytes does not.
-                    If New Decimal(fi.Length \ 1024) <= Me.DelaySpinBox.Value Then
-                        Me.PreviewPictureBox.ImageLocation = CStr(Me.FilterBindingSource.Current(StringTable.ReadPackedString(3397)))
+                    If New Decimal(fi.Length \ 1024) <= Me.PreviewLimitSpinBox.Value Then
+                        Me.PreviewPictureBox.ImageLocation = CStr(Me.ChoiceBindingSource.Current(StringTable.ReadPackedString(3397)))
                     End If
             End Select
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub OnPreviewCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterBindingSource.CurrentChanged
+    Private Sub OnPreviewCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChoiceBindingSource.CurrentChanged
         ' Always cleared, so turning the preview off still blanks the picture for the new entry.
         Me.PreviewPictureBox.ImageLocation = ""
-        If Me.ExtraOptionsGroupCheckBox.Checked = True Then LoadPreviewImage()
+        If Me.MainRightPreviewGroupBox.Checked = True Then LoadPreviewImage()
     End Sub
 
-    Private Sub OnPreviewToggleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RomGrid.DoubleClick
-        Me.ExtraOptionsGroupCheckBox.Checked = Not Me.ExtraOptionsGroupCheckBox.Checked
+    Private Sub OnPreviewToggleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChoiceDataGridView.DoubleClick
+        Me.MainRightPreviewGroupBox.Checked = Not Me.MainRightPreviewGroupBox.Checked
     End Sub
 
-    Private Sub OnRomGridValidating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GridContextMenu.Opening
+    Private Sub OnRomGridValidating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MainContextMenuStrip.Opening
         ' With no current game the menu is not shown at all.
         If MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.GameBindingSource.Current) Then e.Cancel = True : Exit Sub
-        If Me.GamesGridView.SelectedRows.Count = 1 Then
+        If Me.MainDataGridView.SelectedRows.Count = 1 Then
             Me.RemoveMatchMenuItem.Text = StringTable.ReadPackedString(8795)
         Else
-            Me.RemoveMatchMenuItem.Text = StringTable.ReadPackedString(8838) + Me.GamesGridView.SelectedRows.Count.ToString + StringTable.ReadPackedString(8853)
+            Me.RemoveMatchMenuItem.Text = StringTable.ReadPackedString(8838) + Me.MainDataGridView.SelectedRows.Count.ToString + StringTable.ReadPackedString(8853)
         End If
     End Sub
 
     Private Sub OnDeleteSelectedClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveMatchMenuItem.Click
-        For Each selRow As DataGridViewRow In Me.GamesGridView.SelectedRows
+        For Each selRow As DataGridViewRow In Me.MainDataGridView.SelectedRows
             Dim rowID As Integer
             ' A missing key falls back to 0, and rows matching 0 are then deleted.
             rowID = MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(CallByName(selRow.DataBoundItem, StringTable.ReadPackedString(8888), CallType.Get, StringTable.ReadPackedString(2941)), 0)
-            Dim rows As DataRow() = Me.FileTable.Select(StringTable.ReadPackedString(6732) & rowID.ToString)
+            Dim rows As DataRow() = Me.SelectedTable.Select(StringTable.ReadPackedString(6732) & rowID.ToString)
             For Each row As DataRow In rows
                 ' Delete marks rows as deleted rather than removing them from the collection, so
                 ' looping over the selected array stays valid.
@@ -65,12 +65,12 @@ Partial Public NotInheritable Class frm_Main
         Next
     End Sub
 
-    Private Sub OnConfirmDeleteChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConfirmDeleteCheckBox.CheckedChanged
-        If Me.ConfirmDeleteCheckBox.Checked Then
+    Private Sub OnMoveCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveCheckBox.CheckedChanged
+        If Me.MoveCheckBox.Checked Then
             ' Answering No unchecks the box, which raises this event again, but Checked is then
             ' False so no second prompt appears.
             If MsgBox(StringTable.ReadPackedString(8895), MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then
-                Me.ConfirmDeleteCheckBox.Checked = False
+                Me.MoveCheckBox.Checked = False
             End If
         End If
     End Sub

@@ -53,7 +53,7 @@ Partial Public Class frm_Main
 
         ' Both binding sources move to the newly loaded data set together.
         Me.GameBindingSource.DataSource = RomDataSet
-        Me.FileBindingSource.DataSource = RomDataSet
+        Me.RomFilesBindingSource.DataSource = RomDataSet
 
         ' A missing setting gives an empty text box, not Nothing.
         PathTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
@@ -83,11 +83,11 @@ Partial Public Class frm_Main
         _isInitialized = True
 
         ' reset the filter
-        FilterBindingSource.Filter = ""
+        ChoiceBindingSource.Filter = ""
         FilterTextBox.Text = ""
 
         ' reset all rows
-        For Each row In RomTable2.Rows
+        For Each row In RomFilesTable.Rows
             ' Only non-empty values are cleared, so rows that are already blank are not written to
             ' again.
             If Not (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(row(StringTable.ReadPackedString(3414)))) Then
@@ -111,11 +111,11 @@ Partial Public Class frm_Main
         ' copy the matches to the rows
         Dim selectedIndex As Integer = GameBindingSource.Current(StringTable.ReadPackedString(2941))
         Dim listToCheck() As DataRow =
-            MatchTable.Select(StringTable.ReadPackedString(6732) & selectedIndex.ToString)
+            MatchScoresTable.Select(StringTable.ReadPackedString(6732) & selectedIndex.ToString)
 
         For Each row In listToCheck
             Dim ListsToTabsRows() As DataRow =
-                RomTable2.Select(StringTable.ReadPackedString(6569) & MKNetLib.cls_MKTypeConverter.NZ(Of Integer) _
+                RomFilesTable.Select(StringTable.ReadPackedString(6569) & MKNetLib.cls_MKTypeConverter.NZ(Of Integer) _
                                  (row(StringTable.ReadPackedString(3308)), 0))
             ' Only the first ROM row with that index gets the value. Matches with no ROM row are
             ' skipped.
@@ -126,31 +126,31 @@ Partial Public Class frm_Main
 
         ' check the assigned ones
         Dim listToSelect() As DataRow =
-            FileTable.Select(StringTable.ReadPackedString(6732) & selectedIndex)
+            SelectedTable.Select(StringTable.ReadPackedString(6732) & selectedIndex)
 
         For Each row In listToSelect
             Dim romIndex As Integer = row(StringTable.ReadPackedString(3308))
             Dim romRows() As DataRow =
-                RomTable2.Select(StringTable.ReadPackedString(6569) & romIndex)
+                RomFilesTable.Select(StringTable.ReadPackedString(6569) & romIndex)
             If romRows.Length > 0 Then
                 romRows(0)(StringTable.ReadPackedString(3433)) = True
             End If
         Next
 
-        ' When the grid is sorted by SortColumn, the edge row is picked by sort order. Descending
+        ' When the grid is sorted by ChoiceMatchGridColumn, the edge row is picked by sort order. Descending
         ' goes to the first row and ascending goes to the last.
-        If Not (IsNothing(RomGrid.SortedColumn)) AndAlso RomGrid.SortedColumn Is SortColumn Then
+        If Not (IsNothing(ChoiceDataGridView.SortedColumn)) AndAlso ChoiceDataGridView.SortedColumn Is ChoiceMatchGridColumn Then
             ' move to the edge of the sorted list
-            If (RomGrid.SortOrder =
+            If (ChoiceDataGridView.SortOrder =
                 Windows.Forms.SortOrder.Descending) Then
-                FilterBindingSource.MoveFirst()
+                ChoiceBindingSource.MoveFirst()
 
-            ElseIf (RomGrid.SortOrder =
+            ElseIf (ChoiceDataGridView.SortOrder =
                     Windows.Forms.SortOrder.Ascending) Then
-                FilterBindingSource.MoveLast()
+                ChoiceBindingSource.MoveLast()
             End If
         Else
-            If (AutoScanCheckBox.Checked) Then
+            If (AutoScrollBestMatchCheckBox.Checked) Then
                 Dim maxid As Integer = 0
                 Dim allocate As Integer = 0
 
@@ -171,8 +171,8 @@ Partial Public Class frm_Main
                     ' stays.
                     Try
                         ' the last added maybe
-                        FilterBindingSource.Position =
-                            FilterBindingSource.Find(StringTable.ReadPackedString(3414), _
+                        ChoiceBindingSource.Position =
+                            ChoiceBindingSource.Find(StringTable.ReadPackedString(3414), _
                                                      maxid.ToString(StringTable.ReadPackedString(6517)))
 
                     Catch ex As Exception
@@ -193,7 +193,7 @@ Partial Public Class frm_Main
 
         ' check if the types are all the same
         Dim allowed() As DataRow =
-            RomTable2.Select(StringTable.ReadPackedString(7040))
+            RomFilesTable.Select(StringTable.ReadPackedString(7040))
 
         Dim fileTypeAllowNotMixed As Boolean = False
         Dim fileTypeList As New ArrayList
@@ -238,7 +238,7 @@ Partial Public Class frm_Main
 
         ' apply
         For Each row As DataRow In _
-            FileTable.Select(
+            SelectedTable.Select(
                 StringTable.ReadPackedString(6732) &
                 GameBindingSource.Current(StringTable.ReadPackedString(2941)))
 
@@ -251,11 +251,11 @@ Partial Public Class frm_Main
         ' replace
         For Each row In allowed
             Dim newTN As DataRow =
-                FileTable.NewRow()
+                SelectedTable.NewRow()
             newTN(StringTable.ReadPackedString(2941)) = GameBindingSource.Current(StringTable.ReadPackedString(2941))
             newTN(StringTable.ReadPackedString(3308)) = row(StringTable.ReadPackedString(3308))
 
-            FileTable.Rows.Add(newTN)
+            SelectedTable.Rows.Add(newTN)
         Next
 
         ' With no selection both fields become null. One selection copies that ROM's values.

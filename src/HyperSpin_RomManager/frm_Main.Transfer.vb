@@ -7,7 +7,7 @@ Partial Public Class frm_Main
     Inherits MKNetLib.frm_MKBaseform
 
     Private Sub StartTransfer(sender As System.Object, e As System.EventArgs) Handles RunButton.Click
-        ' Set first so RomTable2 row changes made during the transfer do not start
+        ' Set first so RomFilesTable row changes made during the transfer do not start
         ' HandleRowChanged's refresh; every exit below must clear it again.
         _isInitialized = True
         If Not Directory.Exists(DestinationPathTextBox.Text) Then
@@ -16,7 +16,7 @@ Partial Public Class frm_Main
             Exit Sub
         End If
 
-        Dim res = MsgBox(StringTable.ReadPackedString(7418) & IIf(ConfirmDeleteCheckBox.Checked, StringTable.ReadPackedString(7447), StringTable.ReadPackedString(7456)) & StringTable.ReadPackedString(7465), _
+        Dim res = MsgBox(StringTable.ReadPackedString(7418) & IIf(MoveCheckBox.Checked, StringTable.ReadPackedString(7447), StringTable.ReadPackedString(7456)) & StringTable.ReadPackedString(7465), _
                          MsgBoxStyle.YesNo Or MsgBoxStyle.Question, StringTable.ReadPackedString(7484))
         If res <> vbYes Then
             _isInitialized = False
@@ -26,10 +26,10 @@ Partial Public Class frm_Main
         ' The log file goes under the chosen destination, so the destination must be checked
         ' first.
         LogFileName = DestinationPathTextBox.Text & StringTable.ReadPackedString(7491)
-        AppendLog(StringTable.ReadPackedString(7550) & IIf(ConfirmDeleteCheckBox.Checked, StringTable.ReadPackedString(7575), StringTable.ReadPackedString(7584)) & StringTable.ReadPackedString(7593), True, True, "")
+        AppendLog(StringTable.ReadPackedString(7550) & IIf(MoveCheckBox.Checked, StringTable.ReadPackedString(7575), StringTable.ReadPackedString(7584)) & StringTable.ReadPackedString(7593), True, True, "")
         ' The range runs from 0 to the number of game rows, and each row adds one step, so the bar
         ' fills even when rows are skipped.
-        Dim procBar As New MKNetLib.cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, IIf(Me.ConfirmDeleteCheckBox.Checked, StringTable.ReadPackedString(7612), StringTable.ReadPackedString(7625)) & StringTable.ReadPackedString(7640), 0, GameTable.Rows.Count, False)
+        Dim procBar As New MKNetLib.cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, IIf(Me.MoveCheckBox.Checked, StringTable.ReadPackedString(7612), StringTable.ReadPackedString(7625)) & StringTable.ReadPackedString(7640), 0, GameTable.Rows.Count, False)
         procBar.Start()
         Dim romRootDir = DestinationPathTextBox.Text & StringTable.ReadPackedString(7701)
         ' Holds the remembered overwrite answer for the whole run. None asks for each existing
@@ -39,15 +39,15 @@ Partial Public Class frm_Main
             ' Advanced before any skip, so skipped rules still count.
             procBar.IncreaseCurrentValue(1)
             Dim RuleName As String = rule(StringTable.ReadPackedString(2961)), systemid As Integer = rule(StringTable.ReadPackedString(2941))
-            Dim dbEntry = FileTable.Select(StringTable.ReadPackedString(6732) & systemid.ToString)
+            Dim dbEntry = SelectedTable.Select(StringTable.ReadPackedString(6732) & systemid.ToString)
             If dbEntry.Length = 0 Then
                 AppendLog(StringTable.ReadPackedString(7704) & RuleName, True, True, "")
                 AppendLog(RuleName, False, True, romRootDir & StringTable.ReadPackedString(7731))
                 Continue For
             End If
-            AppendLog(IIf(Me.ConfirmDeleteCheckBox.Checked, StringTable.ReadPackedString(7804), StringTable.ReadPackedString(7819)) & dbEntry.Length.ToString & StringTable.ReadPackedString(7836) & RuleName, True, True, "")
+            AppendLog(IIf(Me.MoveCheckBox.Checked, StringTable.ReadPackedString(7804), StringTable.ReadPackedString(7819)) & dbEntry.Length.ToString & StringTable.ReadPackedString(7836) & RuleName, True, True, "")
             For Each dbelement In dbEntry
-                Dim dbRomData = RomTable2.Select(StringTable.ReadPackedString(6569) & dbelement(StringTable.ReadPackedString(3308)).ToString)
+                Dim dbRomData = RomFilesTable.Select(StringTable.ReadPackedString(6569) & dbelement(StringTable.ReadPackedString(3308)).ToString)
                 ' A nonzero length counts as true, and only the first matching ROM row is used.
                 If dbRomData.Length Then
                     ' The source path is tried as a file first, then as a directory. If it is
@@ -86,7 +86,7 @@ Partial Public Class frm_Main
                         ' A failed move or copy is logged and the loop goes on with the next
                         ' entry, so one bad file does not end the run.
                         Try
-                            If Me.ConfirmDeleteCheckBox.Checked Then
+                            If Me.MoveCheckBox.Checked Then
                                 ' Overwrite is True: an existing target was either confirmed
                                 ' above or skipped before this point.
                                 My.Computer.FileSystem.MoveFile(dbsource, romRootDir & dbVrt, True)
@@ -129,7 +129,7 @@ Partial Public Class frm_Main
                             AppendLog(StringTable.ReadPackedString(8535), True, False, "")
                         End If
                         Try
-                            If Me.ConfirmDeleteCheckBox.Checked Then
+                            If Me.MoveCheckBox.Checked Then
                                 ' The overwrite flag is True, so files already in an existing
                                 ' target folder are replaced.
                                 My.Computer.FileSystem.MoveDirectory(dbsource, dbVrt, True)
@@ -158,13 +158,13 @@ Partial Public Class frm_Main
     Private Sub ApplyFilterText(sender As System.Object, e As System.EventArgs) Handles FilterTextBox.TextChanged
         ' Empty text clears the filter and shows all rows.
         If MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(FilterTextBox.Text) Then
-            FilterBindingSource.Filter = ""
+            ChoiceBindingSource.Filter = ""
         Else
             Try
                 ' The replacements must run in this order, because later ones act on text produced
                 ' by earlier ones. An expression the binding source rejects is ignored, and the
                 ' previous filter stays in place.
-                FilterBindingSource.Filter = StringTable.ReadPackedString(8721) & FilterTextBox.Text.Replace(StringTable.ReadPackedString(6457), StringTable.ReadPackedString(6460)).Replace(StringTable.ReadPackedString(6465), StringTable.ReadPackedString(6468)).Replace(StringTable.ReadPackedString(6479), StringTable.ReadPackedString(6482)).Replace(StringTable.ReadPackedString(6468), StringTable.ReadPackedString(6493)).Replace(StringTable.ReadPackedString(6482), StringTable.ReadPackedString(6500)).Replace(StringTable.ReadPackedString(6507), StringTable.ReadPackedString(6510)) & StringTable.ReadPackedString(8754)
+                ChoiceBindingSource.Filter = StringTable.ReadPackedString(8721) & FilterTextBox.Text.Replace(StringTable.ReadPackedString(6457), StringTable.ReadPackedString(6460)).Replace(StringTable.ReadPackedString(6465), StringTable.ReadPackedString(6468)).Replace(StringTable.ReadPackedString(6479), StringTable.ReadPackedString(6482)).Replace(StringTable.ReadPackedString(6468), StringTable.ReadPackedString(6493)).Replace(StringTable.ReadPackedString(6482), StringTable.ReadPackedString(6500)).Replace(StringTable.ReadPackedString(6507), StringTable.ReadPackedString(6510)) & StringTable.ReadPackedString(8754)
             Catch ex As Exception
                 'do nothing
             End Try
@@ -173,35 +173,35 @@ Partial Public Class frm_Main
     End Sub
 
     Private Sub ResetSelections(sender As System.Object, e As System.EventArgs) Handles ClearSelectionButton.Click
-        For Each row As DataRow In RomTable2.Rows
+        For Each row As DataRow In RomFilesTable.Rows
             ' A null value counts as False. Only rows that are set get written, because each write
-            ' raises RowChanged and can start a refresh when auto move is on.
+            ' raises RowChanged and can start a save when auto save is on.
             If MKNetLib.cls_MKTypeConverter.NZ(Of Boolean)(row.Item(StringTable.ReadPackedString(3433)), False) Then
                 row.Item(StringTable.ReadPackedString(3433)) = False
             End If
         Next
     End Sub
 
-    Private Sub HandleRowChanged(sender As Object, e As System.Data.DataRowChangeEventArgs) Handles RomTable2.RowChanged
+    Private Sub HandleRowChanged(sender As Object, e As System.Data.DataRowChangeEventArgs) Handles RomFilesTable.RowChanged
         ' Skips the refresh while a transfer is running.
         If _isInitialized Then Exit Sub
-        If AutoMoveCheckBox.Checked Then
+        If AutoSaveCheckBox.Checked Then
             RefreshSelectedRoms(Me, New System.EventArgs)
         End If
     End Sub
 
-    Private Sub ToggleExtraOptions(ByRef sender As System.Object) Handles ExtraOptionsGroupCheckBox.CheckedChanged
-        If ExtraOptionsGroupCheckBox.Checked Then
-            For Each itm As Control In ExtraOptionsGroupCheckBox.Controls
+    Private Sub ToggleExtraOptions(ByRef sender As System.Object) Handles MainRightPreviewGroupBox.CheckedChanged
+        If MainRightPreviewGroupBox.Checked Then
+            For Each itm As Control In MainRightPreviewGroupBox.Controls
                 itm.Visible = True
             Next
             ' A size of (0, 0) removes the height limit so the saved height can be restored.
-            ExtraOptionsGroupCheckBox.MaximumSize = New System.Drawing.Size(0, 0)
-            ExtraOptionsGroupCheckBox.Height = Me._currentIndex
+            MainRightPreviewGroupBox.MaximumSize = New System.Drawing.Size(0, 0)
+            MainRightPreviewGroupBox.Height = Me._currentIndex
             Call LoadPreviewImage()
         Else
             ' Checkbox controls stay visible so the collapsed panel still shows its toggles.
-            For Each itm As Control In ExtraOptionsGroupCheckBox.Controls
+            For Each itm As Control In MainRightPreviewGroupBox.Controls
                 If itm.GetType Is GetType(MKNetLib.ctl_MKCheckBox) Then
                     Continue For
                 End If
@@ -209,8 +209,8 @@ Partial Public Class frm_Main
             Next
             ' Saves the expanded height for the next expand before the panel shrinks to its
             ' minimum size.
-            _currentIndex = ExtraOptionsGroupCheckBox.Height
-            ExtraOptionsGroupCheckBox.MaximumSize = ExtraOptionsGroupCheckBox.MinimumSize
+            _currentIndex = MainRightPreviewGroupBox.Height
+            MainRightPreviewGroupBox.MaximumSize = MainRightPreviewGroupBox.MinimumSize
             ' Clears the preview while collapsed; expanding loads it again.
             PreviewPictureBox.ImageLocation = ""
         End If

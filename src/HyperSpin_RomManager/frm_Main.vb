@@ -28,7 +28,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _gameColumn5 As System.Data.DataColumn
     Friend WithEvents _gameColumn6 As System.Data.DataColumn
     Friend WithEvents _gameColumn7 As System.Data.DataColumn
-    Friend WithEvents _mainDataGridView As MKNetLib.ctl_MKDataGridView
     Friend WithEvents _destinationDirectoryTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _sourceDirectoryTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _destinationDirectoryLabel As MKNetLib.ctl_MKLabel
@@ -40,29 +39,21 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _preferredLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _romFilesColumn1 As System.Data.DataColumn
     Friend WithEvents _romFilesColumn2 As System.Data.DataColumn
-    Friend WithEvents _romFilesTable As System.Data.DataTable
     Friend WithEvents _romFilesColumn3 As System.Data.DataColumn
     Friend WithEvents _romFilesColumn4 As System.Data.DataColumn
     Friend WithEvents _romFilesColumn5 As System.Data.DataColumn
     Friend WithEvents _romFilesColumn6 As System.Data.DataColumn
-    Friend WithEvents _matchScoresTable As System.Data.DataTable
     Friend WithEvents _matchScoresColumn1 As System.Data.DataColumn
     Friend WithEvents _matchScoresColumn2 As System.Data.DataColumn
     Friend WithEvents _matchScoresColumn3 As System.Data.DataColumn
     Friend WithEvents _matchScoresColumn4 As System.Data.DataColumn
     Friend WithEvents _matchScoresColumn5 As System.Data.DataColumn
-    Friend WithEvents _selectedTable As System.Data.DataTable
     Friend WithEvents _selectedColumn1 As System.Data.DataColumn
     Friend WithEvents _selectedColumn2 As System.Data.DataColumn
     Friend WithEvents _selectedColumn3 As System.Data.DataColumn
-    Friend WithEvents _romFilesBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _settingsTable As System.Data.DataTable
     Friend WithEvents _settingsColumn1 As System.Data.DataColumn
     Friend WithEvents _settingsColumn2 As System.Data.DataColumn
-    Friend WithEvents _gameIdGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _nameGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _romFilesTextGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _matchGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents _genreTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _yearTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents _manufacturerTextBox As MKNetLib.ctl_MKTextBox
@@ -74,39 +65,24 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _crcLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _descriptionLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _nameLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _choiceTable As System.Data.DataTable
     Friend WithEvents _choiceColumn1 As System.Data.DataColumn
     Friend WithEvents _choiceColumn2 As System.Data.DataColumn
     Friend WithEvents _choiceColumn3 As System.Data.DataColumn
-    Friend WithEvents _choiceDataGridView As MKNetLib.ctl_MKDataGridView
     Friend WithEvents _choiceLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _choiceBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _choiceColumn4 As System.Data.DataColumn
     Friend WithEvents _searchLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _extraColumn1 As System.Data.DataColumn
     Friend WithEvents _extraColumn2 As System.Data.DataColumn
     Friend WithEvents _preferBonusLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _preferBonusSpinBox As MKNetLib.ctl_MKSpinBox
-    Friend WithEvents _autoSaveCheckBox As MKNetLib.ctl_MKCheckBox
-    Friend WithEvents _mainRightPreviewGroupBox As MKNetLib.ctl_MKGroupCheckBox
     Friend WithEvents _mainRightSplitter As MKNetLib.ctl_MKSplitter
     Friend WithEvents _mainRightPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _filesPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _previewPicturePanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _previewSettingsPanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents _previewLimitSpinBox As MKNetLib.ctl_MKSpinBox
     Friend WithEvents _previewLimitKbLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _previewLimitLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _mainContextMenuStrip As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _directoryModeCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents _directoryModeLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _choiceUseGridColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
-    Friend WithEvents _choiceNameGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _choiceMatchGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _autoScrollBestMatchCheckBox As MKNetLib.ctl_MKCheckBox
-    Friend WithEvents _onlyKeepBestMatchCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents _onlyKeepBestMatchLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _moveCheckBox As MKNetLib.ctl_MKCheckBox
 
     ''' <summary>
     ''' This is created only in the constructor and wraps RomDataSet, so it depends on

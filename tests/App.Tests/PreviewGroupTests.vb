@@ -4,7 +4,7 @@ Public Class PreviewGroupTests
     Public Sub HeaderCollapsesTheGroupAndGridDoubleClickExpandsIt()
         Using form As New frm_Main()
             form.Show()
-            Dim group = form.ExtraOptionsGroupCheckBox
+            Dim group = form.MainRightPreviewGroupBox
             Dim expandedHeight = group.Height
 
             group.Checked = False
@@ -14,7 +14,7 @@ Public Class PreviewGroupTests
             Assert.Equal(group.MinimumSize.Height, group.Height)
 
             GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-                Invoke(form.RomGrid, {EventArgs.Empty})
+                Invoke(form.ChoiceDataGridView, {EventArgs.Empty})
             Assert.True(group.Checked)
             For Each itm As Control In group.Controls
                 Assert.True(itm.Visible)

@@ -19,7 +19,7 @@ Public Class RefreshTests
     End Function
 
     Private Function RomRow(fileName As String) As DataRow
-        Return _form.RomTable2.Select("Descr = '" & fileName & "'")(0)
+        Return _form.RomFilesTable.Select("Descr = '" & fileName & "'")(0)
     End Function
 
     Private Sub ClickRefresh()
@@ -37,19 +37,19 @@ Public Class RefreshTests
 
         ClickRefresh()
 
-        Assert.Equal(3, _form.RomTable2.Rows.Count)
+        Assert.Equal(3, _form.RomFilesTable.Rows.Count)
         For Each pair In {({"pacman", "pacman.zip"}), ({"galaga", "galaga.7z"})}
             Dim row As DataRow = Game(pair(0))
             Assert.Equal(pair(1), row("ExePath"))
             Assert.Equal("0100", row("IsDef"))
-            Dim links() As DataRow = _form.FileTable.Select("ThreadID = " & row("ThreadID"))
+            Dim links() As DataRow = _form.SelectedTable.Select("ThreadID = " & row("ThreadID"))
             Assert.Equal(RomRow(pair(1))("PlatformID"), Assert.Single(links)("PlatformID"))
         Next
         ' pacmanjr also matched pacman.zip (accuracy 75); that ROM keeps only its best match, so
         ' pacmanjr is left without a ROM.
-        Assert.Single(_form.MatchTable.Select("PlatformID = " & RomRow("pacman.zip")("PlatformID")))
+        Assert.Single(_form.MatchScoresTable.Select("PlatformID = " & RomRow("pacman.zip")("PlatformID")))
         Assert.True(IsDBNull(Game("pacmanjr")("ExePath")))
-        Assert.Empty(_form.FileTable.Select("ThreadID = " & Game("pacmanjr")("ThreadID")))
+        Assert.Empty(_form.SelectedTable.Select("ThreadID = " & Game("pacmanjr")("ThreadID")))
     End Sub
 
     <Fact>
@@ -58,16 +58,16 @@ Public Class RefreshTests
         Directory.CreateDirectory(Path.Combine(roms, "pacman", "nested"))
         Directory.CreateDirectory(Path.Combine(roms, "galaga"))
         File.WriteAllText(Path.Combine(roms, "readme.txt"), "")
-        _form.ScanDirectoriesCheckBox.Checked = True
-        _form.RecursiveCheckBox.Checked = False
+        _form.DirectoryModeCheckBox.Checked = True
+        _form.OnlyKeepBestMatchCheckBox.Checked = False
 
         ClickRefresh()
 
-        Assert.Equal(2, _form.RomTable2.Rows.Count)
+        Assert.Equal(2, _form.RomFilesTable.Rows.Count)
         Assert.Equal(Path.Combine(roms, "pacman"), RomRow("pacman")("GlobalHSPath"))
         Assert.Equal("pacman", Game("pacman")("ExePath"))
         Assert.Equal("galaga", Game("galaga")("ExePath"))
-        ' Without the recursive pass, pacmanjr keeps its own best match, the pacman folder.
+        ' Without the only-keep-best-match pass, pacmanjr keeps its own best match, the pacman folder.
         Assert.Equal("pacman", Game("pacmanjr")("ExePath"))
         Assert.Equal("0075", Game("pacmanjr")("IsDef"))
     End Sub

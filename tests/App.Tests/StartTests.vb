@@ -6,7 +6,7 @@ Public Class StartTests
     Public Sub MainFormBindsItsSourcesToTheirTables()
         Using form As New frm_Main()
             Assert.Same(form.GameTable, DirectCast(form.GameBindingSource.List, DataView).Table)
-            Assert.Same(form.RomTable2, DirectCast(form.FilterBindingSource.List, DataView).Table)
+            Assert.Same(form.RomFilesTable, DirectCast(form.ChoiceBindingSource.List, DataView).Table)
         End Using
     End Sub
 
