@@ -15,19 +15,19 @@ Partial Class frm_Main
         Me.OpenDestinationDirectoryButton = New MKNetLib.ctl_MKButton()
         Me.OpenSourceDirectoryButton = New MKNetLib.ctl_MKButton()
         Me.OpenXmlFileButton = New MKNetLib.ctl_MKButton()
-        Me.BonusWordsTextBox = New MKNetLib.ctl_MKTextBox()
-        Me.FileListTextBox = New MKNetLib.ctl_MKTextBox()
-        Me.DestinationPathTextBox = New MKNetLib.ctl_MKTextBox()
-        Me.DirectoryTextBox = New MKNetLib.ctl_MKTextBox()
-        Me.PathTextBox = New MKNetLib.ctl_MKTextBox()
-        Me.ErrorLabel = New MKNetLib.ctl_MKLabel()
-        Me.NoteLabel = New MKNetLib.ctl_MKLabel()
-        Me.VersionLabel = New MKNetLib.ctl_MKLabel()
-        Me.ThresholdLabel = New MKNetLib.ctl_MKLabel()
-        Me.OutputLabel = New MKNetLib.ctl_MKLabel()
-        Me.DirectoryLabel = New MKNetLib.ctl_MKLabel()
-        Me.StatusLabel2 = New MKNetLib.ctl_MKLabel()
-        Me.PathLabel = New MKNetLib.ctl_MKLabel()
+        Me.PreferredTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.RomFileExtensionsTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.DestinationDirectoryTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.SourceDirectoryTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.XmlFileTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.OnlyKeepBestMatchLabel = New MKNetLib.ctl_MKLabel()
+        Me.DirectoryModeLabel = New MKNetLib.ctl_MKLabel()
+        Me.PreferBonusLabel = New MKNetLib.ctl_MKLabel()
+        Me.PreferredLabel = New MKNetLib.ctl_MKLabel()
+        Me.ExtensionsLabel = New MKNetLib.ctl_MKLabel()
+        Me.DestinationDirectoryLabel = New MKNetLib.ctl_MKLabel()
+        Me.SourceDirectoryLabel = New MKNetLib.ctl_MKLabel()
+        Me.XmlFileLabel = New MKNetLib.ctl_MKLabel()
         Me.SecondaryPanel = New MKNetLib.ctl_MKPanel()
         Me.MoveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.RunButton = New MKNetLib.ctl_MKButton()
@@ -98,8 +98,8 @@ Partial Class frm_Main
         Me.PreviewPictureBox = New MKNetLib.ctl_MKPictureBox(Me._components)
         Me.StatusPanel = New MKNetLib.ctl_MKPanel()
         Me.PreviewLimitSpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
-        Me.FileCountLabel = New MKNetLib.ctl_MKLabel()
-        Me.SummaryLabel = New MKNetLib.ctl_MKLabel()
+        Me.PreviewLimitKbLabel = New MKNetLib.ctl_MKLabel()
+        Me.PreviewLimitLabel = New MKNetLib.ctl_MKLabel()
         Me.OptionsGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
         Me.SearchTextBox = New MKNetLib.ctl_MKTextBox()
         Me.PathTextBox2 = New MKNetLib.ctl_MKTextBox()
@@ -110,7 +110,7 @@ Partial Class frm_Main
         Me.SizeLabel = New MKNetLib.ctl_MKLabel()
         Me.FilterTextBox2 = New MKNetLib.ctl_MKTextBox()
         Me.CountLabel = New MKNetLib.ctl_MKLabel()
-        Me.CommentTextBox = New MKNetLib.ctl_MKTextBox()
+        Me.GameNameTextBox = New MKNetLib.ctl_MKTextBox()
         Me.StatusLabel = New MKNetLib.ctl_MKLabel()
         Me.TitleLabel = New MKNetLib.ctl_MKLabel()
         Me.MainMenuStrip = New MKNetLib.ctl_MKMenuStrip(Me._components)
@@ -160,19 +160,19 @@ Partial Class frm_Main
         Me.MainPanel.Controls.Add(Me.OpenDestinationDirectoryButton)
         Me.MainPanel.Controls.Add(Me.OpenSourceDirectoryButton)
         Me.MainPanel.Controls.Add(Me.OpenXmlFileButton)
-        Me.MainPanel.Controls.Add(Me.BonusWordsTextBox)
-        Me.MainPanel.Controls.Add(Me.FileListTextBox)
-        Me.MainPanel.Controls.Add(Me.DestinationPathTextBox)
-        Me.MainPanel.Controls.Add(Me.DirectoryTextBox)
-        Me.MainPanel.Controls.Add(Me.PathTextBox)
-        Me.MainPanel.Controls.Add(Me.ErrorLabel)
-        Me.MainPanel.Controls.Add(Me.NoteLabel)
-        Me.MainPanel.Controls.Add(Me.VersionLabel)
-        Me.MainPanel.Controls.Add(Me.ThresholdLabel)
-        Me.MainPanel.Controls.Add(Me.OutputLabel)
-        Me.MainPanel.Controls.Add(Me.DirectoryLabel)
-        Me.MainPanel.Controls.Add(Me.StatusLabel2)
-        Me.MainPanel.Controls.Add(Me.PathLabel)
+        Me.MainPanel.Controls.Add(Me.PreferredTextBox)
+        Me.MainPanel.Controls.Add(Me.RomFileExtensionsTextBox)
+        Me.MainPanel.Controls.Add(Me.DestinationDirectoryTextBox)
+        Me.MainPanel.Controls.Add(Me.SourceDirectoryTextBox)
+        Me.MainPanel.Controls.Add(Me.XmlFileTextBox)
+        Me.MainPanel.Controls.Add(Me.OnlyKeepBestMatchLabel)
+        Me.MainPanel.Controls.Add(Me.DirectoryModeLabel)
+        Me.MainPanel.Controls.Add(Me.PreferBonusLabel)
+        Me.MainPanel.Controls.Add(Me.PreferredLabel)
+        Me.MainPanel.Controls.Add(Me.ExtensionsLabel)
+        Me.MainPanel.Controls.Add(Me.DestinationDirectoryLabel)
+        Me.MainPanel.Controls.Add(Me.SourceDirectoryLabel)
+        Me.MainPanel.Controls.Add(Me.XmlFileLabel)
         Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Top
         Me.MainPanel.Location = New System.Drawing.Point(0, 24)
         Me.MainPanel.Name = "panGlobalHeader"
@@ -255,146 +255,146 @@ Partial Class frm_Main
         Me.OpenXmlFileButton.TipText = "Set default clr path"
         Me.OpenXmlFileButton.UseVisualStyleBackColor = True
         '
-        'BonusWordsTextBox
+        'PreferredTextBox
         '
-        Me.BonusWordsTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.BonusWordsTextBox.Location = New System.Drawing.Point(292, 72)
-        Me.BonusWordsTextBox.Name = "txtGlobalClrFilter"
-        Me.BonusWordsTextBox.Size = New System.Drawing.Size(84, 20)
-        Me.BonusWordsTextBox.TabIndex = 1
-        Me.BonusWordsTextBox.Text = "*.* |"
-        Me.BonusWordsTextBox.TipText = "Clr file filter"
+        Me.PreferredTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PreferredTextBox.Location = New System.Drawing.Point(292, 72)
+        Me.PreferredTextBox.Name = "txtGlobalClrFilter"
+        Me.PreferredTextBox.Size = New System.Drawing.Size(84, 20)
+        Me.PreferredTextBox.TabIndex = 1
+        Me.PreferredTextBox.Text = "*.* |"
+        Me.PreferredTextBox.TipText = "Clr file filter"
         '
-        'FileListTextBox
+        'RomFileExtensionsTextBox
         '
-        Me.FileListTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FileListTextBox.Location = New System.Drawing.Point(119, 72)
-        Me.FileListTextBox.Name = "txtGlobalOptions"
-        Me.FileListTextBox.Size = New System.Drawing.Size(79, 20)
-        Me.FileListTextBox.TabIndex = 1
-        Me.FileListTextBox.Text = "NoOpts"
-        Me.FileListTextBox.TipText = "Da Cmd Options fo yo program"
+        Me.RomFileExtensionsTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.RomFileExtensionsTextBox.Location = New System.Drawing.Point(119, 72)
+        Me.RomFileExtensionsTextBox.Name = "txtGlobalOptions"
+        Me.RomFileExtensionsTextBox.Size = New System.Drawing.Size(79, 20)
+        Me.RomFileExtensionsTextBox.TabIndex = 1
+        Me.RomFileExtensionsTextBox.Text = "NoOpts"
+        Me.RomFileExtensionsTextBox.TipText = "Da Cmd Options fo yo program"
         '
-        'DestinationPathTextBox
+        'DestinationDirectoryTextBox
         '
-        Me.DestinationPathTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.DestinationDirectoryTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.DestinationPathTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DestinationPathTextBox.Location = New System.Drawing.Point(119, 49)
-        Me.DestinationPathTextBox.Name = "txtGlobalRomPath"
-        Me.DestinationPathTextBox.Size = New System.Drawing.Size(678, 20)
-        Me.DestinationPathTextBox.TabIndex = 1
-        Me.DestinationPathTextBox.TipText = "Global Rom path"
+        Me.DestinationDirectoryTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DestinationDirectoryTextBox.Location = New System.Drawing.Point(119, 49)
+        Me.DestinationDirectoryTextBox.Name = "txtGlobalRomPath"
+        Me.DestinationDirectoryTextBox.Size = New System.Drawing.Size(678, 20)
+        Me.DestinationDirectoryTextBox.TabIndex = 1
+        Me.DestinationDirectoryTextBox.TipText = "Global Rom path"
         '
-        'DirectoryTextBox
+        'SourceDirectoryTextBox
         '
-        Me.DirectoryTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.SourceDirectoryTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.DirectoryTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DirectoryTextBox.Location = New System.Drawing.Point(119, 26)
-        Me.DirectoryTextBox.Name = "txtGlobalClrPath"
-        Me.DirectoryTextBox.Size = New System.Drawing.Size(678, 20)
-        Me.DirectoryTextBox.TabIndex = 1
-        Me.DirectoryTextBox.TipText = "Clr Path"
+        Me.SourceDirectoryTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SourceDirectoryTextBox.Location = New System.Drawing.Point(119, 26)
+        Me.SourceDirectoryTextBox.Name = "txtGlobalClrPath"
+        Me.SourceDirectoryTextBox.Size = New System.Drawing.Size(678, 20)
+        Me.SourceDirectoryTextBox.TabIndex = 1
+        Me.SourceDirectoryTextBox.TipText = "Clr Path"
         '
-        'PathTextBox
+        'XmlFileTextBox
         '
-        Me.PathTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.XmlFileTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PathTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PathTextBox.Location = New System.Drawing.Point(119, 3)
-        Me.PathTextBox.Name = "txtGlobalExePath"
-        Me.PathTextBox.Size = New System.Drawing.Size(678, 20)
-        Me.PathTextBox.TabIndex = 1
-        Me.PathTextBox.TipText = "Exe Path"
+        Me.XmlFileTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.XmlFileTextBox.Location = New System.Drawing.Point(119, 3)
+        Me.XmlFileTextBox.Name = "txtGlobalExePath"
+        Me.XmlFileTextBox.Size = New System.Drawing.Size(678, 20)
+        Me.XmlFileTextBox.TabIndex = 1
+        Me.XmlFileTextBox.TipText = "Exe Path"
         '
-        'ErrorLabel
+        'OnlyKeepBestMatchLabel
         '
-        Me.ErrorLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.ErrorLabel.Location = New System.Drawing.Point(618, 72)
-        Me.ErrorLabel.Name = "lblGlobalIsSet"
-        Me.ErrorLabel.Size = New System.Drawing.Size(115, 20)
-        Me.ErrorLabel.TabIndex = 0
-        Me.ErrorLabel.Text = "Is Set:"
-        Me.ErrorLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.ErrorLabel.TipText = "if True the global data is used as default for all Threads"
+        Me.OnlyKeepBestMatchLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.OnlyKeepBestMatchLabel.Location = New System.Drawing.Point(618, 72)
+        Me.OnlyKeepBestMatchLabel.Name = "lblGlobalIsSet"
+        Me.OnlyKeepBestMatchLabel.Size = New System.Drawing.Size(115, 20)
+        Me.OnlyKeepBestMatchLabel.TabIndex = 0
+        Me.OnlyKeepBestMatchLabel.Text = "Is Set:"
+        Me.OnlyKeepBestMatchLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.OnlyKeepBestMatchLabel.TipText = "if True the global data is used as default for all Threads"
         '
-        'NoteLabel
+        'DirectoryModeLabel
         '
-        Me.NoteLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.NoteLabel.Location = New System.Drawing.Point(509, 72)
-        Me.NoteLabel.Name = "lblGlobalIsDef"
-        Me.NoteLabel.Size = New System.Drawing.Size(88, 20)
-        Me.NoteLabel.TabIndex = 0
-        Me.NoteLabel.Text = "Is Default:"
-        Me.NoteLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.NoteLabel.TipText = "if True this global data is the default settings"
+        Me.DirectoryModeLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.DirectoryModeLabel.Location = New System.Drawing.Point(509, 72)
+        Me.DirectoryModeLabel.Name = "lblGlobalIsDef"
+        Me.DirectoryModeLabel.Size = New System.Drawing.Size(88, 20)
+        Me.DirectoryModeLabel.TabIndex = 0
+        Me.DirectoryModeLabel.Text = "Is Default:"
+        Me.DirectoryModeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.DirectoryModeLabel.TipText = "if True this global data is the default settings"
         '
-        'VersionLabel
+        'PreferBonusLabel
         '
-        Me.VersionLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.VersionLabel.Location = New System.Drawing.Point(379, 72)
-        Me.VersionLabel.Name = "lblGlobalMaxThreads"
-        Me.VersionLabel.Size = New System.Drawing.Size(88, 20)
-        Me.VersionLabel.TabIndex = 0
-        Me.VersionLabel.Text = "Max Threads:"
-        Me.VersionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.VersionLabel.TipText = Nothing
+        Me.PreferBonusLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.PreferBonusLabel.Location = New System.Drawing.Point(379, 72)
+        Me.PreferBonusLabel.Name = "lblGlobalMaxThreads"
+        Me.PreferBonusLabel.Size = New System.Drawing.Size(88, 20)
+        Me.PreferBonusLabel.TabIndex = 0
+        Me.PreferBonusLabel.Text = "Max Threads:"
+        Me.PreferBonusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PreferBonusLabel.TipText = Nothing
         '
-        'ThresholdLabel
+        'PreferredLabel
         '
-        Me.ThresholdLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.ThresholdLabel.Location = New System.Drawing.Point(201, 72)
-        Me.ThresholdLabel.Name = "lblGlobalClrFilter"
-        Me.ThresholdLabel.Size = New System.Drawing.Size(88, 20)
-        Me.ThresholdLabel.TabIndex = 0
-        Me.ThresholdLabel.Text = "Clr Filter:"
-        Me.ThresholdLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.ThresholdLabel.TipText = Nothing
+        Me.PreferredLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.PreferredLabel.Location = New System.Drawing.Point(201, 72)
+        Me.PreferredLabel.Name = "lblGlobalClrFilter"
+        Me.PreferredLabel.Size = New System.Drawing.Size(88, 20)
+        Me.PreferredLabel.TabIndex = 0
+        Me.PreferredLabel.Text = "Clr Filter:"
+        Me.PreferredLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PreferredLabel.TipText = Nothing
         '
-        'OutputLabel
+        'ExtensionsLabel
         '
-        Me.OutputLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.OutputLabel.Location = New System.Drawing.Point(3, 72)
-        Me.OutputLabel.Name = "lblGlobalOptions"
-        Me.OutputLabel.Size = New System.Drawing.Size(113, 20)
-        Me.OutputLabel.TabIndex = 0
-        Me.OutputLabel.Text = "Global Options:"
-        Me.OutputLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.OutputLabel.TipText = Nothing
+        Me.ExtensionsLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.ExtensionsLabel.Location = New System.Drawing.Point(3, 72)
+        Me.ExtensionsLabel.Name = "lblGlobalOptions"
+        Me.ExtensionsLabel.Size = New System.Drawing.Size(113, 20)
+        Me.ExtensionsLabel.TabIndex = 0
+        Me.ExtensionsLabel.Text = "Global Options:"
+        Me.ExtensionsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.ExtensionsLabel.TipText = Nothing
         '
-        'DirectoryLabel
+        'DestinationDirectoryLabel
         '
-        Me.DirectoryLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.DirectoryLabel.Location = New System.Drawing.Point(3, 49)
-        Me.DirectoryLabel.Name = "lblGlobalRomPath"
-        Me.DirectoryLabel.Size = New System.Drawing.Size(113, 20)
-        Me.DirectoryLabel.TabIndex = 0
-        Me.DirectoryLabel.Text = "Global Rom Path:"
-        Me.DirectoryLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.DirectoryLabel.TipText = Nothing
+        Me.DestinationDirectoryLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.DestinationDirectoryLabel.Location = New System.Drawing.Point(3, 49)
+        Me.DestinationDirectoryLabel.Name = "lblGlobalRomPath"
+        Me.DestinationDirectoryLabel.Size = New System.Drawing.Size(113, 20)
+        Me.DestinationDirectoryLabel.TabIndex = 0
+        Me.DestinationDirectoryLabel.Text = "Global Rom Path:"
+        Me.DestinationDirectoryLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.DestinationDirectoryLabel.TipText = Nothing
         '
-        'StatusLabel2
+        'SourceDirectoryLabel
         '
-        Me.StatusLabel2.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.StatusLabel2.Location = New System.Drawing.Point(3, 26)
-        Me.StatusLabel2.Name = "lblGlobalClrPath"
-        Me.StatusLabel2.Size = New System.Drawing.Size(113, 20)
-        Me.StatusLabel2.TabIndex = 0
-        Me.StatusLabel2.Text = "Global Clr Path:"
-        Me.StatusLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.StatusLabel2.TipText = Nothing
+        Me.SourceDirectoryLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SourceDirectoryLabel.Location = New System.Drawing.Point(3, 26)
+        Me.SourceDirectoryLabel.Name = "lblGlobalClrPath"
+        Me.SourceDirectoryLabel.Size = New System.Drawing.Size(113, 20)
+        Me.SourceDirectoryLabel.TabIndex = 0
+        Me.SourceDirectoryLabel.Text = "Global Clr Path:"
+        Me.SourceDirectoryLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.SourceDirectoryLabel.TipText = Nothing
         '
-        'PathLabel
+        'XmlFileLabel
         '
-        Me.PathLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.PathLabel.Location = New System.Drawing.Point(3, 3)
-        Me.PathLabel.Name = "lblGlobalExePath"
-        Me.PathLabel.Size = New System.Drawing.Size(113, 20)
-        Me.PathLabel.TabIndex = 0
-        Me.PathLabel.Text = "Global Exe Path:"
-        Me.PathLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.PathLabel.TipText = Nothing
+        Me.XmlFileLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.XmlFileLabel.Location = New System.Drawing.Point(3, 3)
+        Me.XmlFileLabel.Name = "lblGlobalExePath"
+        Me.XmlFileLabel.Size = New System.Drawing.Size(113, 20)
+        Me.XmlFileLabel.TabIndex = 0
+        Me.XmlFileLabel.Text = "Global Exe Path:"
+        Me.XmlFileLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.XmlFileLabel.TipText = Nothing
         '
         'SecondaryPanel
         '
@@ -956,8 +956,8 @@ Partial Class frm_Main
         'StatusPanel
         '
         Me.StatusPanel.Controls.Add(Me.PreviewLimitSpinBox)
-        Me.StatusPanel.Controls.Add(Me.FileCountLabel)
-        Me.StatusPanel.Controls.Add(Me.SummaryLabel)
+        Me.StatusPanel.Controls.Add(Me.PreviewLimitKbLabel)
+        Me.StatusPanel.Controls.Add(Me.PreviewLimitLabel)
         Me.StatusPanel.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.StatusPanel.Location = New System.Drawing.Point(3, 126)
         Me.StatusPanel.Name = "ctlImgPanelSlider"
@@ -974,25 +974,25 @@ Partial Class frm_Main
         Me.PreviewLimitSpinBox.TabIndex = 1
         Me.PreviewLimitSpinBox.Value = New Decimal(New Integer() {1024, 0, 0, 0})
         '
-        'FileCountLabel
+        'PreviewLimitKbLabel
         '
-        Me.FileCountLabel.Location = New System.Drawing.Point(130, 1)
-        Me.FileCountLabel.Name = "lblSpinOutOf"
-        Me.FileCountLabel.Size = New System.Drawing.Size(40, 20)
-        Me.FileCountLabel.TabIndex = 0
-        Me.FileCountLabel.Text = "Out Of"
-        Me.FileCountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.FileCountLabel.TipText = Nothing
+        Me.PreviewLimitKbLabel.Location = New System.Drawing.Point(130, 1)
+        Me.PreviewLimitKbLabel.Name = "lblSpinOutOf"
+        Me.PreviewLimitKbLabel.Size = New System.Drawing.Size(40, 20)
+        Me.PreviewLimitKbLabel.TabIndex = 0
+        Me.PreviewLimitKbLabel.Text = "Out Of"
+        Me.PreviewLimitKbLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.PreviewLimitKbLabel.TipText = Nothing
         '
-        'SummaryLabel
+        'PreviewLimitLabel
         '
-        Me.SummaryLabel.Location = New System.Drawing.Point(0, 1)
-        Me.SummaryLabel.Name = "lblThreadBoxArt"
-        Me.SummaryLabel.Size = New System.Drawing.Size(73, 20)
-        Me.SummaryLabel.TabIndex = 0
-        Me.SummaryLabel.Text = "Displaying:"
-        Me.SummaryLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.SummaryLabel.TipText = Nothing
+        Me.PreviewLimitLabel.Location = New System.Drawing.Point(0, 1)
+        Me.PreviewLimitLabel.Name = "lblThreadBoxArt"
+        Me.PreviewLimitLabel.Size = New System.Drawing.Size(73, 20)
+        Me.PreviewLimitLabel.TabIndex = 0
+        Me.PreviewLimitLabel.Text = "Displaying:"
+        Me.PreviewLimitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PreviewLimitLabel.TipText = Nothing
         '
         'OptionsGroupBox
         '
@@ -1005,7 +1005,7 @@ Partial Class frm_Main
         Me.OptionsGroupBox.Controls.Add(Me.SizeLabel)
         Me.OptionsGroupBox.Controls.Add(Me.FilterTextBox2)
         Me.OptionsGroupBox.Controls.Add(Me.CountLabel)
-        Me.OptionsGroupBox.Controls.Add(Me.CommentTextBox)
+        Me.OptionsGroupBox.Controls.Add(Me.GameNameTextBox)
         Me.OptionsGroupBox.Controls.Add(Me.StatusLabel)
         Me.OptionsGroupBox.Controls.Add(Me.TitleLabel)
         Me.OptionsGroupBox.Dock = System.Windows.Forms.DockStyle.Top
@@ -1130,20 +1130,20 @@ Partial Class frm_Main
         Me.CountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.CountLabel.TipText = Nothing
         '
-        'CommentTextBox
+        'GameNameTextBox
         '
-        Me.CommentTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.GameNameTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CommentTextBox.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.CommentTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CommentTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GameBindingSource, "Description", True))
-        Me.CommentTextBox.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CommentTextBox.Location = New System.Drawing.Point(79, 16)
-        Me.CommentTextBox.Name = "ctlTextRemainingEst"
-        Me.CommentTextBox.ReadOnly = True
-        Me.CommentTextBox.Size = New System.Drawing.Size(329, 20)
-        Me.CommentTextBox.TabIndex = 1
-        Me.CommentTextBox.TipText = Nothing
+        Me.GameNameTextBox.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.GameNameTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.GameNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.GameBindingSource, "Description", True))
+        Me.GameNameTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.GameNameTextBox.Location = New System.Drawing.Point(79, 16)
+        Me.GameNameTextBox.Name = "ctlTextRemainingEst"
+        Me.GameNameTextBox.ReadOnly = True
+        Me.GameNameTextBox.Size = New System.Drawing.Size(329, 20)
+        Me.GameNameTextBox.TabIndex = 1
+        Me.GameNameTextBox.TipText = Nothing
         '
         'StatusLabel
         '

@@ -9,8 +9,8 @@ Partial Class frm_Main
     Friend WithEvents MainSplitter As MKNetLib.ctl_MKSplitter
     Friend WithEvents OptionsGroupBox As MKNetLib.ctl_MKGroupBox
     Friend WithEvents OpenXmlFileButton As MKNetLib.ctl_MKButton
-    Friend WithEvents PathTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents PathLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents XmlFileTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents XmlFileLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents RomDataSet As System.Data.DataSet
     Friend WithEvents GameBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents GameTable As System.Data.DataTable
@@ -24,12 +24,12 @@ Partial Class frm_Main
     Friend WithEvents MainDataGridView As MKNetLib.ctl_MKDataGridView
     Friend WithEvents OpenDestinationDirectoryButton As MKNetLib.ctl_MKButton
     Friend WithEvents OpenSourceDirectoryButton As MKNetLib.ctl_MKButton
-    Friend WithEvents DestinationPathTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents DirectoryTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents DirectoryLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents StatusLabel2 As MKNetLib.ctl_MKLabel
-    Friend WithEvents FileListTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents OutputLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents DestinationDirectoryTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents SourceDirectoryTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents DestinationDirectoryLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents SourceDirectoryLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents RomFileExtensionsTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents ExtensionsLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents MainMenuStrip As MKNetLib.ctl_MKMenuStrip
     Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileSeparator As System.Windows.Forms.ToolStripSeparator
@@ -37,8 +37,8 @@ Partial Class frm_Main
     Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ScanButton As MKNetLib.ctl_MKButton
-    Friend WithEvents BonusWordsTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents ThresholdLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents PreferredTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents PreferredLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents ThumbnailColumn As System.Data.DataColumn
     Friend WithEvents GenreColumn2 As System.Data.DataColumn
     Friend WithEvents RomFilesTable As System.Data.DataTable

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents NameTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents FolderTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents FilterTextBox2 As MKNetLib.ctl_MKTextBox
-    Friend WithEvents CommentTextBox As MKNetLib.ctl_MKTextBox
+    Friend WithEvents GameNameTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents TitleLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents StatusLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents CountLabel As MKNetLib.ctl_MKLabel
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents FileColumn As System.Data.DataColumn
     Friend WithEvents PathColumn2 As System.Data.DataColumn
     Friend WithEvents ClearSelectionButton As MKNetLib.ctl_MKButton
-    Friend WithEvents VersionLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents PreferBonusLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents PreferBonusSpinBox As MKNetLib.ctl_MKSpinBox
     Friend WithEvents AutoSaveCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents MainRightPreviewGroupBox As MKNetLib.ctl_MKGroupCheckBox
@@ -48,18 +48,18 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents PreviewPictureBox As MKNetLib.ctl_MKPictureBox
     Friend WithEvents StatusPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents PreviewLimitSpinBox As MKNetLib.ctl_MKSpinBox
-    Friend WithEvents FileCountLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents SummaryLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents PreviewLimitKbLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents PreviewLimitLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents MainContextMenuStrip As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents RemoveMatchMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DirectoryModeCheckBox As MKNetLib.ctl_MKCheckBox
-    Friend WithEvents NoteLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents DirectoryModeLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents ChoiceUseGridColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents ChoiceNameGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ChoiceMatchGridColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents AutoScrollBestMatchCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents OnlyKeepBestMatchCheckBox As MKNetLib.ctl_MKCheckBox
-    Friend WithEvents ErrorLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents OnlyKeepBestMatchLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents MoveCheckBox As MKNetLib.ctl_MKCheckBox
 
 
@@ -69,19 +69,19 @@ Partial Public NotInheritable Class frm_Main
     ''' or removing it fails the build rather than silently unhooking the click.
     ''' </summary>
     Private Sub OpenFileButtonClick(sender As Object, e As EventArgs) Handles OpenXmlFileButton.Click
-        ' The OpenFile result is always assigned straight to PathTextBox. The filter takes
+        ' The OpenFile result is always assigned straight to XmlFileTextBox. The filter takes
         ' description and pattern pairs separated by "|", so more extensions need another
         ' "|Name|*.ext" pair.
-        PathTextBox.Text = cls_MKFileSupport.OpenFile("Please select a datafile", "Dat Files (*.dat)|*.dat", 0, "Dat", "")
+        XmlFileTextBox.Text = cls_MKFileSupport.OpenFile("Please select a datafile", "Dat Files (*.dat)|*.dat", 0, "Dat", "")
     End Sub
 
 
     ''' <summary>
-    ''' The result overwrites the box with no check. Code reading DirectoryTextBox cannot assume it
+    ''' The result overwrites the box with no check. Code reading SourceDirectoryTextBox cannot assume it
     ''' holds an existing folder.
     ''' </summary>
     Private Sub BrowseFolderButtonClick(sender As Object, e As EventArgs) Handles OpenSourceDirectoryButton.Click
-        DirectoryTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
+        SourceDirectoryTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
     End Sub
 
     ''' <summary>
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class frm_Main
     ''' receives the result.
     ''' </summary>
     Private Sub BrowseOutputFolderButtonClick(sender As Object, e As EventArgs) Handles OpenDestinationDirectoryButton.Click
-        DestinationPathTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
+        DestinationDirectoryTextBox.Text = cls_MKFileSupport.OpenFolder("", "", True)
     End Sub
 
 #End Region

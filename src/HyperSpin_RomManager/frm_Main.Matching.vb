@@ -12,11 +12,11 @@ Partial Public NotInheritable Class frm_Main
         Me._isInitialized = True
         ' Rows from an earlier run are removed so they do not mix with the new results.
         Me.RomDataSet.Clear()
-        If (Not System.IO.File.Exists(Me.PathTextBox.Text)) Then
+        If (Not System.IO.File.Exists(Me.XmlFileTextBox.Text)) Then
             Dim result As MsgBoxResult = MsgBox("Das angegebene MAME .dat File existiert nicht!", MsgBoxStyle.Exclamation, "Daten ungültig")
             Return
         End If
-        If (Not System.IO.Directory.Exists(Me.DirectoryTextBox.Text)) Then
+        If (Not System.IO.Directory.Exists(Me.SourceDirectoryTextBox.Text)) Then
             Dim result As MsgBoxResult = MsgBox("Das angegebene Frontend Verzeichnis !", MsgBoxStyle.Exclamation, "Daten ungültig")
             Return
         End If
@@ -26,7 +26,7 @@ Partial Public NotInheritable Class frm_Main
             ' and entities are not loaded.
             readerSettings.DtdProcessing = System.Xml.DtdProcessing.Parse
             readerSettings.XmlResolver = Nothing
-            Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create(Me.PathTextBox.Text, readerSettings)
+            Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create(Me.XmlFileTextBox.Text, readerSettings)
                 Dim readMode As System.Data.XmlReadMode = Me.RomDataSet.ReadXml(reader)
             End Using
         Catch ex As Exception
@@ -39,26 +39,26 @@ Partial Public NotInheritable Class frm_Main
         Dim foundItems As New ArrayList
         If (Not Me.DirectoryModeCheckBox.Checked) Then
             ' FileSystemObjects auflisten
-            If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.FileListTextBox.Text)) Then
+            If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.RomFileExtensionsTextBox.Text)) Then
                 ' Alle Dateien durchsuchen
-                Dim fileSearch As New cls_MKFileSearch(New DirectoryInfo(Me.DirectoryTextBox.Text), "Nach Dateien suchen", "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.")
-                fileSearch.Search(New DirectoryInfo(Me.DirectoryTextBox.Text), "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.", Nothing)
+                Dim fileSearch As New cls_MKFileSearch(New DirectoryInfo(Me.SourceDirectoryTextBox.Text), "Nach Dateien suchen", "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.")
+                fileSearch.Search(New DirectoryInfo(Me.SourceDirectoryTextBox.Text), "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.", Nothing)
                 foundItems.AddRange(fileSearch.Files)
             Else
                 ' Dateien in Dateinames liste Suchen und einfügen
-                Dim fileListText As String = Me.FileListTextBox.Text
+                Dim fileListText As String = Me.RomFileExtensionsTextBox.Text
                 ' Names are not trimmed, so a space after a comma stays part of the searched name.
                 Dim fileNames() As String = fileListText.Split(","c)
 
                 For Each fileName As String In fileNames
-                    Dim fileSearch As New cls_MKFileSearch(New DirectoryInfo(Me.DirectoryTextBox.Text), "Nach Dateien suchen", "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.")
-                    fileSearch.Search(New DirectoryInfo(Me.DirectoryTextBox.Text), "Sucht alle namen:" & fileName, Nothing)
+                    Dim fileSearch As New cls_MKFileSearch(New DirectoryInfo(Me.SourceDirectoryTextBox.Text), "Nach Dateien suchen", "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.")
+                    fileSearch.Search(New DirectoryInfo(Me.SourceDirectoryTextBox.Text), "Sucht alle namen:" & fileName, Nothing)
                     foundItems.AddRange(fileSearch.Files)
                 Next
             End If
         Else
             ' Verzeichnisse als mögliche Einträge abfragen
-            Dim baseDirectory As New System.IO.DirectoryInfo(Me.DirectoryTextBox.Text)
+            Dim baseDirectory As New System.IO.DirectoryInfo(Me.SourceDirectoryTextBox.Text)
             ' Only direct subdirectories become candidates. Nested folders are not scanned.
             For Each subDirectory As DirectoryInfo In baseDirectory.GetDirectories
                 Dim index As Integer = foundItems.Add(subDirectory)
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class frm_Main
 
         ' Empty text splits into a single empty string; empty words are skipped below, so an
         ' empty bonus list gives no bonus. Words are trimmed, so "a, b" also finds "b".
-        Dim bonusWords() As String = Me.BonusWordsTextBox.Text.Split(","c)
+        Dim bonusWords() As String = Me.PreferredTextBox.Text.Split(","c)
         Dim bonusValue As Integer = Convert.ToInt32(Me.PreferBonusSpinBox.Value)
         ' Liste von allen Dateinamen aufbauen
         Dim romNames() As String = (From row As DataRow In Me.RomFilesTable.Rows Select CStr(row.Item("HSAlterPath"))).ToArray

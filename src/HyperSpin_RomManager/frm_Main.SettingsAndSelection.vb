@@ -15,19 +15,19 @@ Partial Public Class frm_Main
                              Handles SaveMenuItem.Click
         ' store the path settings
         _settings.SetValue(StringTable.ReadPackedString(6768), _
-                           MKNetLib.cls_MKTypeConverter.NZ(Me.PathTextBox.Text, ""))
+                           MKNetLib.cls_MKTypeConverter.NZ(Me.XmlFileTextBox.Text, ""))
 
         _settings.SetValue(StringTable.ReadPackedString(6805), _
-                           MKNetLib.cls_MKTypeConverter.NZ(Me.DirectoryTextBox.Text, ""))
+                           MKNetLib.cls_MKTypeConverter.NZ(Me.SourceDirectoryTextBox.Text, ""))
 
         _settings.SetValue(StringTable.ReadPackedString(6838), _
-                           MKNetLib.cls_MKTypeConverter.NZ(Me.DestinationPathTextBox.Text, ""))
+                           MKNetLib.cls_MKTypeConverter.NZ(Me.DestinationDirectoryTextBox.Text, ""))
 
         _settings.SetValue(StringTable.ReadPackedString(6881), _
-                           MKNetLib.cls_MKTypeConverter.NZ(Me.FileListTextBox.Text, ""))
+                           MKNetLib.cls_MKTypeConverter.NZ(Me.RomFileExtensionsTextBox.Text, ""))
 
         _settings.SetValue(StringTable.ReadPackedString(6920), _
-                           MKNetLib.cls_MKTypeConverter.NZ(Me.BonusWordsTextBox.Text, ""))
+                           MKNetLib.cls_MKTypeConverter.NZ(Me.PreferredTextBox.Text, ""))
 
         _settings.Save(StringTable.ReadPackedString(6951), _
                        StringTable.ReadPackedString(6976), 0, _
@@ -56,15 +56,15 @@ Partial Public Class frm_Main
         Me.RomFilesBindingSource.DataSource = RomDataSet
 
         ' A missing setting gives an empty text box, not Nothing.
-        PathTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
+        XmlFileTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
                            (Me._settings.GetValue(StringTable.ReadPackedString(6768)), "")
-        DirectoryTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
+        SourceDirectoryTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
                                 (Me._settings.GetValue(StringTable.ReadPackedString(6805)), "")
-        DestinationPathTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
+        DestinationDirectoryTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
                                       (Me._settings.GetValue(StringTable.ReadPackedString(6838)), "")
-        FileListTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
+        RomFileExtensionsTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
                                (Me._settings.GetValue(StringTable.ReadPackedString(6881)), "")
-        BonusWordsTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
+        PreferredTextBox.Text = MKNetLib.cls_MKTypeConverter.NZ _
                                  (Me._settings.GetValue(StringTable.ReadPackedString(6920)), "")
     End Sub
 
@@ -221,7 +221,7 @@ Partial Public Class frm_Main
                 MsgBox(
                     StringTable.ReadPackedString(7069) & thisType &
                     StringTable.ReadPackedString(7203) &
-                    System.IO.Path.GetFileNameWithoutExtension(CommentTextBox.Text) &
+                    System.IO.Path.GetFileNameWithoutExtension(GameNameTextBox.Text) &
                     thisType &
                     StringTable.ReadPackedString(7272),
                     MsgBoxStyle.Exclamation,

@@ -10,7 +10,7 @@ Partial Public Class frm_Main
         ' Set first so RomFilesTable row changes made during the transfer do not start
         ' HandleRowChanged's refresh; every exit below must clear it again.
         _isInitialized = True
-        If Not Directory.Exists(DestinationPathTextBox.Text) Then
+        If Not Directory.Exists(DestinationDirectoryTextBox.Text) Then
             MsgBox(StringTable.ReadPackedString(7332), MsgBoxStyle.Exclamation, StringTable.ReadPackedString(7407))
             _isInitialized = False
             Exit Sub
@@ -25,13 +25,13 @@ Partial Public Class frm_Main
 
         ' The log file goes under the chosen destination, so the destination must be checked
         ' first.
-        LogFileName = DestinationPathTextBox.Text & StringTable.ReadPackedString(7491)
+        LogFileName = DestinationDirectoryTextBox.Text & StringTable.ReadPackedString(7491)
         AppendLog(StringTable.ReadPackedString(7550) & IIf(MoveCheckBox.Checked, StringTable.ReadPackedString(7575), StringTable.ReadPackedString(7584)) & StringTable.ReadPackedString(7593), True, True, "")
         ' The range runs from 0 to the number of game rows, and each row adds one step, so the bar
         ' fills even when rows are skipped.
         Dim procBar As New MKNetLib.cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, IIf(Me.MoveCheckBox.Checked, StringTable.ReadPackedString(7612), StringTable.ReadPackedString(7625)) & StringTable.ReadPackedString(7640), 0, GameTable.Rows.Count, False)
         procBar.Start()
-        Dim romRootDir = DestinationPathTextBox.Text & StringTable.ReadPackedString(7701)
+        Dim romRootDir = DestinationDirectoryTextBox.Text & StringTable.ReadPackedString(7701)
         ' Holds the remembered overwrite answer for the whole run. None asks for each existing
         ' target. Yes overwrites without asking. No skips every existing target from then on.
         Dim askResult As DialogResult = DialogResult.None

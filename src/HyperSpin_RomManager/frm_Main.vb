@@ -19,8 +19,6 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _mainLeftGroupBox As MKNetLib.ctl_MKGroupBox
     Friend WithEvents _splitter As MKNetLib.ctl_MKSplitter
     Friend WithEvents _propertiesGroupBox As MKNetLib.ctl_MKGroupBox
-    Friend WithEvents _xmlFileTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents _xmlFileLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _gameColumn1 As System.Data.DataColumn
     Friend WithEvents _gameColumn2 As System.Data.DataColumn
     Friend WithEvents _gameColumn3 As System.Data.DataColumn
@@ -28,15 +26,7 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _gameColumn5 As System.Data.DataColumn
     Friend WithEvents _gameColumn6 As System.Data.DataColumn
     Friend WithEvents _gameColumn7 As System.Data.DataColumn
-    Friend WithEvents _destinationDirectoryTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents _sourceDirectoryTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents _destinationDirectoryLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _sourceDirectoryLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _romFileExtensionsTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents _extensionsLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _separator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _preferredTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents _preferredLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _romFilesColumn1 As System.Data.DataColumn
     Friend WithEvents _romFilesColumn2 As System.Data.DataColumn
     Friend WithEvents _romFilesColumn3 As System.Data.DataColumn
@@ -73,16 +63,11 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents _searchLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _extraColumn1 As System.Data.DataColumn
     Friend WithEvents _extraColumn2 As System.Data.DataColumn
-    Friend WithEvents _preferBonusLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents _mainRightSplitter As MKNetLib.ctl_MKSplitter
     Friend WithEvents _mainRightPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _filesPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _previewPicturePanel As MKNetLib.ctl_MKPanel
     Friend WithEvents _previewSettingsPanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents _previewLimitKbLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _previewLimitLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _directoryModeLabel As MKNetLib.ctl_MKLabel
-    Friend WithEvents _onlyKeepBestMatchLabel As MKNetLib.ctl_MKLabel
 
     ''' <summary>
     ''' This is created only in the constructor and wraps RomDataSet, so it depends on

@@ -9,8 +9,8 @@ Public Class RefreshTests
         Directory.CreateDirectory(Path.Combine(_root, "roms"))
         File.WriteAllText(Path.Combine(_root, "games.xml"),
             "<NewDataSet><tbl_Threads Description=""pacman"" /><tbl_Threads Description=""galaga"" /><tbl_Threads Description=""pacmanjr"" /></NewDataSet>")
-        _form.PathTextBox.Text = Path.Combine(_root, "games.xml")
-        _form.DirectoryTextBox.Text = Path.Combine(_root, "roms")
+        _form.XmlFileTextBox.Text = Path.Combine(_root, "games.xml")
+        _form.SourceDirectoryTextBox.Text = Path.Combine(_root, "roms")
         _form.Show()
     End Sub
 
@@ -29,7 +29,7 @@ Public Class RefreshTests
 
     <Fact>
     Public Sub FilesModeMatchesEachGameToItsFileAndKeepsOnlyTheBestMatchOfEachRom()
-        Dim roms As String = _form.DirectoryTextBox.Text
+        Dim roms As String = _form.SourceDirectoryTextBox.Text
         Directory.CreateDirectory(Path.Combine(roms, "sub"))
         File.WriteAllText(Path.Combine(roms, "pacman.zip"), "")
         File.WriteAllText(Path.Combine(roms, "sub", "galaga.7z"), "")
@@ -54,7 +54,7 @@ Public Class RefreshTests
 
     <Fact>
     Public Sub DirectoryModeMatchesEachGameToTheFolderOfItsName()
-        Dim roms As String = _form.DirectoryTextBox.Text
+        Dim roms As String = _form.SourceDirectoryTextBox.Text
         Directory.CreateDirectory(Path.Combine(roms, "pacman", "nested"))
         Directory.CreateDirectory(Path.Combine(roms, "galaga"))
         File.WriteAllText(Path.Combine(roms, "readme.txt"), "")
