@@ -9,7 +9,7 @@ Partial Public NotInheritable Class frm_Main
 
 
     Private Sub MatchRomsClick(ByVal sender As Object, ByVal e As EventArgs) Handles ScanButton.Click
-        Me._isInitialized = True
+        Me._isUpdating = True
         ' Rows from an earlier run are removed so they do not mix with the new results.
         Me.RomDataSet.Clear()
         If (Not System.IO.File.Exists(Me.XmlFileTextBox.Text)) Then
@@ -249,8 +249,8 @@ Partial Public NotInheritable Class frm_Main
             progress.Close()
         End If
 
-        Me.ApplyFilter(Me.GameBindingSource, New System.EventArgs())
-        Me._isInitialized = False
+        Me.ShowCurrentGameMatches(Me.GameBindingSource, New System.EventArgs())
+        Me._isUpdating = False
     End Sub
 
 End Class

@@ -27,7 +27,7 @@ Partial Public NotInheritable Class frm_Main
         End Try
     End Sub
 
-    Private Sub OnPreviewCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChoiceBindingSource.CurrentChanged
+    Private Sub OnChoiceCurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChoiceBindingSource.CurrentChanged
         ' Always cleared, so turning the preview off still blanks the picture for the new entry.
         Me.PreviewPictureBox.ImageLocation = ""
         If Me.MainRightPreviewGroupBox.Checked = True Then LoadPreviewImage()
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class frm_Main
         Me.MainRightPreviewGroupBox.Checked = Not Me.MainRightPreviewGroupBox.Checked
     End Sub
 
-    Private Sub OnRomGridValidating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MainContextMenuStrip.Opening
+    Private Sub OnContextMenuOpening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MainContextMenuStrip.Opening
         ' With no current game the menu is not shown at all.
         If MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(Me.GameBindingSource.Current) Then e.Cancel = True : Exit Sub
         If Me.MainDataGridView.SelectedRows.Count = 1 Then
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class frm_Main
         End If
     End Sub
 
-    Private Sub OnDeleteSelectedClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveMatchMenuItem.Click
+    Private Sub OnRemoveMatchClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemoveMatchMenuItem.Click
         For Each selRow As DataGridViewRow In Me.MainDataGridView.SelectedRows
             Dim rowID As Integer
             ' A missing key falls back to 0, and rows matching 0 are then deleted.

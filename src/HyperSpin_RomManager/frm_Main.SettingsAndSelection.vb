@@ -76,11 +76,11 @@ Partial Public Class frm_Main
 
 #End Region
 
-    Private Sub ApplyFilter(ByVal sender As System.Object, _
+    Private Sub ShowCurrentGameMatches(ByVal sender As System.Object, _
                             ByVal e As System.EventArgs) _
                             Handles GameBindingSource.CurrentChanged
         ' Stays True while the rows are being reset and re-marked.
-        _isInitialized = True
+        _isUpdating = True
 
         ' reset the filter
         ChoiceBindingSource.Filter = ""
@@ -104,7 +104,7 @@ Partial Public Class frm_Main
 
         ' Rows are always reset first. Without a current game, nothing is marked again.
         If IsNothing(GameBindingSource.Current) Then
-            _isInitialized = False
+            _isUpdating = False
             Exit Sub
         End If
 
@@ -183,11 +183,11 @@ Partial Public Class frm_Main
         End If
 
         ' Set back to False here, after the reset and re-marking above.
-        _isInitialized = False
+        _isUpdating = False
 
     End Sub
 
-    Private Sub RefreshSelectedRoms(ByVal sender As System.Object, _
+    Private Sub SaveSelectedRoms(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) _
                                     Handles SaveButton.Click
 

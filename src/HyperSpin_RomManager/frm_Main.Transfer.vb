@@ -9,17 +9,17 @@ Partial Public Class frm_Main
     Private Sub StartTransfer(sender As System.Object, e As System.EventArgs) Handles RunButton.Click
         ' Set first so RomFilesTable row changes made during the transfer do not start
         ' HandleRowChanged's refresh; every exit below must clear it again.
-        _isInitialized = True
+        _isUpdating = True
         If Not Directory.Exists(DestinationDirectoryTextBox.Text) Then
             MsgBox(StringTable.ReadPackedString(7332), MsgBoxStyle.Exclamation, StringTable.ReadPackedString(7407))
-            _isInitialized = False
+            _isUpdating = False
             Exit Sub
         End If
 
         Dim res = MsgBox(StringTable.ReadPackedString(7418) & IIf(MoveCheckBox.Checked, StringTable.ReadPackedString(7447), StringTable.ReadPackedString(7456)) & StringTable.ReadPackedString(7465), _
                          MsgBoxStyle.YesNo Or MsgBoxStyle.Question, StringTable.ReadPackedString(7484))
         If res <> vbYes Then
-            _isInitialized = False
+            _isUpdating = False
             Exit Sub
         End If
 
@@ -147,7 +147,7 @@ Partial Public Class frm_Main
             Next
         Next
         procBar.Close()
-        _isInitialized = False
+        _isUpdating = False
     End Sub
 
     Private Sub ShowAboutDialog(sender As System.Object, e As System.EventArgs) Handles AboutMenuItem.Click
@@ -184,20 +184,20 @@ Partial Public Class frm_Main
 
     Private Sub HandleRowChanged(sender As Object, e As System.Data.DataRowChangeEventArgs) Handles RomFilesTable.RowChanged
         ' Skips the refresh while a transfer is running.
-        If _isInitialized Then Exit Sub
+        If _isUpdating Then Exit Sub
         If AutoSaveCheckBox.Checked Then
-            RefreshSelectedRoms(Me, New System.EventArgs)
+            SaveSelectedRoms(Me, New System.EventArgs)
         End If
     End Sub
 
-    Private Sub ToggleExtraOptions(ByRef sender As System.Object) Handles MainRightPreviewGroupBox.CheckedChanged
+    Private Sub TogglePreviewGroup(ByRef sender As System.Object) Handles MainRightPreviewGroupBox.CheckedChanged
         If MainRightPreviewGroupBox.Checked Then
             For Each itm As Control In MainRightPreviewGroupBox.Controls
                 itm.Visible = True
             Next
             ' A size of (0, 0) removes the height limit so the saved height can be restored.
             MainRightPreviewGroupBox.MaximumSize = New System.Drawing.Size(0, 0)
-            MainRightPreviewGroupBox.Height = Me._currentIndex
+            MainRightPreviewGroupBox.Height = Me._expandedPreviewHeight
             Call LoadPreviewImage()
         Else
             ' Checkbox controls stay visible so the collapsed panel still shows its toggles.
@@ -209,7 +209,7 @@ Partial Public Class frm_Main
             Next
             ' Saves the expanded height for the next expand before the panel shrinks to its
             ' minimum size.
-            _currentIndex = MainRightPreviewGroupBox.Height
+            _expandedPreviewHeight = MainRightPreviewGroupBox.Height
             MainRightPreviewGroupBox.MaximumSize = MainRightPreviewGroupBox.MinimumSize
             ' Clears the preview while collapsed; expanding loads it again.
             PreviewPictureBox.ImageLocation = ""

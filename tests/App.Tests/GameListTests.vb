@@ -9,7 +9,7 @@ Public Class GameListTests
 
             Assert.Null(form.GameBindingSource.Current)
             ' While the flag is set, ROM row changes start no link refresh.
-            Assert.False(GetType(frm_Main).GetField("_isInitialized", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form))
+            Assert.False(GetType(frm_Main).GetField("_isUpdating", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form))
         End Using
     End Sub
 End Class

@@ -23,7 +23,7 @@ Public Class RefreshTests
     End Function
 
     Private Sub ClickRefresh()
-        ' The click ends where ApplyFilter reads the first hidden string, after the matches are written.
+        ' The click ends where ShowCurrentGameMatches reads the first hidden string, after the matches are written.
         Assert.Throws(Of NotSupportedException)(Sub() _form.ScanButton.PerformClick())
     End Sub
 
