@@ -211,7 +211,7 @@ Partial Class frm_Main
         'ScanButton
         '
         Me.ScanButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ScanButton.Image = Global.Launcher.ImageResources.arrow_refresh_small
+        Me.ScanButton.Image = Global.My.Resources.Resources.arrow_refresh_small
         Me.ScanButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ScanButton.Location = New System.Drawing.Point(769, 71)
         Me.ScanButton.Name = "btnGlobalRefresh"
@@ -225,7 +225,7 @@ Partial Class frm_Main
         'OpenDestinationDirectoryButton
         '
         Me.OpenDestinationDirectoryButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.OpenDestinationDirectoryButton.Image = Global.Launcher.ImageResources.folder
+        Me.OpenDestinationDirectoryButton.Image = Global.My.Resources.Resources.folder
         Me.OpenDestinationDirectoryButton.Location = New System.Drawing.Point(800, 49)
         Me.OpenDestinationDirectoryButton.Name = "btnGlobalSetExe"
         Me.OpenDestinationDirectoryButton.Size = New System.Drawing.Size(31, 20)
@@ -236,7 +236,7 @@ Partial Class frm_Main
         'OpenSourceDirectoryButton
         '
         Me.OpenSourceDirectoryButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.OpenSourceDirectoryButton.Image = Global.Launcher.ImageResources.folder
+        Me.OpenSourceDirectoryButton.Image = Global.My.Resources.Resources.folder
         Me.OpenSourceDirectoryButton.Location = New System.Drawing.Point(800, 26)
         Me.OpenSourceDirectoryButton.Name = "btnGlobalSetRomPath"
         Me.OpenSourceDirectoryButton.Size = New System.Drawing.Size(31, 20)
@@ -247,7 +247,7 @@ Partial Class frm_Main
         'OpenXmlFileButton
         '
         Me.OpenXmlFileButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.OpenXmlFileButton.Image = Global.Launcher.ImageResources.folder
+        Me.OpenXmlFileButton.Image = Global.My.Resources.Resources.folder
         Me.OpenXmlFileButton.Location = New System.Drawing.Point(800, 3)
         Me.OpenXmlFileButton.Name = "btnGlobalSetClrPath"
         Me.OpenXmlFileButton.Size = New System.Drawing.Size(31, 20)
@@ -420,7 +420,7 @@ Partial Class frm_Main
         'RunButton
         '
         Me.RunButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.RunButton.Image = Global.Launcher.ImageResources.resultset_next
+        Me.RunButton.Image = Global.My.Resources.Resources.resultset_next
         Me.RunButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.RunButton.Location = New System.Drawing.Point(3, 4)
         Me.RunButton.Name = "btnAddNewThread"
@@ -518,7 +518,7 @@ Partial Class frm_Main
         '
         'RemoveMatchMenuItem
         '
-        Me.RemoveMatchMenuItem.Image = Global.Launcher.ImageResources.delete
+        Me.RemoveMatchMenuItem.Image = Global.My.Resources.Resources.delete
         Me.RemoveMatchMenuItem.Name = "cmsItemRemoveThread"
         Me.RemoveMatchMenuItem.Size = New System.Drawing.Size(173, 22)
         Me.RemoveMatchMenuItem.Text = "&Remove Thread"
@@ -804,7 +804,7 @@ Partial Class frm_Main
         'ClearSelectionButton
         '
         Me.ClearSelectionButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ClearSelectionButton.Image = Global.Launcher.ImageResources.delete
+        Me.ClearSelectionButton.Image = Global.My.Resources.Resources.delete
         Me.ClearSelectionButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ClearSelectionButton.Location = New System.Drawing.Point(2, 93)
         Me.ClearSelectionButton.Name = "btnThreadViewList"
@@ -829,7 +829,7 @@ Partial Class frm_Main
         'SaveButton
         '
         Me.SaveButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.SaveButton.Image = Global.Launcher.ImageResources.disk
+        Me.SaveButton.Image = Global.My.Resources.Resources.disk
         Me.SaveButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.SaveButton.Location = New System.Drawing.Point(273, 93)
         Me.SaveButton.Name = "btnThreadSaveDesc"

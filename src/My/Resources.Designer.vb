@@ -1,4 +1,4 @@
-Namespace Launcher
+Namespace My.Resources
 
     '''<summary>
     '''  A strongly-typed resource class, for looking up localized strings, etc.
@@ -6,7 +6,7 @@ Namespace Launcher
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
-    Friend Module ImageResources
+    Friend Module Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
@@ -19,7 +19,7 @@ Namespace Launcher
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("HyperSpin_RomManager.Resources", GetType(ImageResources).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("HyperSpin_RomManager.Resources", GetType(Resources).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan
