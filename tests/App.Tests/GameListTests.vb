@@ -1,4 +1,4 @@
-' Issue 11: the game list's current-item handler clears its busy flag on every way out.
+' The game list's current-item handler clears its busy flag on every way out.
 Public Class GameListTests
     <Fact>
     Public Sub EmptyingTheGameListLeavesTheFormNotBusy()

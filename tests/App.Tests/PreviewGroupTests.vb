@@ -1,4 +1,4 @@
-' Issue: the preview group collapses and expands from its header and from a double-click on the ROM grid.
+' The preview group collapses and expands from its header and from a double-click on the ROM grid.
 Public Class PreviewGroupTests
     <Fact>
     Public Sub HeaderCollapsesTheGroupAndGridDoubleClickExpandsIt()

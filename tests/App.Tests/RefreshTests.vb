@@ -1,4 +1,4 @@
-' Issue: Refresh reads and writes its columns under the names the form's data set gives them.
+' Refresh reads and writes its columns under the names the form's data set gives them.
 Public Class RefreshTests
     Implements IDisposable
 

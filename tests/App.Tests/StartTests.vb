@@ -1,4 +1,4 @@
-' Issue: build the program, start its main window, About box and Exit.
+' The main window starts, the About box shows its text and Exit closes the program.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
