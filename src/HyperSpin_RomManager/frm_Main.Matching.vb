@@ -13,11 +13,11 @@ Partial Public NotInheritable Class frm_Main
         ' Rows from an earlier run are removed so they do not mix with the new results.
         Me.RomDataSet.Clear()
         If (Not System.IO.File.Exists(Me.XmlFileTextBox.Text)) Then
-            Dim result As MsgBoxResult = MsgBox("Das angegebene MAME .dat File existiert nicht!", MsgBoxStyle.Exclamation, "Daten ungültig")
+            MsgBox("Das angegebene MAME .dat File existiert nicht!", MsgBoxStyle.Exclamation, "Daten ungültig")
             Return
         End If
         If (Not System.IO.Directory.Exists(Me.SourceDirectoryTextBox.Text)) Then
-            Dim result As MsgBoxResult = MsgBox("Das angegebene Frontend Verzeichnis !", MsgBoxStyle.Exclamation, "Daten ungültig")
+            MsgBox("Das angegebene Frontend Verzeichnis !", MsgBoxStyle.Exclamation, "Daten ungültig")
             Return
         End If
         Try
@@ -27,13 +27,13 @@ Partial Public NotInheritable Class frm_Main
             readerSettings.DtdProcessing = System.Xml.DtdProcessing.Parse
             readerSettings.XmlResolver = Nothing
             Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create(Me.XmlFileTextBox.Text, readerSettings)
-                Dim readMode As System.Data.XmlReadMode = Me.RomDataSet.ReadXml(reader)
+                Me.RomDataSet.ReadXml(reader)
             End Using
         Catch ex As Exception
             ' The data set is cleared again so that rows read before the failure are not left
             ' half-loaded.
             Me.RomDataSet.Clear()
-            Dim result As MsgBoxResult = MsgBox("Beim einlesen, vom .dat File, ist ein Fehler aufgetreten!" & ex.Message, MsgBoxStyle.Exclamation, "Daten ungültig")
+            MsgBox("Beim einlesen, vom .dat File, ist ein Fehler aufgetreten!" & ex.Message, MsgBoxStyle.Exclamation, "Daten ungültig")
             Return
         End Try
         Dim foundItems As New ArrayList
@@ -46,9 +46,8 @@ Partial Public NotInheritable Class frm_Main
                 foundItems.AddRange(fileSearch.Files)
             Else
                 ' Dateien in Dateinames liste Suchen und einfügen
-                Dim fileListText As String = Me.RomFileExtensionsTextBox.Text
                 ' Names are not trimmed, so a space after a comma stays part of the searched name.
-                Dim fileNames() As String = fileListText.Split(","c)
+                Dim fileNames() As String = Me.RomFileExtensionsTextBox.Text.Split(","c)
 
                 For Each fileName As String In fileNames
                     Dim fileSearch As New cls_MKFileSearch(New DirectoryInfo(Me.SourceDirectoryTextBox.Text), "Nach Dateien suchen", "Sucht alle Dateien nach Named Promise Namen! In allen Unterverzeichnissen.")
@@ -61,7 +60,7 @@ Partial Public NotInheritable Class frm_Main
             Dim baseDirectory As New System.IO.DirectoryInfo(Me.SourceDirectoryTextBox.Text)
             ' Only direct subdirectories become candidates. Nested folders are not scanned.
             For Each subDirectory As DirectoryInfo In baseDirectory.GetDirectories
-                Dim index As Integer = foundItems.Add(subDirectory)
+                foundItems.Add(subDirectory)
             Next
         End If
         Dim progress As New cls_MKBaseform_Progress_Helper(400, 60, ProgressBarStyle.Blocks, False, "Lade Vorhandene Dateien...", 0, foundItems.Count, False)

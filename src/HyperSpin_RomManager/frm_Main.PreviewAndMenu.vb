@@ -19,7 +19,7 @@ Partial Public NotInheritable Class frm_Main
                     ' Integer division truncates before the compare, so the spin box value acts as
                     ' a ceiling in whole KB: with 50, a 51199-byte file (51199 \ 1024 = 50) still
                     ' previews but 51200 bytes does not.
-                    If New Decimal(fi.Length \ 1024) <= Me.PreviewLimitSpinBox.Value Then
+                    If fi.Length \ 1024 <= Me.PreviewLimitSpinBox.Value Then
                         Me.PreviewPictureBox.ImageLocation = CStr(Me.ChoiceBindingSource.Current(StringTable.ReadPackedString(3397)))
                     End If
             End Select

@@ -217,8 +217,7 @@ Partial Public Class frm_Main
             ' box.
             If sender Is Me Then Exit Sub
 
-            Dim confirmed As MsgBoxResult =
-                MsgBox(
+            MsgBox(
                     StringTable.ReadPackedString(7069) & thisType &
                     StringTable.ReadPackedString(7203) &
                     System.IO.Path.GetFileNameWithoutExtension(GameNameTextBox.Text) &
