@@ -107,9 +107,9 @@ Partial Public NotInheritable Class frm_Main
             progress.LabelText = "Suche Texturen von: " & gameRow.Item("Description")
             progress.IncreaseCurrentValue(1)
 
-            Dim textureName As String = gameRow.Item("Description").ToString.ToLower
+            Dim gameName As String = gameRow.Item("Description").ToString.ToLower
 
-            Dim candidates As List(Of String) = cls_MKStringSupport.FuzzySearch.Search(textureName, romNameList, 0.3)
+            Dim candidates As List(Of String) = cls_MKStringSupport.FuzzySearch.Search(gameName, romNameList, 0.3)
 
             ' A Rom ID of 0 means nothing was found, so a ROM whose ID is 0 can never be assigned.
             Dim bestRomId As Integer = 0
@@ -119,8 +119,8 @@ Partial Public NotInheritable Class frm_Main
 
             For Each candidate As String In candidates
 
-                Dim distance As Integer = cls_MKStringSupport.FuzzySearch.LevenshteinDistance(textureName, candidate)
-                Dim maxLength As Integer = Math.Max(textureName.Length, candidate.Length)
+                Dim distance As Integer = cls_MKStringSupport.FuzzySearch.LevenshteinDistance(gameName, candidate)
+                Dim maxLength As Integer = Math.Max(gameName.Length, candidate.Length)
                 ' Similarity is one minus the edit distance over the longer length. For example,
                 ' "pacman" against "pacmanf" has distance 1 and length 7, so 1 - 1/7 ≈ 0.857,
                 ' which CInt rounds to an accuracy of 86.
@@ -180,28 +180,28 @@ Partial Public NotInheritable Class frm_Main
             For Each romRow As DataRow In Me.RomFilesTable.Rows
                 progress.IncreaseCurrentValue(1)
                 ' A null Rom ID is treated as 0.
-                Dim textureRows() As DataRow = Me.RomDataSet.Tables("tbl_Roms").Select("PlatformID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("PlatformID"), 0))
-                Dim bestTextureId As Integer = 0
+                Dim scoreRows() As DataRow = Me.RomDataSet.Tables("tbl_Roms").Select("PlatformID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("PlatformID"), 0))
+                Dim bestGameId As Integer = 0
                 Dim bestValue As Integer = 0
-                For Each textureRow As DataRow In textureRows
-                    If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(textureRow.Item("Path"))) Then
+                For Each scoreRow As DataRow In scoreRows
+                    If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(scoreRow.Item("Path"))) Then
                         Continue For
                     End If
-                    Dim currentValue As Integer = Convert.ToInt32(textureRow.Item("Path"))
+                    Dim currentValue As Integer = Convert.ToInt32(scoreRow.Item("Path"))
                     ' Strict comparison keeps the first row on ties. Rows with empty or zero
                     ' accuracy never become the best.
                     If (currentValue <= bestValue) Then
                         Continue For
                     End If
                     bestValue = currentValue
-                    bestTextureId = CInt(textureRow.Item("ThreadID"))
+                    bestGameId = CInt(scoreRow.Item("ThreadID"))
                 Next
                 ' If no row for this ROM has an accuracy above zero, nothing is deleted for it.
                 If bestValue <= 0 Then
                     Continue For
                 End If
-                textureRows = Me.RomDataSet.Tables("tbl_Roms").Select("PlatformID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("PlatformID"), 0) & " AND ThreadID <> " & bestTextureId)
-                For Each obsoleteRow As DataRow In textureRows
+                scoreRows = Me.RomDataSet.Tables("tbl_Roms").Select("PlatformID = " & MKNetLib.cls_MKTypeConverter.NZ(Of Integer)(romRow.Item("PlatformID"), 0) & " AND ThreadID <> " & bestGameId)
+                For Each obsoleteRow As DataRow In scoreRows
                     ' Delete only marks the rows. Select skips deleted rows by default, so later
                     ' lookups no longer see them.
                     obsoleteRow.Delete()

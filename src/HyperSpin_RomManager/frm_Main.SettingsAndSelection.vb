@@ -114,13 +114,13 @@ Partial Public Class frm_Main
             MatchScoresTable.Select(StringTable.ReadPackedString(6732) & selectedIndex.ToString)
 
         For Each row In listToCheck
-            Dim ListsToTabsRows() As DataRow =
+            Dim matchedRomRows() As DataRow =
                 RomFilesTable.Select(StringTable.ReadPackedString(6569) & MKNetLib.cls_MKTypeConverter.NZ(Of Integer) _
                                  (row(StringTable.ReadPackedString(3308)), 0))
             ' Only the first ROM row with that index gets the value. Matches with no ROM row are
             ' skipped.
-            If ListsToTabsRows.Length > 0 Then
-                ListsToTabsRows(0)(StringTable.ReadPackedString(3414)) = row(StringTable.ReadPackedString(3544))
+            If matchedRomRows.Length > 0 Then
+                matchedRomRows(0)(StringTable.ReadPackedString(3414)) = row(StringTable.ReadPackedString(3544))
             End If
         Next
 
@@ -152,16 +152,16 @@ Partial Public Class frm_Main
         Else
             If (AutoScrollBestMatchCheckBox.Checked) Then
                 Dim maxid As Integer = 0
-                Dim allocate As Integer = 0
+                Dim matchValue As Integer = 0
 
                 ' This finds the highest numeric value in the column. For example, "3", "12" and
                 ' empty give maxid 12.
                 For Each row As DataRow In RomDataSet.Tables(StringTable.ReadPackedString(3283)).Rows
                     If (MKNetLib.cls_MKTypeConverter.IsNullNothingOrEmpty(row(StringTable.ReadPackedString(3414))) = False) Then
-                        allocate = Convert.ToInt32(row(StringTable.ReadPackedString(3414)))
+                        matchValue = Convert.ToInt32(row(StringTable.ReadPackedString(3414)))
 
                         ' is the current id higher
-                        If (allocate > maxid) Then maxid = allocate
+                        If (matchValue > maxid) Then maxid = matchValue
                     End If
                 Next
 
@@ -192,27 +192,27 @@ Partial Public Class frm_Main
                                     Handles SaveButton.Click
 
         ' check if the types are all the same
-        Dim allowed() As DataRow =
+        Dim selectedRoms() As DataRow =
             RomFilesTable.Select(StringTable.ReadPackedString(7040))
 
-        Dim fileTypeAllowNotMixed As Boolean = False
+        Dim hasRepeatedType As Boolean = False
         Dim fileTypeList As New ArrayList
         Dim thisType As String = ""
 
         ' The flag is set as soon as an extension shows up a second time. For a.zip then b.zip it
         ' stops at b.zip with thisType = ".zip". For a.zip then b.7z it stays False.
-        For Each row In allowed
+        For Each row In selectedRoms
             thisType = System.IO.Path.GetExtension(row(StringTable.ReadPackedString(3331)))
 
             If (fileTypeList.Contains(thisType) = True) Then
-                fileTypeAllowNotMixed = True
+                hasRepeatedType = True
                 Exit For
             Else
                 fileTypeList.Add(thisType)
             End If
         Next
 
-        If (fileTypeAllowNotMixed = True) Then
+        If (hasRepeatedType = True) Then
             ' When the call comes from the form itself, it returns quietly without the message
             ' box.
             If sender Is Me Then Exit Sub
@@ -248,32 +248,32 @@ Partial Public Class frm_Main
         Next
 
         ' replace
-        For Each row In allowed
-            Dim newTN As DataRow =
+        For Each row In selectedRoms
+            Dim linkRow As DataRow =
                 SelectedTable.NewRow()
-            newTN(StringTable.ReadPackedString(2941)) = GameBindingSource.Current(StringTable.ReadPackedString(2941))
-            newTN(StringTable.ReadPackedString(3308)) = row(StringTable.ReadPackedString(3308))
+            linkRow(StringTable.ReadPackedString(2941)) = GameBindingSource.Current(StringTable.ReadPackedString(2941))
+            linkRow(StringTable.ReadPackedString(3308)) = row(StringTable.ReadPackedString(3308))
 
-            SelectedTable.Rows.Add(newTN)
+            SelectedTable.Rows.Add(linkRow)
         Next
 
         ' With no selection both fields become null. One selection copies that ROM's values.
         ' Several selections give a count text and an average.
-        If (allowed.Length = 0) Then
+        If (selectedRoms.Length = 0) Then
             GameBindingSource.Current(StringTable.ReadPackedString(3029)) = System.DBNull.Value
             GameBindingSource.Current(StringTable.ReadPackedString(3272)) = System.DBNull.Value
-        ElseIf (allowed.Length = 1) Then
-            GameBindingSource.Current(StringTable.ReadPackedString(3029)) = allowed(0)(StringTable.ReadPackedString(3331))
-            GameBindingSource.Current(StringTable.ReadPackedString(3272)) = allowed(0)(StringTable.ReadPackedString(3414))
+        ElseIf (selectedRoms.Length = 1) Then
+            GameBindingSource.Current(StringTable.ReadPackedString(3029)) = selectedRoms(0)(StringTable.ReadPackedString(3331))
+            GameBindingSource.Current(StringTable.ReadPackedString(3272)) = selectedRoms(0)(StringTable.ReadPackedString(3414))
         Else
             GameBindingSource.Current(StringTable.ReadPackedString(3029)) =
-                StringTable.ReadPackedString(7298) & allowed.Length.ToString &
+                StringTable.ReadPackedString(7298) & selectedRoms.Length.ToString &
                 StringTable.ReadPackedString(7303)
 
             Try
                 Dim average As Integer = 0
 
-                For Each row In allowed
+                For Each row In selectedRoms
                     ' Only the first two characters of each value are summed. For example, "12…"
                     ' and "15…" give 27, and 27 \ 2 = 13. A value shorter than two characters or
                     ' not numeric throws, and the Catch below clears the field.
@@ -281,7 +281,7 @@ Partial Public Class frm_Main
                 Next
 
                 ' Integer division truncates, so 27 \ 2 gives 13, not 14.
-                average \= allowed.Length
+                average \= selectedRoms.Length
 
                 GameBindingSource.Current(StringTable.ReadPackedString(3272)) =
                     average.ToString(StringTable.ReadPackedString(6517))

@@ -35,17 +35,17 @@ Partial Public Class frm_Main
         ' Holds the remembered overwrite answer for the whole run. None asks for each existing
         ' target. Yes overwrites without asking. No skips every existing target from then on.
         Dim askResult As DialogResult = DialogResult.None
-        For Each rule As DataRow In GameTable.Rows
-            ' Advanced before any skip, so skipped rules still count.
+        For Each gameRow As DataRow In GameTable.Rows
+            ' Advanced before any skip, so skipped games still count.
             procBar.IncreaseCurrentValue(1)
-            Dim RuleName As String = rule(StringTable.ReadPackedString(2961)), systemid As Integer = rule(StringTable.ReadPackedString(2941))
-            Dim dbEntry = SelectedTable.Select(StringTable.ReadPackedString(6732) & systemid.ToString)
+            Dim gameName As String = gameRow(StringTable.ReadPackedString(2961)), gameId As Integer = gameRow(StringTable.ReadPackedString(2941))
+            Dim dbEntry = SelectedTable.Select(StringTable.ReadPackedString(6732) & gameId.ToString)
             If dbEntry.Length = 0 Then
-                AppendLog(StringTable.ReadPackedString(7704) & RuleName, True, True, "")
-                AppendLog(RuleName, False, True, romRootDir & StringTable.ReadPackedString(7731))
+                AppendLog(StringTable.ReadPackedString(7704) & gameName, True, True, "")
+                AppendLog(gameName, False, True, romRootDir & StringTable.ReadPackedString(7731))
                 Continue For
             End If
-            AppendLog(IIf(Me.MoveCheckBox.Checked, StringTable.ReadPackedString(7804), StringTable.ReadPackedString(7819)) & dbEntry.Length.ToString & StringTable.ReadPackedString(7836) & RuleName, True, True, "")
+            AppendLog(IIf(Me.MoveCheckBox.Checked, StringTable.ReadPackedString(7804), StringTable.ReadPackedString(7819)) & dbEntry.Length.ToString & StringTable.ReadPackedString(7836) & gameName, True, True, "")
             For Each dbelement In dbEntry
                 Dim dbRomData = RomFilesTable.Select(StringTable.ReadPackedString(6569) & dbelement(StringTable.ReadPackedString(3308)).ToString)
                 ' A nonzero length counts as true, and only the first matching ROM row is used.
@@ -53,22 +53,22 @@ Partial Public Class frm_Main
                     ' The source path is tried as a file first, then as a directory. If it is
                     ' neither, the item is logged at the end.
                     If File.Exists(dbRomData(0)(StringTable.ReadPackedString(3397))) Then
-                        ' Target name is the rule name plus the source's extension, e.g. rule
+                        ' Target name is the game name plus the source's extension, e.g. game
                         ' "pacman" with source "game.zip" gives "pacman.zip".
-                        Dim dbVrt As String = RuleName & System.IO.Path.GetExtension(dbRomData(0)(StringTable.ReadPackedString(3331)))
-                        AppendLog(StringTable.ReadPackedString(7875) & dbRomData(0)(StringTable.ReadPackedString(3331)) & StringTable.ReadPackedString(7880) & dbVrt, True, False, "")
+                        Dim target As String = gameName & System.IO.Path.GetExtension(dbRomData(0)(StringTable.ReadPackedString(3331)))
+                        AppendLog(StringTable.ReadPackedString(7875) & dbRomData(0)(StringTable.ReadPackedString(3331)) & StringTable.ReadPackedString(7880) & target, True, False, "")
                         Dim dbsource As String = dbRomData(0)(StringTable.ReadPackedString(3397))
                         If Not File.Exists(dbsource) Then
                             AppendLog(StringTable.ReadPackedString(7889), True, True, "")
                             Continue For
                         End If
-                        If File.Exists(romRootDir & dbVrt) Then
+                        If File.Exists(romRootDir & target) Then
                             If askResult = DialogResult.No Then
                                 AppendLog(StringTable.ReadPackedString(7960), True, True, "")
                                 Continue For
                             End If
                             If askResult = DialogResult.None Then
-                                Dim Frm As New frm_FileOperation(StringTable.ReadPackedString(8035) & dbVrt & StringTable.ReadPackedString(8054), StringTable.ReadPackedString(8143))
+                                Dim Frm As New frm_FileOperation(StringTable.ReadPackedString(8035) & target & StringTable.ReadPackedString(8054), StringTable.ReadPackedString(8143))
                                 Dim res1 = Frm.ShowDialog
                                 ' Only a Yes or No with Remember ticked is stored. Any other
                                 ' result skips just this item, and the next existing target asks
@@ -89,9 +89,9 @@ Partial Public Class frm_Main
                             If Me.MoveCheckBox.Checked Then
                                 ' Overwrite is True: an existing target was either confirmed
                                 ' above or skipped before this point.
-                                My.Computer.FileSystem.MoveFile(dbsource, romRootDir & dbVrt, True)
+                                My.Computer.FileSystem.MoveFile(dbsource, romRootDir & target, True)
                             Else
-                                System.IO.File.Copy(dbsource, romRootDir & dbVrt, True)
+                                System.IO.File.Copy(dbsource, romRootDir & target, True)
                             End If
                             AppendLog(StringTable.ReadPackedString(8249), False, True, "")
                         Catch ex As Exception
@@ -102,21 +102,21 @@ Partial Public Class frm_Main
                         Continue For
                     End If
                     If Directory.Exists(dbRomData(0)(StringTable.ReadPackedString(3397))) Then
-                        ' Folder sources land in a folder named after the rule, directly under the
+                        ' Folder sources land in a folder named after the game, directly under the
                         ' ROM root.
-                        Dim dbVrt As String = romRootDir & RuleName
+                        Dim target As String = romRootDir & gameName
                         Dim dbsource As String = dbRomData(0)(StringTable.ReadPackedString(3397))
                         If Not Directory.Exists(dbsource) Then
                             AppendLog(StringTable.ReadPackedString(8295), True, True, "")
                             Continue For
                         End If
-                        If Directory.Exists(dbVrt) Then
+                        If Directory.Exists(target) Then
                             If askResult = DialogResult.No Then
                                 AppendLog(StringTable.ReadPackedString(8378), True, True, "")
                                 Continue For
                             End If
                             If askResult = DialogResult.None Then
-                                Dim Frm As New frm_FileOperation(StringTable.ReadPackedString(8473) & dbVrt & StringTable.ReadPackedString(8054), StringTable.ReadPackedString(8502))
+                                Dim Frm As New frm_FileOperation(StringTable.ReadPackedString(8473) & target & StringTable.ReadPackedString(8054), StringTable.ReadPackedString(8502))
                                 Dim res1 = Frm.ShowDialog
                                 If (res1 = DialogResult.Yes Or res1 = DialogResult.No) And Frm.Remember = True Then
                                     askResult = res1
@@ -132,9 +132,9 @@ Partial Public Class frm_Main
                             If Me.MoveCheckBox.Checked Then
                                 ' The overwrite flag is True, so files already in an existing
                                 ' target folder are replaced.
-                                My.Computer.FileSystem.MoveDirectory(dbsource, dbVrt, True)
+                                My.Computer.FileSystem.MoveDirectory(dbsource, target, True)
                             Else
-                                My.Computer.FileSystem.CopyDirectory(dbsource, dbVrt, True)
+                                My.Computer.FileSystem.CopyDirectory(dbsource, target, True)
                             End If
                             AppendLog(StringTable.ReadPackedString(8249), False, True, "")
                         Catch ex As Exception
