@@ -7,7 +7,7 @@ Partial Class frm_Main
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me.MainPanel = New MKNetLib.ctl_MKPanel()
+        Me.TopPanel = New MKNetLib.ctl_MKPanel()
         Me.OnlyKeepBestMatchCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.DirectoryModeCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.PreferBonusSpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
@@ -28,11 +28,11 @@ Partial Class frm_Main
         Me.DestinationDirectoryLabel = New MKNetLib.ctl_MKLabel()
         Me.SourceDirectoryLabel = New MKNetLib.ctl_MKLabel()
         Me.XmlFileLabel = New MKNetLib.ctl_MKLabel()
-        Me.SecondaryPanel = New MKNetLib.ctl_MKPanel()
+        Me.BottomPanel = New MKNetLib.ctl_MKPanel()
         Me.MoveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.RunButton = New MKNetLib.ctl_MKButton()
-        Me.ListPanel2 = New MKNetLib.ctl_MKPanel()
-        Me.SourceGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
+        Me.MainPanel = New MKNetLib.ctl_MKPanel()
+        Me.MainLeftGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
         Me.MainDataGridView = New MKNetLib.ctl_MKDataGridView(Me._components)
         Me.GameIdGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NameGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -78,13 +78,13 @@ Partial Class frm_Main
         Me.DateColumn = New System.Data.DataColumn()
         Me.IdColumn = New System.Data.DataColumn()
         Me.MainSplitter = New MKNetLib.ctl_MKSplitter(Me._components)
-        Me.ToolPanel = New MKNetLib.ctl_MKPanel()
-        Me.ListPanel = New MKNetLib.ctl_MKPanel()
+        Me.MainRightPanel = New MKNetLib.ctl_MKPanel()
+        Me.FilesPanel = New MKNetLib.ctl_MKPanel()
         Me.AutoScrollBestMatchCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
         Me.AutoSaveCheckBox = New MKNetLib.ctl_MKCheckBox(Me._components)
-        Me.ProgressLabel = New MKNetLib.ctl_MKLabel()
+        Me.ChoiceLabel = New MKNetLib.ctl_MKLabel()
         Me.ClearSelectionButton = New MKNetLib.ctl_MKButton()
-        Me.HeaderLabel = New MKNetLib.ctl_MKLabel()
+        Me.SearchLabel = New MKNetLib.ctl_MKLabel()
         Me.SaveButton = New MKNetLib.ctl_MKButton()
         Me.FilterTextBox = New MKNetLib.ctl_MKTextBox()
         Me.ChoiceDataGridView = New MKNetLib.ctl_MKDataGridView(Me._components)
@@ -92,15 +92,15 @@ Partial Class frm_Main
         Me.ChoiceNameGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ChoiceMatchGridColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ChoiceBindingSource = New System.Windows.Forms.BindingSource(Me._components)
-        Me.MainSplitter2 = New MKNetLib.ctl_MKSplitter(Me._components)
+        Me.MainRightSplitter = New MKNetLib.ctl_MKSplitter(Me._components)
         Me.MainRightPreviewGroupBox = New MKNetLib.ctl_MKGroupCheckBox(Me._components)
-        Me.DetailPanel = New MKNetLib.ctl_MKPanel()
+        Me.PreviewPicturePanel = New MKNetLib.ctl_MKPanel()
         Me.PreviewPictureBox = New MKNetLib.ctl_MKPictureBox(Me._components)
-        Me.StatusPanel = New MKNetLib.ctl_MKPanel()
+        Me.PreviewSettingsPanel = New MKNetLib.ctl_MKPanel()
         Me.PreviewLimitSpinBox = New MKNetLib.ctl_MKSpinBox(Me._components)
         Me.PreviewLimitKbLabel = New MKNetLib.ctl_MKLabel()
         Me.PreviewLimitLabel = New MKNetLib.ctl_MKLabel()
-        Me.OptionsGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
+        Me.PropertiesGroupBox = New MKNetLib.ctl_MKGroupBox(Me._components)
         Me.SearchTextBox = New MKNetLib.ctl_MKTextBox()
         Me.PathTextBox2 = New MKNetLib.ctl_MKTextBox()
         Me.PathLabel2 = New MKNetLib.ctl_MKLabel()
@@ -122,11 +122,11 @@ Partial Class frm_Main
         Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RomFilesBindingSource = New System.Windows.Forms.BindingSource(Me._components)
-        Me.MainPanel.SuspendLayout()
+        Me.TopPanel.SuspendLayout()
         CType(Me.PreferBonusSpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SecondaryPanel.SuspendLayout()
-        Me.ListPanel2.SuspendLayout()
-        Me.SourceGroupBox.SuspendLayout()
+        Me.BottomPanel.SuspendLayout()
+        Me.MainPanel.SuspendLayout()
+        Me.MainLeftGroupBox.SuspendLayout()
         CType(Me.MainDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainContextMenuStrip.SuspendLayout()
         CType(Me.GameBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -137,48 +137,48 @@ Partial Class frm_Main
         CType(Me.SelectedTable, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ImageTable, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ChoiceTable, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ToolPanel.SuspendLayout()
-        Me.ListPanel.SuspendLayout()
+        Me.MainRightPanel.SuspendLayout()
+        Me.FilesPanel.SuspendLayout()
         CType(Me.ChoiceDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ChoiceBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainRightPreviewGroupBox.SuspendLayout()
-        Me.DetailPanel.SuspendLayout()
+        Me.PreviewPicturePanel.SuspendLayout()
         CType(Me.PreviewPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.StatusPanel.SuspendLayout()
+        Me.PreviewSettingsPanel.SuspendLayout()
         CType(Me.PreviewLimitSpinBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.OptionsGroupBox.SuspendLayout()
+        Me.PropertiesGroupBox.SuspendLayout()
         Me.MainMenuStrip.SuspendLayout()
         CType(Me.RomFilesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'MainPanel
+        'TopPanel
         '
-        Me.MainPanel.Controls.Add(Me.OnlyKeepBestMatchCheckBox)
-        Me.MainPanel.Controls.Add(Me.DirectoryModeCheckBox)
-        Me.MainPanel.Controls.Add(Me.PreferBonusSpinBox)
-        Me.MainPanel.Controls.Add(Me.ScanButton)
-        Me.MainPanel.Controls.Add(Me.OpenDestinationDirectoryButton)
-        Me.MainPanel.Controls.Add(Me.OpenSourceDirectoryButton)
-        Me.MainPanel.Controls.Add(Me.OpenXmlFileButton)
-        Me.MainPanel.Controls.Add(Me.PreferredTextBox)
-        Me.MainPanel.Controls.Add(Me.RomFileExtensionsTextBox)
-        Me.MainPanel.Controls.Add(Me.DestinationDirectoryTextBox)
-        Me.MainPanel.Controls.Add(Me.SourceDirectoryTextBox)
-        Me.MainPanel.Controls.Add(Me.XmlFileTextBox)
-        Me.MainPanel.Controls.Add(Me.OnlyKeepBestMatchLabel)
-        Me.MainPanel.Controls.Add(Me.DirectoryModeLabel)
-        Me.MainPanel.Controls.Add(Me.PreferBonusLabel)
-        Me.MainPanel.Controls.Add(Me.PreferredLabel)
-        Me.MainPanel.Controls.Add(Me.ExtensionsLabel)
-        Me.MainPanel.Controls.Add(Me.DestinationDirectoryLabel)
-        Me.MainPanel.Controls.Add(Me.SourceDirectoryLabel)
-        Me.MainPanel.Controls.Add(Me.XmlFileLabel)
-        Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MainPanel.Location = New System.Drawing.Point(0, 24)
-        Me.MainPanel.Name = "panGlobalHeader"
-        Me.MainPanel.Size = New System.Drawing.Size(834, 95)
-        Me.MainPanel.TabIndex = 0
-        Me.MainPanel.TipText = Nothing
+        Me.TopPanel.Controls.Add(Me.OnlyKeepBestMatchCheckBox)
+        Me.TopPanel.Controls.Add(Me.DirectoryModeCheckBox)
+        Me.TopPanel.Controls.Add(Me.PreferBonusSpinBox)
+        Me.TopPanel.Controls.Add(Me.ScanButton)
+        Me.TopPanel.Controls.Add(Me.OpenDestinationDirectoryButton)
+        Me.TopPanel.Controls.Add(Me.OpenSourceDirectoryButton)
+        Me.TopPanel.Controls.Add(Me.OpenXmlFileButton)
+        Me.TopPanel.Controls.Add(Me.PreferredTextBox)
+        Me.TopPanel.Controls.Add(Me.RomFileExtensionsTextBox)
+        Me.TopPanel.Controls.Add(Me.DestinationDirectoryTextBox)
+        Me.TopPanel.Controls.Add(Me.SourceDirectoryTextBox)
+        Me.TopPanel.Controls.Add(Me.XmlFileTextBox)
+        Me.TopPanel.Controls.Add(Me.OnlyKeepBestMatchLabel)
+        Me.TopPanel.Controls.Add(Me.DirectoryModeLabel)
+        Me.TopPanel.Controls.Add(Me.PreferBonusLabel)
+        Me.TopPanel.Controls.Add(Me.PreferredLabel)
+        Me.TopPanel.Controls.Add(Me.ExtensionsLabel)
+        Me.TopPanel.Controls.Add(Me.DestinationDirectoryLabel)
+        Me.TopPanel.Controls.Add(Me.SourceDirectoryLabel)
+        Me.TopPanel.Controls.Add(Me.XmlFileLabel)
+        Me.TopPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.TopPanel.Location = New System.Drawing.Point(0, 24)
+        Me.TopPanel.Name = "panGlobalHeader"
+        Me.TopPanel.Size = New System.Drawing.Size(834, 95)
+        Me.TopPanel.TabIndex = 0
+        Me.TopPanel.TipText = Nothing
         '
         'OnlyKeepBestMatchCheckBox
         '
@@ -396,16 +396,16 @@ Partial Class frm_Main
         Me.XmlFileLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.XmlFileLabel.TipText = Nothing
         '
-        'SecondaryPanel
+        'BottomPanel
         '
-        Me.SecondaryPanel.Controls.Add(Me.MoveCheckBox)
-        Me.SecondaryPanel.Controls.Add(Me.RunButton)
-        Me.SecondaryPanel.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.SecondaryPanel.Location = New System.Drawing.Point(0, 526)
-        Me.SecondaryPanel.Name = "panThreadHeader"
-        Me.SecondaryPanel.Size = New System.Drawing.Size(834, 36)
-        Me.SecondaryPanel.TabIndex = 1
-        Me.SecondaryPanel.TipText = Nothing
+        Me.BottomPanel.Controls.Add(Me.MoveCheckBox)
+        Me.BottomPanel.Controls.Add(Me.RunButton)
+        Me.BottomPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BottomPanel.Location = New System.Drawing.Point(0, 526)
+        Me.BottomPanel.Name = "panThreadHeader"
+        Me.BottomPanel.Size = New System.Drawing.Size(834, 36)
+        Me.BottomPanel.TabIndex = 1
+        Me.BottomPanel.TipText = Nothing
         '
         'MoveCheckBox
         '
@@ -431,29 +431,29 @@ Partial Class frm_Main
         Me.RunButton.TipText = Nothing
         Me.RunButton.UseVisualStyleBackColor = True
         '
-        'ListPanel2
+        'MainPanel
         '
-        Me.ListPanel2.Controls.Add(Me.SourceGroupBox)
-        Me.ListPanel2.Controls.Add(Me.MainSplitter)
-        Me.ListPanel2.Controls.Add(Me.ToolPanel)
-        Me.ListPanel2.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ListPanel2.Location = New System.Drawing.Point(0, 119)
-        Me.ListPanel2.Name = "panThreadControls"
-        Me.ListPanel2.Size = New System.Drawing.Size(834, 407)
-        Me.ListPanel2.TabIndex = 2
-        Me.ListPanel2.TipText = Nothing
+        Me.MainPanel.Controls.Add(Me.MainLeftGroupBox)
+        Me.MainPanel.Controls.Add(Me.MainSplitter)
+        Me.MainPanel.Controls.Add(Me.MainRightPanel)
+        Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainPanel.Location = New System.Drawing.Point(0, 119)
+        Me.MainPanel.Name = "panThreadControls"
+        Me.MainPanel.Size = New System.Drawing.Size(834, 407)
+        Me.MainPanel.TabIndex = 2
+        Me.MainPanel.TipText = Nothing
         '
-        'SourceGroupBox
+        'MainLeftGroupBox
         '
-        Me.SourceGroupBox.Controls.Add(Me.MainDataGridView)
-        Me.SourceGroupBox.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.SourceGroupBox.Location = New System.Drawing.Point(0, 0)
-        Me.SourceGroupBox.Name = "GroupBox1"
-        Me.SourceGroupBox.Size = New System.Drawing.Size(417, 407)
-        Me.SourceGroupBox.TabIndex = 0
-        Me.SourceGroupBox.TabStop = False
-        Me.SourceGroupBox.Text = "Threads"
-        Me.SourceGroupBox.TipText = Nothing
+        Me.MainLeftGroupBox.Controls.Add(Me.MainDataGridView)
+        Me.MainLeftGroupBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainLeftGroupBox.Location = New System.Drawing.Point(0, 0)
+        Me.MainLeftGroupBox.Name = "GroupBox1"
+        Me.MainLeftGroupBox.Size = New System.Drawing.Size(417, 407)
+        Me.MainLeftGroupBox.TabIndex = 0
+        Me.MainLeftGroupBox.TabStop = False
+        Me.MainLeftGroupBox.Text = "Threads"
+        Me.MainLeftGroupBox.TipText = Nothing
         '
         'MainDataGridView
         '
@@ -727,37 +727,37 @@ Partial Class frm_Main
         Me.MainSplitter.TabStop = False
         Me.MainSplitter.TipText = Nothing
         '
-        'ToolPanel
+        'MainRightPanel
         '
-        Me.ToolPanel.Controls.Add(Me.ListPanel)
-        Me.ToolPanel.Controls.Add(Me.MainSplitter2)
-        Me.ToolPanel.Controls.Add(Me.MainRightPreviewGroupBox)
-        Me.ToolPanel.Controls.Add(Me.OptionsGroupBox)
-        Me.ToolPanel.Dock = System.Windows.Forms.DockStyle.Right
-        Me.ToolPanel.Location = New System.Drawing.Point(422, 0)
-        Me.ToolPanel.Margin = New System.Windows.Forms.Padding(0)
-        Me.ToolPanel.Name = "panThreadRHS"
-        Me.ToolPanel.Size = New System.Drawing.Size(412, 407)
-        Me.ToolPanel.TabIndex = 1
-        Me.ToolPanel.TipText = Nothing
+        Me.MainRightPanel.Controls.Add(Me.FilesPanel)
+        Me.MainRightPanel.Controls.Add(Me.MainRightSplitter)
+        Me.MainRightPanel.Controls.Add(Me.MainRightPreviewGroupBox)
+        Me.MainRightPanel.Controls.Add(Me.PropertiesGroupBox)
+        Me.MainRightPanel.Dock = System.Windows.Forms.DockStyle.Right
+        Me.MainRightPanel.Location = New System.Drawing.Point(422, 0)
+        Me.MainRightPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.MainRightPanel.Name = "panThreadRHS"
+        Me.MainRightPanel.Size = New System.Drawing.Size(412, 407)
+        Me.MainRightPanel.TabIndex = 1
+        Me.MainRightPanel.TipText = Nothing
         '
-        'ListPanel
+        'FilesPanel
         '
-        Me.ListPanel.Controls.Add(Me.AutoScrollBestMatchCheckBox)
-        Me.ListPanel.Controls.Add(Me.AutoSaveCheckBox)
-        Me.ListPanel.Controls.Add(Me.ProgressLabel)
-        Me.ListPanel.Controls.Add(Me.ClearSelectionButton)
-        Me.ListPanel.Controls.Add(Me.HeaderLabel)
-        Me.ListPanel.Controls.Add(Me.SaveButton)
-        Me.ListPanel.Controls.Add(Me.FilterTextBox)
-        Me.ListPanel.Controls.Add(Me.ChoiceDataGridView)
-        Me.ListPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ListPanel.Location = New System.Drawing.Point(0, 132)
-        Me.ListPanel.Margin = New System.Windows.Forms.Padding(0)
-        Me.ListPanel.Name = "panThreadRHS_Top"
-        Me.ListPanel.Size = New System.Drawing.Size(412, 119)
-        Me.ListPanel.TabIndex = 3
-        Me.ListPanel.TipText = Nothing
+        Me.FilesPanel.Controls.Add(Me.AutoScrollBestMatchCheckBox)
+        Me.FilesPanel.Controls.Add(Me.AutoSaveCheckBox)
+        Me.FilesPanel.Controls.Add(Me.ChoiceLabel)
+        Me.FilesPanel.Controls.Add(Me.ClearSelectionButton)
+        Me.FilesPanel.Controls.Add(Me.SearchLabel)
+        Me.FilesPanel.Controls.Add(Me.SaveButton)
+        Me.FilesPanel.Controls.Add(Me.FilterTextBox)
+        Me.FilesPanel.Controls.Add(Me.ChoiceDataGridView)
+        Me.FilesPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FilesPanel.Location = New System.Drawing.Point(0, 132)
+        Me.FilesPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.FilesPanel.Name = "panThreadRHS_Top"
+        Me.FilesPanel.Size = New System.Drawing.Size(412, 119)
+        Me.FilesPanel.TabIndex = 3
+        Me.FilesPanel.TipText = Nothing
         '
         'AutoScrollBestMatchCheckBox
         '
@@ -786,20 +786,20 @@ Partial Class frm_Main
         Me.AutoSaveCheckBox.Text = "Skipping"
         Me.AutoSaveCheckBox.UseVisualStyleBackColor = True
         '
-        'ProgressLabel
+        'ChoiceLabel
         '
-        Me.ProgressLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.ChoiceLabel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ProgressLabel.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.ProgressLabel.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ProgressLabel.ForeColor = System.Drawing.SystemColors.HighlightText
-        Me.ProgressLabel.Location = New System.Drawing.Point(4, 4)
-        Me.ProgressLabel.Name = "lblSelThrdHeader"
-        Me.ProgressLabel.Size = New System.Drawing.Size(405, 20)
-        Me.ProgressLabel.TabIndex = 2
-        Me.ProgressLabel.Text = "Selected Thread"
-        Me.ProgressLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ProgressLabel.TipText = Nothing
+        Me.ChoiceLabel.BackColor = System.Drawing.SystemColors.HotTrack
+        Me.ChoiceLabel.Font = New System.Drawing.Font("Segoe UI", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ChoiceLabel.ForeColor = System.Drawing.SystemColors.HighlightText
+        Me.ChoiceLabel.Location = New System.Drawing.Point(4, 4)
+        Me.ChoiceLabel.Name = "lblSelThrdHeader"
+        Me.ChoiceLabel.Size = New System.Drawing.Size(405, 20)
+        Me.ChoiceLabel.TabIndex = 2
+        Me.ChoiceLabel.Text = "Selected Thread"
+        Me.ChoiceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ChoiceLabel.TipText = Nothing
         '
         'ClearSelectionButton
         '
@@ -815,16 +815,16 @@ Partial Class frm_Main
         Me.ClearSelectionButton.TipText = Nothing
         Me.ClearSelectionButton.UseVisualStyleBackColor = True
         '
-        'HeaderLabel
+        'SearchLabel
         '
-        Me.HeaderLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
-        Me.HeaderLabel.Location = New System.Drawing.Point(4, 27)
-        Me.HeaderLabel.Name = "lblThreadIndex"
-        Me.HeaderLabel.Size = New System.Drawing.Size(73, 20)
-        Me.HeaderLabel.TabIndex = 0
-        Me.HeaderLabel.Text = "Desc:"
-        Me.HeaderLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.HeaderLabel.TipText = Nothing
+        Me.SearchLabel.BackColor = System.Drawing.SystemColors.InactiveCaption
+        Me.SearchLabel.Location = New System.Drawing.Point(4, 27)
+        Me.SearchLabel.Name = "lblThreadIndex"
+        Me.SearchLabel.Size = New System.Drawing.Size(73, 20)
+        Me.SearchLabel.TabIndex = 0
+        Me.SearchLabel.Text = "Desc:"
+        Me.SearchLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.SearchLabel.TipText = Nothing
         '
         'SaveButton
         '
@@ -905,22 +905,22 @@ Partial Class frm_Main
         Me.ChoiceBindingSource.DataMember = "tbl_Platforms"
         Me.ChoiceBindingSource.Sort = ""
         '
-        'MainSplitter2
+        'MainRightSplitter
         '
-        Me.MainSplitter2.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.MainSplitter2.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.MainSplitter2.Location = New System.Drawing.Point(0, 251)
-        Me.MainSplitter2.Name = "Splitter2"
-        Me.MainSplitter2.Size = New System.Drawing.Size(412, 5)
-        Me.MainSplitter2.TabIndex = 1
-        Me.MainSplitter2.TabStop = False
-        Me.MainSplitter2.TipText = Nothing
+        Me.MainRightSplitter.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.MainRightSplitter.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.MainRightSplitter.Location = New System.Drawing.Point(0, 251)
+        Me.MainRightSplitter.Name = "Splitter2"
+        Me.MainRightSplitter.Size = New System.Drawing.Size(412, 5)
+        Me.MainRightSplitter.TabIndex = 1
+        Me.MainRightSplitter.TabStop = False
+        Me.MainRightSplitter.TipText = Nothing
         '
         'MainRightPreviewGroupBox
         '
         Me.MainRightPreviewGroupBox.Checked = True
-        Me.MainRightPreviewGroupBox.Controls.Add(Me.DetailPanel)
-        Me.MainRightPreviewGroupBox.Controls.Add(Me.StatusPanel)
+        Me.MainRightPreviewGroupBox.Controls.Add(Me.PreviewPicturePanel)
+        Me.MainRightPreviewGroupBox.Controls.Add(Me.PreviewSettingsPanel)
         Me.MainRightPreviewGroupBox.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.MainRightPreviewGroupBox.Location = New System.Drawing.Point(0, 256)
         Me.MainRightPreviewGroupBox.MinimumSize = New System.Drawing.Size(0, 18)
@@ -931,15 +931,15 @@ Partial Class frm_Main
         Me.MainRightPreviewGroupBox.Text = "File Downloads (Rom Thumbnails)"
         Me.MainRightPreviewGroupBox.TipText = Nothing
         '
-        'DetailPanel
+        'PreviewPicturePanel
         '
-        Me.DetailPanel.Controls.Add(Me.PreviewPictureBox)
-        Me.DetailPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DetailPanel.Location = New System.Drawing.Point(3, 16)
-        Me.DetailPanel.Name = "panFileDLControls"
-        Me.DetailPanel.Size = New System.Drawing.Size(406, 110)
-        Me.DetailPanel.TabIndex = 2
-        Me.DetailPanel.TipText = Nothing
+        Me.PreviewPicturePanel.Controls.Add(Me.PreviewPictureBox)
+        Me.PreviewPicturePanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PreviewPicturePanel.Location = New System.Drawing.Point(3, 16)
+        Me.PreviewPicturePanel.Name = "panFileDLControls"
+        Me.PreviewPicturePanel.Size = New System.Drawing.Size(406, 110)
+        Me.PreviewPicturePanel.TabIndex = 2
+        Me.PreviewPicturePanel.TipText = Nothing
         '
         'PreviewPictureBox
         '
@@ -953,17 +953,17 @@ Partial Class frm_Main
         Me.PreviewPictureBox.TabIndex = 0
         Me.PreviewPictureBox.TabStop = False
         '
-        'StatusPanel
+        'PreviewSettingsPanel
         '
-        Me.StatusPanel.Controls.Add(Me.PreviewLimitSpinBox)
-        Me.StatusPanel.Controls.Add(Me.PreviewLimitKbLabel)
-        Me.StatusPanel.Controls.Add(Me.PreviewLimitLabel)
-        Me.StatusPanel.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.StatusPanel.Location = New System.Drawing.Point(3, 126)
-        Me.StatusPanel.Name = "ctlImgPanelSlider"
-        Me.StatusPanel.Size = New System.Drawing.Size(406, 22)
-        Me.StatusPanel.TabIndex = 1
-        Me.StatusPanel.TipText = Nothing
+        Me.PreviewSettingsPanel.Controls.Add(Me.PreviewLimitSpinBox)
+        Me.PreviewSettingsPanel.Controls.Add(Me.PreviewLimitKbLabel)
+        Me.PreviewSettingsPanel.Controls.Add(Me.PreviewLimitLabel)
+        Me.PreviewSettingsPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.PreviewSettingsPanel.Location = New System.Drawing.Point(3, 126)
+        Me.PreviewSettingsPanel.Name = "ctlImgPanelSlider"
+        Me.PreviewSettingsPanel.Size = New System.Drawing.Size(406, 22)
+        Me.PreviewSettingsPanel.TabIndex = 1
+        Me.PreviewSettingsPanel.TipText = Nothing
         '
         'PreviewLimitSpinBox
         '
@@ -994,28 +994,28 @@ Partial Class frm_Main
         Me.PreviewLimitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.PreviewLimitLabel.TipText = Nothing
         '
-        'OptionsGroupBox
+        'PropertiesGroupBox
         '
-        Me.OptionsGroupBox.Controls.Add(Me.SearchTextBox)
-        Me.OptionsGroupBox.Controls.Add(Me.PathTextBox2)
-        Me.OptionsGroupBox.Controls.Add(Me.PathLabel2)
-        Me.OptionsGroupBox.Controls.Add(Me.NameTextBox)
-        Me.OptionsGroupBox.Controls.Add(Me.DateLabel)
-        Me.OptionsGroupBox.Controls.Add(Me.FolderTextBox)
-        Me.OptionsGroupBox.Controls.Add(Me.SizeLabel)
-        Me.OptionsGroupBox.Controls.Add(Me.FilterTextBox2)
-        Me.OptionsGroupBox.Controls.Add(Me.CountLabel)
-        Me.OptionsGroupBox.Controls.Add(Me.GameNameTextBox)
-        Me.OptionsGroupBox.Controls.Add(Me.StatusLabel)
-        Me.OptionsGroupBox.Controls.Add(Me.TitleLabel)
-        Me.OptionsGroupBox.Dock = System.Windows.Forms.DockStyle.Top
-        Me.OptionsGroupBox.Location = New System.Drawing.Point(0, 0)
-        Me.OptionsGroupBox.Name = "panThreadUpdate_Status"
-        Me.OptionsGroupBox.Size = New System.Drawing.Size(412, 132)
-        Me.OptionsGroupBox.TabIndex = 2
-        Me.OptionsGroupBox.TabStop = False
-        Me.OptionsGroupBox.Text = "Status"
-        Me.OptionsGroupBox.TipText = Nothing
+        Me.PropertiesGroupBox.Controls.Add(Me.SearchTextBox)
+        Me.PropertiesGroupBox.Controls.Add(Me.PathTextBox2)
+        Me.PropertiesGroupBox.Controls.Add(Me.PathLabel2)
+        Me.PropertiesGroupBox.Controls.Add(Me.NameTextBox)
+        Me.PropertiesGroupBox.Controls.Add(Me.DateLabel)
+        Me.PropertiesGroupBox.Controls.Add(Me.FolderTextBox)
+        Me.PropertiesGroupBox.Controls.Add(Me.SizeLabel)
+        Me.PropertiesGroupBox.Controls.Add(Me.FilterTextBox2)
+        Me.PropertiesGroupBox.Controls.Add(Me.CountLabel)
+        Me.PropertiesGroupBox.Controls.Add(Me.GameNameTextBox)
+        Me.PropertiesGroupBox.Controls.Add(Me.StatusLabel)
+        Me.PropertiesGroupBox.Controls.Add(Me.TitleLabel)
+        Me.PropertiesGroupBox.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PropertiesGroupBox.Location = New System.Drawing.Point(0, 0)
+        Me.PropertiesGroupBox.Name = "panThreadUpdate_Status"
+        Me.PropertiesGroupBox.Size = New System.Drawing.Size(412, 132)
+        Me.PropertiesGroupBox.TabIndex = 2
+        Me.PropertiesGroupBox.TabStop = False
+        Me.PropertiesGroupBox.Text = "Status"
+        Me.PropertiesGroupBox.TipText = Nothing
         '
         'SearchTextBox
         '
@@ -1230,20 +1230,20 @@ Partial Class frm_Main
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.ControlLightLight
         Me.ClientSize = New System.Drawing.Size(834, 562)
-        Me.Controls.Add(Me.ListPanel2)
-        Me.Controls.Add(Me.SecondaryPanel)
         Me.Controls.Add(Me.MainPanel)
+        Me.Controls.Add(Me.BottomPanel)
+        Me.Controls.Add(Me.TopPanel)
         Me.Controls.Add(Me.MainMenuStrip)
         Me.Name = "frm_Main"
         Me.Text = "Form1"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
-        Me.MainPanel.ResumeLayout(False)
-        Me.MainPanel.PerformLayout()
+        Me.TopPanel.ResumeLayout(False)
+        Me.TopPanel.PerformLayout()
         CType(Me.PreferBonusSpinBox, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.SecondaryPanel.ResumeLayout(False)
-        Me.SecondaryPanel.PerformLayout()
-        Me.ListPanel2.ResumeLayout(False)
-        Me.SourceGroupBox.ResumeLayout(False)
+        Me.BottomPanel.ResumeLayout(False)
+        Me.BottomPanel.PerformLayout()
+        Me.MainPanel.ResumeLayout(False)
+        Me.MainLeftGroupBox.ResumeLayout(False)
         CType(Me.MainDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MainContextMenuStrip.ResumeLayout(False)
         CType(Me.GameBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1254,18 +1254,18 @@ Partial Class frm_Main
         CType(Me.SelectedTable, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ImageTable, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ChoiceTable, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ToolPanel.ResumeLayout(False)
-        Me.ListPanel.ResumeLayout(False)
-        Me.ListPanel.PerformLayout()
+        Me.MainRightPanel.ResumeLayout(False)
+        Me.FilesPanel.ResumeLayout(False)
+        Me.FilesPanel.PerformLayout()
         CType(Me.ChoiceDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ChoiceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MainRightPreviewGroupBox.ResumeLayout(False)
-        Me.DetailPanel.ResumeLayout(False)
+        Me.PreviewPicturePanel.ResumeLayout(False)
         CType(Me.PreviewPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.StatusPanel.ResumeLayout(False)
+        Me.PreviewSettingsPanel.ResumeLayout(False)
         CType(Me.PreviewLimitSpinBox, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.OptionsGroupBox.ResumeLayout(False)
-        Me.OptionsGroupBox.PerformLayout()
+        Me.PropertiesGroupBox.ResumeLayout(False)
+        Me.PropertiesGroupBox.PerformLayout()
         Me.MainMenuStrip.ResumeLayout(False)
         Me.MainMenuStrip.PerformLayout()
         CType(Me.RomFilesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

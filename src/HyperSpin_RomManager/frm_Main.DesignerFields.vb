@@ -2,12 +2,12 @@ Namespace HyperSpin_RomManager
 Partial Class frm_Main
     Inherits MKNetLib.frm_MKBaseform
 
+    Friend WithEvents TopPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents BottomPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents MainPanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents SecondaryPanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents ListPanel2 As MKNetLib.ctl_MKPanel
-    Friend WithEvents SourceGroupBox As MKNetLib.ctl_MKGroupBox
+    Friend WithEvents MainLeftGroupBox As MKNetLib.ctl_MKGroupBox
     Friend WithEvents MainSplitter As MKNetLib.ctl_MKSplitter
-    Friend WithEvents OptionsGroupBox As MKNetLib.ctl_MKGroupBox
+    Friend WithEvents PropertiesGroupBox As MKNetLib.ctl_MKGroupBox
     Friend WithEvents OpenXmlFileButton As MKNetLib.ctl_MKButton
     Friend WithEvents XmlFileTextBox As MKNetLib.ctl_MKTextBox
     Friend WithEvents XmlFileLabel As MKNetLib.ctl_MKLabel

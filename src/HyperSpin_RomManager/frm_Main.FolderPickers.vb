@@ -27,13 +27,13 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents SizeColumn2 As System.Data.DataColumn
     Friend WithEvents DateColumn As System.Data.DataColumn
     Friend WithEvents ChoiceDataGridView As MKNetLib.ctl_MKDataGridView
-    Friend WithEvents ProgressLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents ChoiceLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents ChoiceBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents IdColumn As System.Data.DataColumn
     Friend WithEvents SaveButton As MKNetLib.ctl_MKButton
     Friend WithEvents RunButton As MKNetLib.ctl_MKButton
     Friend WithEvents FilterTextBox As MKNetLib.ctl_MKTextBox
-    Friend WithEvents HeaderLabel As MKNetLib.ctl_MKLabel
+    Friend WithEvents SearchLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents FileColumn As System.Data.DataColumn
     Friend WithEvents PathColumn2 As System.Data.DataColumn
     Friend WithEvents ClearSelectionButton As MKNetLib.ctl_MKButton
@@ -41,12 +41,12 @@ Partial Public NotInheritable Class frm_Main
     Friend WithEvents PreferBonusSpinBox As MKNetLib.ctl_MKSpinBox
     Friend WithEvents AutoSaveCheckBox As MKNetLib.ctl_MKCheckBox
     Friend WithEvents MainRightPreviewGroupBox As MKNetLib.ctl_MKGroupCheckBox
-    Friend WithEvents MainSplitter2 As MKNetLib.ctl_MKSplitter
-    Friend WithEvents ToolPanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents ListPanel As MKNetLib.ctl_MKPanel
-    Friend WithEvents DetailPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents MainRightSplitter As MKNetLib.ctl_MKSplitter
+    Friend WithEvents MainRightPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents FilesPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents PreviewPicturePanel As MKNetLib.ctl_MKPanel
     Friend WithEvents PreviewPictureBox As MKNetLib.ctl_MKPictureBox
-    Friend WithEvents StatusPanel As MKNetLib.ctl_MKPanel
+    Friend WithEvents PreviewSettingsPanel As MKNetLib.ctl_MKPanel
     Friend WithEvents PreviewLimitSpinBox As MKNetLib.ctl_MKSpinBox
     Friend WithEvents PreviewLimitKbLabel As MKNetLib.ctl_MKLabel
     Friend WithEvents PreviewLimitLabel As MKNetLib.ctl_MKLabel
