@@ -76,7 +76,7 @@ Partial Public Class frm_Main
                                 If (res1 = DialogResult.Yes Or res1 = DialogResult.No) And Frm.Remember = True Then
                                     askResult = res1
                                 End If
-                                If res1 <> vbYes Then
+                                If res1 <> DialogResult.Yes Then
                                     AppendLog(StringTable.ReadPackedString(7960), True, True, "")
                                     Continue For
                                 End If
@@ -121,7 +121,7 @@ Partial Public Class frm_Main
                                 If (res1 = DialogResult.Yes Or res1 = DialogResult.No) And Frm.Remember = True Then
                                     askResult = res1
                                 End If
-                                If res1 <> vbYes Then
+                                If res1 <> DialogResult.Yes Then
                                     AppendLog(StringTable.ReadPackedString(8378), True, True, "")
                                     Continue For
                                 End If
