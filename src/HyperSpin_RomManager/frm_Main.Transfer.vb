@@ -8,7 +8,7 @@ Partial Public Class frm_Main
 
     Private Sub StartTransfer(sender As System.Object, e As System.EventArgs) Handles RunButton.Click
         ' Set first so RomFilesTable row changes made during the transfer do not start
-        ' HandleRowChanged's refresh; every exit below must clear it again.
+        ' HandleRowChanged's auto save; every exit below must clear it again.
         _isUpdating = True
         If Not Directory.Exists(DestinationDirectoryTextBox.Text) Then
             MsgBox(StringTable.ReadPackedString(7332), MsgBoxStyle.Exclamation, StringTable.ReadPackedString(7407))
@@ -183,7 +183,7 @@ Partial Public Class frm_Main
     End Sub
 
     Private Sub HandleRowChanged(sender As Object, e As System.Data.DataRowChangeEventArgs) Handles RomFilesTable.RowChanged
-        ' Skips the refresh while a transfer is running.
+        ' Skips the auto save while a run such as the transfer is changing rows.
         If _isUpdating Then Exit Sub
         If AutoSaveCheckBox.Checked Then
             SaveSelectedRoms(Me, New System.EventArgs)
